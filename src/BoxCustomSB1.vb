@@ -64,7 +64,7 @@ Public Class BoxCustomSB1
 
     Private Sub ListBox3_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
         ' Reset to the folder before ReadPatch appends the file name.
-        Form1.PatchArea = "\Patches\SmartBasic 1.0\"
+        Form1.PatchArea = "\Patches\Smartbasic 1.0\"
         ReadPatch()
     End Sub
 

@@ -24,10 +24,10 @@ Public Class BoxRename
         '*** RENAME NOTES? ***
 
         If UCase(Form1.NameOnly) = UCase(Form1.Newname) Then GoTo RefreshTheList
-        ' Notes are the full image name plus ".Rtf" in Desc, for example "Play.dsk.Rtf".
-        Form1.Oldname = Form1.MyAppPath & "\Desc\" & Form1.NameOnly & ".Rtf"
-        Form1.Newname = Form1.Newname & ".Rtf"
-        If System.IO.File.Exists(Form1.MyAppPath & "\Desc\" & Form1.Newname) = True Then
+        ' Notes are the full image name plus ".rtf" in desc, for example "Play.dsk.rtf".
+        Form1.Oldname = Form1.MyAppPath & "\desc\" & Form1.NameOnly & ".rtf"
+        Form1.Newname = Form1.Newname & ".rtf"
+        If System.IO.File.Exists(Form1.MyAppPath & "\desc\" & Form1.Newname) = True Then
             MessageBox.Show("Can't rename notes - One Exists Already.")
             GoTo DoTheScreenshot
         End If
@@ -39,7 +39,7 @@ Public Class BoxRename
 
 DoTheScreenshot:
         Form1.Oldname = Form1.RomPath & Mid(Form1.NameOnly, 1, Len(Form1.NameOnly)) & ".B00"
-        ' Newname always ends in ".Rtf" here, so this gives "Play.dsk.B00".
+        ' Newname always ends in ".rtf" here, so this gives "Play.dsk.B00".
         Form1.Newname = Mid(Form1.Newname, 1, Len(Form1.Newname) - 4) & ".B00"
 
         If System.IO.File.Exists(Form1.RomPath & Form1.Newname) = True Then
@@ -60,7 +60,7 @@ RefreshTheList:
         If Form1.CheckBox6.Checked = False Then Form1.ListBox1.TopIndex = Form1.ScrollPosition
         If Form1.CheckBox6.Checked = True Then Form1.ListBox1.SelectedItem = Form1.ListSelected
         If Form1.CheckBox6.Checked = False Then
-            Form1.PictureBox6.Image = Image.FromFile(Form1.MyAppPath & "\Evteno Pics\Evteno-Logo.bmp")
+            Form1.PictureBox6.Image = Image.FromFile(Form1.MyAppPath & "/Evteno Pics/Evteno-Logo.bmp")
             Form1.RichTextBox2.Text = ""
             Form1.ListBox2.Items.Clear()
         End If

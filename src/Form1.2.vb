@@ -64,11 +64,11 @@ Partial Public Class Form1
             End If
         End If
 
-        myBmp = New Bitmap(MyAppPath & "\Evteno Pics\BG2.BMP")
-        If RadioButton8.Checked = True Then myBmp = New Bitmap(MyAppPath & "\Evteno Pics\BG1.BMP")
+        myBmp = New Bitmap(MyAppPath & "/Evteno Pics/BG2.BMP")
+        If RadioButton8.Checked = True Then myBmp = New Bitmap(MyAppPath & "/Evteno Pics/BG1.BMP")
         ' With none of the six controller options chosen, BG2 is used even when RadioButton8 is
         ' checked.
-        If RadioButton3.Checked = False And RadioButton4.Checked = False And RadioButton1.Checked = False And RadioButton2.Checked = False And RadioButton14.Checked = False And RadioButton13.Checked = False Then myBmp = New Bitmap(MyAppPath & "\Evteno Pics\BG2.BMP")
+        If RadioButton3.Checked = False And RadioButton4.Checked = False And RadioButton1.Checked = False And RadioButton2.Checked = False And RadioButton14.Checked = False And RadioButton13.Checked = False Then myBmp = New Bitmap(MyAppPath & "/Evteno Pics/BG2.BMP")
         ' White becomes transparent so whatever was drawn earlier shows through. Every later
         ' picture does the same.
         myBmp.MakeTransparent(Color.White)
@@ -80,15 +80,15 @@ Partial Public Class Form1
             e.Graphics.DrawImage(myBmp, destPara0)
         End If
         'Changed 10/25/14 for new PC sizes
-        myBmp = New Bitmap(MyAppPath & "\Evteno Pics\Evteno 0 Tape Drives (No Tape).bmp")
+        myBmp = New Bitmap(MyAppPath & "/Evteno Pics/Evteno 0 Tape Drives (No Tape).bmp")
         If NumericUpDown1.Value = 0 Then
-            myBmp = New Bitmap(MyAppPath & "\Evteno Pics\Evteno 0 Tape Drives (No Tape).bmp")
+            myBmp = New Bitmap(MyAppPath & "/Evteno Pics/Evteno 0 Tape Drives (No Tape).bmp")
         End If
         If NumericUpDown1.Value = 1 Then
-            myBmp = New Bitmap(MyAppPath & "\Evteno Pics\Evteno 1 Tape Drive (No Tape).bmp")
+            myBmp = New Bitmap(MyAppPath & "/Evteno Pics/Evteno 1 Tape Drive (No Tape).bmp")
         End If
         If NumericUpDown1.Value > 1 Then
-            myBmp = New Bitmap(MyAppPath & "\Evteno Pics\Evteno 2 Tape Drives (No Tape).bmp")
+            myBmp = New Bitmap(MyAppPath & "/Evteno Pics/Evteno 2 Tape Drives (No Tape).bmp")
         End If
         myBmp.MakeTransparent(Color.White)
         'Use PicXStart to center the image
@@ -105,9 +105,9 @@ Partial Public Class Form1
         ' NumericUpDown1 also picked the tape picture above: 0, 1, or 2 for anything over 1.
         ' Values of 3 and 4 add the DDP3 and DDP4 units to the right of the machine.
         If NumericUpDown1.Value < 4 Then GoTo 1
-        myBmp = New Bitmap(MyAppPath & "\Evteno Pics\ColecoDDP4.bmp")
+        myBmp = New Bitmap(MyAppPath & "/Evteno Pics/ColecoDDP4.bmp")
         If DDP4 <> "" Then
-            myBmp = New Bitmap(MyAppPath & "\Evteno Pics\ColecoDDP4-Full.bmp")
+            myBmp = New Bitmap(MyAppPath & "/Evteno Pics/ColecoDDP4-Full.bmp")
         End If
         myBmp.MakeTransparent(Color.White)
         PicWidth = 114
@@ -120,9 +120,9 @@ Partial Public Class Form1
         e.Graphics.DrawImage(myBmp, destPara4)
 1:
         If NumericUpDown1.Value < 3 Then GoTo 2
-        myBmp = New Bitmap(MyAppPath & "\Evteno Pics\ColecoDDP3.bmp")
+        myBmp = New Bitmap(MyAppPath & "/Evteno Pics/ColecoDDP3.bmp")
         If DDP3 <> "" Then
-            myBmp = New Bitmap(MyAppPath & "\Evteno Pics\ColecoDDP3-Full.bmp")
+            myBmp = New Bitmap(MyAppPath & "/Evteno Pics/ColecoDDP3-Full.bmp")
         End If
         myBmp.MakeTransparent(Color.White)
         'Position of point (0,0) relative to what is done in evteno.bmp. Origin is upper left corner of screen
@@ -150,7 +150,7 @@ Partial Public Class Form1
             GoTo 4
         End If
         'PicXStart = the center of the machine
-        myBmp = New Bitmap(MyAppPath & "\Evteno Pics\Printer.bmp")
+        myBmp = New Bitmap(MyAppPath & "/Evteno Pics/Printer.bmp")
         myBmp.MakeTransparent(Color.White)
         PicY = 10
         PicWidth = 237
@@ -168,7 +168,7 @@ Partial Public Class Form1
         e.Graphics.DrawImage(myBmp, destPara6)
 4:
         If RadioButton3.Checked = False And RadioButton13.Checked = False Then GoTo 71
-        myBmp = New Bitmap(MyAppPath & "\Evteno Pics\Wheel.bmp")
+        myBmp = New Bitmap(MyAppPath & "/Evteno Pics/Wheel.bmp")
         myBmp.MakeTransparent(Color.White)
         PicY = 150
         PicWidth = 237
@@ -182,7 +182,7 @@ Partial Public Class Form1
 71:
         If RadioButton4.Checked = False And RadioButton14.Checked = False Then GoTo 7
 
-        myBmp = New Bitmap(MyAppPath & "\Evteno Pics\Roller.bmp")
+        myBmp = New Bitmap(MyAppPath & "/Evteno Pics/Roller.bmp")
         myBmp.MakeTransparent(Color.White)
         PicY = 150
         PicWidth = 242
@@ -197,7 +197,7 @@ Partial Public Class Form1
 
         If RadioButton1.Checked = False Then GoTo 8
 
-        myBmp = New Bitmap(MyAppPath & "\Evteno Pics\Controller.bmp")
+        myBmp = New Bitmap(MyAppPath & "/Evteno Pics/Controller.bmp")
         myBmp.MakeTransparent(Color.White)
         PicY = 150
         PicWidth = 84
@@ -211,7 +211,7 @@ Partial Public Class Form1
 
         If RadioButton2.Checked = False Then GoTo 9
 
-        myBmp = New Bitmap(MyAppPath & "\Evteno Pics\Super2.bmp")
+        myBmp = New Bitmap(MyAppPath & "/Evteno Pics/Super2.bmp")
         myBmp.MakeTransparent(Color.White)
         PicY = 150
         PicWidth = 103
@@ -225,7 +225,7 @@ Partial Public Class Form1
         If DDP1 = "" Then GoTo 10
         ' Both disk drive pictures are drawn only when a path is loaded; an empty drive shows the
         ' machine picture beneath.
-        myBmp = Image.FromFile(MyAppPath & "\Evteno Pics\DDP1-Full.bmp")
+        myBmp = Image.FromFile(MyAppPath & "/Evteno Pics/DDP1-Full.bmp")
         myBmp.MakeTransparent(Color.White)
         PicWidth = 84
         PicHeight = 47
@@ -237,7 +237,7 @@ Partial Public Class Form1
         e.Graphics.DrawImage(myBmp, destPara5)
 10:
         If DDP2 = "" Then GoTo 11
-        myBmp = Image.FromFile(MyAppPath & "\Evteno Pics\DDP2-Full.bmp")
+        myBmp = Image.FromFile(MyAppPath & "/Evteno Pics/DDP2-Full.bmp")
         myBmp.MakeTransparent(Color.White)
         PicWidth = 84
         PicHeight = 47
@@ -260,9 +260,9 @@ Partial Public Class Form1
         PicHeight = 105 '317-212 = 105
         If NumericUpDown2.Value < 4 Then GoTo 12
         If LDrive4 <> "" Then
-            myBmp = New Bitmap(MyAppPath & "\Evteno Pics\LDrive4-D.bmp")
+            myBmp = New Bitmap(MyAppPath & "/Evteno Pics/LDrive4-D.bmp")
         Else
-            myBmp = New Bitmap(MyAppPath & "\Evteno Pics\LDrive4-ND.bmp")
+            myBmp = New Bitmap(MyAppPath & "/Evteno Pics/LDrive4-ND.bmp")
         End If
         myBmp.MakeTransparent(Color.White)
         'Position of point (0,0) relative to what is done in evteno.bmp. Origin is upper left corner of screen
@@ -277,9 +277,9 @@ Partial Public Class Form1
 12:
         If NumericUpDown2.Value < 3 Then GoTo 13
         If LDrive3 <> "" Then
-            myBmp = New Bitmap(MyAppPath & "\Evteno Pics\LDrive3-D.bmp")
+            myBmp = New Bitmap(MyAppPath & "/Evteno Pics/LDrive3-D.bmp")
         Else
-            myBmp = New Bitmap(MyAppPath & "\Evteno Pics\LDrive3-ND.bmp")
+            myBmp = New Bitmap(MyAppPath & "/Evteno Pics/LDrive3-ND.bmp")
         End If
         myBmp.MakeTransparent(Color.White)
         'Position of point (0,0) relative to what is done in evteno.bmp. Origin is upper left corner of screen
@@ -293,9 +293,9 @@ Partial Public Class Form1
 13:
         If NumericUpDown2.Value < 2 Then GoTo 14
         If LDrive2 <> "" Then
-            myBmp = New Bitmap(MyAppPath & "\Evteno Pics\LDrive2-D.bmp")
+            myBmp = New Bitmap(MyAppPath & "/Evteno Pics/LDrive2-D.bmp")
         Else
-            myBmp = New Bitmap(MyAppPath & "\Evteno Pics\LDrive2-ND.bmp")
+            myBmp = New Bitmap(MyAppPath & "/Evteno Pics/LDrive2-ND.bmp")
         End If
         myBmp.MakeTransparent(Color.White)
         'Position of point (0,0) relative to what is done in evteno.bmp. Origin is upper left corner of screen
@@ -310,9 +310,9 @@ Partial Public Class Form1
 
         If NumericUpDown2.Value < 1 Then GoTo 15
         If LDrive1 <> "" Then
-            myBmp = New Bitmap(MyAppPath & "\Evteno Pics\LDrive1-D.bmp")
+            myBmp = New Bitmap(MyAppPath & "/Evteno Pics/LDrive1-D.bmp")
         Else
-            myBmp = New Bitmap(MyAppPath & "\Evteno Pics\LDrive1-ND.bmp")
+            myBmp = New Bitmap(MyAppPath & "/Evteno Pics/LDrive1-ND.bmp")
         End If
         myBmp.MakeTransparent(Color.White)
         'Position of point (0,0) relative to what is done in evteno.bmp. Origin is upper left corner of screen

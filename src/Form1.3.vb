@@ -8,7 +8,7 @@ Partial Public Class Form1
         MyAppPath = CurDir()        'The path the application runs from
         RomPath = CurDir() & "\Roms\"
         desk = 0 : wall = 0
-        BGFile = MyAppPath & "\Evteno Pics\BG.BMP"
+        BGFile = MyAppPath & "/Evteno Pics/BG.BMP"
         PicYStart = 15
         If CheckBox12.Checked = True Then
             Label47.Visible = False
@@ -123,7 +123,7 @@ Partial Public Class Form1
         ' Themes below 6 use the wallpaper WALLn.BMP, so Theme 3 gives WALL3.BMP. Theme 6 or
         ' higher leaves BGFile empty.
         If Theme < 6 Then
-            BGFile = MyAppPath & "\Evteno Pics\WALL" & Theme & ".BMP"
+            BGFile = MyAppPath & "/Evteno Pics/WALL" & Theme & ".BMP"
         Else : BGFile = ""
         End If
         desk = MYFILE.ReadLine 'Read line 70
@@ -131,7 +131,7 @@ Partial Public Class Form1
         Call LoadTheme()
         Panel3.BackColor = Color.Silver : Label8.BackColor = Color.Silver : Label9.BackColor = Color.Silver
         RichTextBox1.Text = ""
-        RichTextBox1.LoadFile(MyAppPath & "\Evteno Pics\P1.rtf")
+        RichTextBox1.LoadFile(MyAppPath & "/Evteno Pics/P1.rtf")
         RomPath = MYFILE.ReadLine 'Read line 72
         If RomPath = Nothing Then
             RomPath = RomDefault
@@ -187,19 +187,19 @@ Partial Public Class Form1
         ' Five bands map to three images: 61 and up use Z803, 41-60 use Z802, and 40 and below use
         ' Z801.
         If TrackBar1.Value > 80 Then
-            PictureBox1.Load(MyAppPath & "\Evteno Pics\Z803.jpg")
+            PictureBox1.Load(MyAppPath & "/Evteno Pics/Z803.jpg")
         End If
         If TrackBar1.Value > 60 And TrackBar1.Value < 81 Then
-            PictureBox1.Load(MyAppPath & "\Evteno Pics\Z803.jpg")
+            PictureBox1.Load(MyAppPath & "/Evteno Pics/Z803.jpg")
         End If
         If TrackBar1.Value > 40 And TrackBar1.Value < 61 Then
-            PictureBox1.Load(MyAppPath & "\Evteno Pics\Z802.jpg")
+            PictureBox1.Load(MyAppPath & "/Evteno Pics/Z802.jpg")
         End If
         If TrackBar1.Value > 20 And TrackBar1.Value < 41 Then
-            PictureBox1.Load(MyAppPath & "\Evteno Pics\Z801.jpg")
+            PictureBox1.Load(MyAppPath & "/Evteno Pics/Z801.jpg")
         End If
         If TrackBar1.Value < 21 Then
-            PictureBox1.Load(MyAppPath & "\Evteno Pics\Z801.jpg")
+            PictureBox1.Load(MyAppPath & "/Evteno Pics/Z801.jpg")
         End If
         ' Speed is 0.04 MHz per step. For example, a value of 90 shows 3.6 MHz.
         Label6.Text = "          " & TrackBar1.Value * 0.04 & " MHZ"
@@ -223,7 +223,7 @@ Partial Public Class Form1
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         If CheckBox1.Checked = True Then
-            PictureBox1.Load(MyAppPath & "\Evteno Pics\Z805.jpg")
+            PictureBox1.Load(MyAppPath & "/Evteno Pics/Z805.jpg")
             Label6.Text = "Unrestricted Speed"
             Label6.ForeColor = Color.Red
         End If
@@ -459,11 +459,11 @@ NextMoveFloppy3:
             RomNameLen = Len(RomFileName)
             NameOnly = ""
             Exten = ""
-REMOVEPATH: 'READ CHARACTERS FROM THE END OF THE FILE NAME AND STOP WHEN A '\' IS FOUND TO SEPARATE THE PATH
+REMOVEPATH: 'READ CHARACTERS FROM THE END OF THE FILE NAME AND STOP WHEN A '\' OR '/' IS FOUND TO SEPARATE THE PATH
             ADDCHAR = Mid(RomFileName, RomNameLen, 1)
-            If ADDCHAR = "\" Then
+            If ADDCHAR Like "[\/]" Then
                 Exten = ""
-                ' A backslash was reached before any dot, so the name has no extension to cut.
+                ' A separator was reached before any dot, so the name has no extension to cut.
                 EXTADDED = 1
                 RomNameLen = Len(RomFileName)
                 GoTo REMOVENAME
@@ -480,9 +480,9 @@ ADDEXTEN:
             Exten = Mid(RomFileName, RomNameLen + 1, (Len(RomFileName) - RomNameLen))
             Exten = UCase(Exten)
             RomNameLen = Len(RomFileName)
-REMOVENAME: 'NOW COLLECT THE CHARACTERS BACK TO THE LAST '\' OF THE FILE NAME
+REMOVENAME: 'NOW COLLECT THE CHARACTERS BACK TO THE LAST '\' OR '/' OF THE FILE NAME
             CHARADDED = Mid(RomFileName, RomNameLen, 1)
-            If CHARADDED = "\" Then GoTo FOUND1
+            If CHARADDED Like "[\/]" Then GoTo FOUND1
             NameOnly = CHARADDED & NameOnly
             RomNameLen = RomNameLen - 1
             GoTo REMOVENAME

@@ -61,7 +61,7 @@ Partial Public Class Form1
         ' From here on, any error jumps to ErrMsg, which shows the form again. Nothing after the
         ' failing step runs, so media may stay in Temp without being copied back.
         On Error GoTo ErrMsg
-        PictureBox6.Image = Image.FromFile(MyAppPath & "\Evteno Pics\Evteno-Logo.bmp")
+        PictureBox6.Image = Image.FromFile(MyAppPath & "/Evteno Pics/Evteno-Logo.bmp")
         
         ''clear temp folder
         Dim foundFile As String
@@ -69,7 +69,7 @@ Partial Public Class Form1
         ' the name exists, and CopyAllShots later treats every file left in Temp as output of this
         ' run.
         For Each foundFile In My.Computer.FileSystem.GetFiles(MyAppPath & "\Temp", FileIO.SearchOption.SearchTopLevelOnly, "*.*")
-            My.Computer.FileSystem.DeleteFile(foundFile, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+            Microsoft.VisualBasic.FileIO.FileSystem.DeleteFile(foundFile, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
         Next
 
         '' Write Vadam config
@@ -252,7 +252,9 @@ Partial Public Class Form1
 
         Dim PS As New System.Diagnostics.ProcessStartInfo
         PS.WorkingDirectory = MyAppPath
-        PS.FileName = "DosRun.Bat"
+        ' A .Bat runs through the command interpreter, as Windows itself starts one.
+        PS.FileName = "cmd.exe"
+        PS.Arguments = "/c DosRun.Bat"
         PS.WindowStyle = ProcessWindowStyle.Hidden
         Dim PROC As Process = System.Diagnostics.Process.Start(PS)
         ' This blocks the UI thread until the batch process exits. The form stays hidden in the
@@ -389,7 +391,7 @@ ErrMsg:
         Loop
 
         ''Rename and move printout
-        My.Computer.FileSystem.RenameFile(MyAppPath & "\Printer\Evteno.txt", printFile)
+        My.Computer.FileSystem.RenameFile(MyAppPath & "\Printer\evteno.txt", printFile)
 
 
         ' A printer file that exists but is empty is deleted rather than kept.
@@ -410,7 +412,7 @@ ErrMsg:
         Dim charLtr, directory, FileName As String
 
         ' FileNoPath is built one character at a time from the end of the path back to the last
-        ' backslash, so it has to be empty before each file.
+        ' "\" or "/", so it has to be empty before each file.
         For Each FileName In My.Computer.FileSystem.GetFiles(MyAppPath & "\Temp\")
 
             directory = FileName
@@ -418,7 +420,7 @@ ErrMsg:
             
             Do
                 charLtr = Mid(directory, index, 1)
-                If charLtr = "\" Then Exit Do
+                If charLtr Like "[\/]" Then Exit Do
                 FileNoPath = charLtr & FileNoPath
                 index = index - 1
             Loop

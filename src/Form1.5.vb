@@ -460,15 +460,15 @@ EndHere1:
         Newname = Mid(NameOnly, 1, Len(NameOnly) - 3) & MediaChangeType
         My.Computer.FileSystem.RenameFile(Oldname, Newname)
 
-        Oldname = MyAppPath & "\Desc\" & NameOnly & ".Rtf"
-        ' RenameFile takes a bare name, so the notes stay in Desc as "GAME.DDP.Rtf".
-        Newname = Newname & ".Rtf"
-        If File.Exists(MyAppPath & "\Desc\" & Newname) Then MessageBox.Show("Can't rename notes - One Exists Already.") : GoTo MoveScreenshot
+        Oldname = MyAppPath & "\desc\" & NameOnly & ".rtf"
+        ' RenameFile takes a bare name, so the notes stay in desc as "GAME.DDP.rtf".
+        Newname = Newname & ".rtf"
+        If File.Exists(MyAppPath & "\desc\" & Newname) Then MessageBox.Show("Can't rename notes - One Exists Already.") : GoTo MoveScreenshot
         If File.Exists(Oldname) Then My.Computer.FileSystem.RenameFile(Oldname, Newname)
 
 MoveScreenshot:
         Oldname = RomPath & Mid(NameOnly, 1, Len(NameOnly)) & ".B00"
-        ' Builds on the notes name: the trailing ".Rtf" is cut off, leaving "GAME.DDP.B00". This
+        ' Builds on the notes name: the trailing ".rtf" is cut off, leaving "GAME.DDP.B00". This
         ' step runs even if the notes were not renamed.
         Newname = Mid(Newname, 1, Len(Newname) - 4) & ".B00"
         If File.Exists(RomPath & Newname) Then MessageBox.Show("Can't Move Screenshot - One Exists Already.") : GoTo JustReload
@@ -476,7 +476,7 @@ MoveScreenshot:
 
 JustReload:
         If CheckBox6.Checked = False Then
-            PictureBox6.Image = Image.FromFile(MyAppPath & "\Evteno Pics\Evteno-Logo.bmp")
+            PictureBox6.Image = Image.FromFile(MyAppPath & "/Evteno Pics/Evteno-Logo.bmp")
             RichTextBox2.Text = ""
             ListBox2.Items.Clear()
         End If

@@ -90,7 +90,7 @@ Partial Public Class Form1
         ' new picture loads.
         Refresh()
         MediaType = "Data Pack.BMP"
-        PPath = MyAppPath & "\Evteno Pics\Data Pack.BMP"
+        PPath = MyAppPath & "/Evteno Pics/Data Pack.BMP"
         ' Each picture box gets its own Image loaded from the same file.
         PictureBox3.Image = Image.FromFile(PPath)
         PictureBox7.Image = Image.FromFile(PPath)
@@ -203,7 +203,7 @@ Partial Public Class Form1
         ComboBox1.Visible = False
         Refresh()
         MediaType = "Floppy Disk.BMP"
-        PPath = MyAppPath & "\Evteno Pics\" & MediaType
+        PPath = MyAppPath & "/Evteno Pics/" & MediaType
         PictureBox3.Image = Image.FromFile(PPath)
         PictureBox7.Image = Image.FromFile(PPath)
     End Sub
@@ -214,7 +214,7 @@ Partial Public Class Form1
         ComboBox1.Visible = False
         Refresh()
         MediaType = "Cartridge.BMP"
-        PPath = MyAppPath & "\Evteno Pics\" & MediaType
+        PPath = MyAppPath & "/Evteno Pics/" & MediaType
         PictureBox3.Image = Image.FromFile(PPath)
         PictureBox7.Image = Image.FromFile(PPath)
         LoadCart()
@@ -480,15 +480,15 @@ Partial Public Class Form1
 
         '=================== add smartbasic software
         For Each foundFile As String In My.Computer.FileSystem.GetFiles(MyAppPath & "\Patches\Smartbasic 1.0")
-            ' GetFiles returns full paths, so a backslash is found before i reaches 0.
+            ' GetFiles returns full paths, so a separator ("\" or "/") is found before i reaches 0.
             nextfile = foundFile
             m = nextfile
             i = Len(m)
             Do
-                ' Walks back from the last character to the last backslash. For example,
+                ' Walks back from the last character to the last "\" or "/". For example,
                 ' "...\Smartbasic 1.0\PATCH.DSK" gives "PATCH.DSK".
                 FileTest = Mid$(m, i, 1)
-                If FileTest = "\" Then
+                If FileTest Like "[\/]" Then
                     Exit Do
                 Else
                     ' Characters are prepended, so FileName must be emptied before the next file.

@@ -22,7 +22,7 @@ Partial Public Class Form1
         Dim myTheme As String = "Theme" & CStr(Theme) & ".dat"
         ' If the file or folder is missing, the StreamReader constructor throws before any control
         ' is touched, so every colour stays as it was.
-        myFil = New StreamReader(MyAppPath & "\Evteno Pics\" & myTheme)
+        myFil = New StreamReader(MyAppPath & "/Evteno Pics/" & myTheme)
         ThemeItem = myFil.ReadLine
         ThemeItem = 6
         ' Each value is converted to a whole number for Color.FromArgb, which builds an opaque
@@ -827,6 +827,65 @@ Partial Public Class Form1
         CheckBox9.BackColor = CheckBox2.BackColor
         CheckBox30.BackColor = CheckBox2.BackColor
         CheckBox31.BackColor = CheckBox2.BackColor
+    End Sub
+
+    ''' <summary>
+    ''' Writes the colours on screen to Theme&lt;n&gt;.dat for the current Theme, one triple for every
+    ''' triple LoadTheme reads and in the same order, so the next start reads back the same
+    ''' theme. The slots LoadTheme reads and replaces are written as black.
+    ''' </summary>
+    Sub SaveTheme()
+        Dim Colours() As Color = { _
+            TrackBar9.BackColor, TrackBar8.BackColor, TrackBar7.BackColor, TrackBar6.BackColor, _
+            TrackBar4.BackColor, TrackBar3.BackColor, TrackBar11.BackColor, TrackBar10.BackColor, _
+            TextBox3.ForeColor, TextBox3.BackColor, TabPage2.BackColor, TabPage1.BackColor, _
+            RadioButton8.ForeColor, RadioButton7.ForeColor, RadioButton6.ForeColor, RadioButton5.ForeColor, _
+            RadioButton4.ForeColor, RadioButton3.ForeColor, RadioButton2.ForeColor, RadioButton14.ForeColor, _
+            RadioButton13.ForeColor, RadioButton12.ForeColor, RadioButton1.ForeColor, PictureBox7.BackColor, _
+            Panel8.BackColor, Panel7.BackColor, Panel6.BackColor, Panel5.BackColor, Panel4.BackColor, _
+            Panel30.BackColor, NumericUpDown4.ForeColor, NumericUpDown4.BackColor, NumericUpDown2.ForeColor, _
+            NumericUpDown2.BackColor, NumericUpDown1.ForeColor, NumericUpDown1.BackColor, Label81.ForeColor, _
+            Label80.ForeColor, Label79.ForeColor, Label7.ForeColor, Label67.ForeColor, Label6.ForeColor, _
+            Label57.ForeColor, Label56.ForeColor, Label55.ForeColor, Label54.ForeColor, Label53.ForeColor, _
+            Label52.ForeColor, Label51.ForeColor, Label50.ForeColor, Label5.ForeColor, Label49.ForeColor, _
+            Label48.ForeColor, Label46.BackColor, Label45.BackColor, Label44.ForeColor, Label44.BackColor, _
+            Label43.ForeColor, Label42.ForeColor, Label41.ForeColor, Label41.BackColor, Label40.ForeColor, _
+            Label40.BackColor, Label4.ForeColor, Label39.ForeColor, Label39.BackColor, Label38.ForeColor, _
+            Label38.BackColor, Label37.ForeColor, Label37.BackColor, Label36.ForeColor, Label36.BackColor, _
+            Label35.ForeColor, Label34.ForeColor, Label33.ForeColor, Label31.ForeColor, Label31.BackColor, _
+            Label30.ForeColor, Label30.BackColor, Label3.ForeColor, Label29.ForeColor, Label26.ForeColor, _
+            Label24.ForeColor, Label24.BackColor, Label23.ForeColor, Label23.BackColor, Label22.ForeColor, _
+            Label22.BackColor, Color.Black, Label20.ForeColor, Label2.ForeColor, Label19.ForeColor, _
+            Label19.BackColor, Label18.ForeColor, Label18.BackColor, Label17.ForeColor, Label16.ForeColor, _
+            Label15.ForeColor, Label14.ForeColor, Label13.ForeColor, Label12.ForeColor, Label11.ForeColor, _
+            Label10.ForeColor, Label1.ForeColor, GroupBox9.ForeColor, GroupBox8.ForeColor, _
+            GroupBox7.ForeColor, GroupBox6.ForeColor, GroupBox5.ForeColor, GroupBox4.ForeColor, _
+            GroupBox3.ForeColor, GroupBox2.ForeColor, GroupBox10.ForeColor, GroupBox1.ForeColor, _
+            GroupBox1.BackColor, ComboBox3.ForeColor, ComboBox3.BackColor, ComboBox2.ForeColor, _
+            ComboBox2.BackColor, ComboBox1.ForeColor, ComboBox1.BackColor, Color.Black, CheckBox9.BackColor, _
+            CheckBox8.ForeColor, Color.Black, CheckBox7.BackColor, CheckBox6.ForeColor, CheckBox5.ForeColor, _
+            Color.Black, CheckBox4.BackColor, CheckBox33.ForeColor, CheckBox32.ForeColor, Color.Black, _
+            Color.Black, CheckBox3.ForeColor, CheckBox29.ForeColor, CheckBox28.ForeColor, _
+            CheckBox27.ForeColor, CheckBox26.ForeColor, CheckBox25.ForeColor, CheckBox24.ForeColor, _
+            CheckBox23.ForeColor, CheckBox22.ForeColor, CheckBox21.ForeColor, CheckBox20.ForeColor, _
+            CheckBox2.ForeColor, CheckBox2.BackColor, CheckBox19.ForeColor, CheckBox18.ForeColor, _
+            CheckBox17.ForeColor, CheckBox16.ForeColor, CheckBox15.ForeColor, CheckBox14.ForeColor, _
+            CheckBox13.ForeColor, CheckBox12.ForeColor, CheckBox11.ForeColor, CheckBox10.ForeColor, _
+            CheckBox1.ForeColor, Button63.ForeColor, Button63.BackColor, Color.Black, Color.Black, _
+            Button61.ForeColor, Button61.BackColor, Button60.ForeColor, Button60.BackColor, _
+            Button57.ForeColor, Button57.BackColor, Button36.ForeColor, Button36.BackColor, _
+            Button33.ForeColor, Button33.BackColor, Button29.ForeColor, Button29.BackColor, _
+            Button28.ForeColor, Button28.BackColor, Button27.ForeColor, Button27.BackColor, _
+            Button20.ForeColor, Button20.BackColor, Button19.ForeColor, Button19.BackColor, _
+            TextBox4.ForeColor, TextBox4.BackColor, ListBox1.BackColor, ListBox1.ForeColor, Me.BackColor}
+        Dim myFil As New StreamWriter(MyAppPath & "/Evteno Pics/Theme" & CStr(Theme) & ".dat")
+        myFil.WriteLine("Theme" & CStr(Theme))
+        For Each Colour As Color In Colours
+            myFil.WriteLine(Colour.R)
+            myFil.WriteLine(Colour.G)
+            myFil.WriteLine(Colour.B)
+        Next
+        myFil.Close()
     End Sub
 
 #End Region

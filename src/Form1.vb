@@ -39,6 +39,72 @@ Partial Public Class Form1
     Public CompleteName(8) As String
     Public ScreenShotArray(25) As String
 
+    Public RomPath As String = ""
+    Public NameOnly As String = ""
+    Public Exten As String = ""
+    Public MediaType As String = ""
+    Public Cartridge As String = ""
+    Public BootItem As String = ""
+    Public BootDrive As String = ""
+    Public BootFile As String = ""
+    Public FileSource As String = ""
+    Public FileDest As String = ""
+    Public LoadD As Integer
+    Public stuff() As Byte
+    Public stuff2() As Byte
+    Public stuff3() As Byte
+    Public StartBlock As Integer
+    Public EditLength As Integer
+    Public testcount As Integer
+    Public testcount2 As Integer
+    Public Block As String = ""
+    Public FixAscii As String = ""
+    Public BlockAscii As Integer
+    Public BlockByte As Integer
+    Public CursorX As Integer
+    Public CursorY As Integer
+    Public MoveX As Integer
+    Public MoveY As Integer
+    Public Move2X As Integer
+    Public Move2Y As Integer
+    Public PW As Integer
+    Public PH As Integer
+    Public DriveDestX As Integer
+    Public DriveDestY As Integer
+    Public DriveToLoad As Integer
+    Public CAT1, CAT2, CAT3, CAT4, CAT5, CAT6 As Integer
+    Public ScrollPosition As Integer
+    Public Oldname As String = ""
+    Public Newname As String = ""
+    Public MediaChangeType As String = ""
+    Public ColorR, ColorG, ColorB As Integer
+    Public ThemeItem As String = ""
+    Public EvtenoColor As Color
+    Public ListSelected As String = ""
+    Public PatchArea As String = ""
+    Public LoadSnapShot As String = ""
+    Public CountShot As Integer
+    Public DriveCount As String = ""
+    Public ScreenShot As String = ""
+    Public crblock As Integer
+    Public BinCount As Integer
+    Public PicYStart As Integer
+    Public DisplayDeleted As Integer
+    Public Mes As Integer
+
+    ' Read and written by BoxMediaConverter.
+    Public MediaKind As Integer
+    Public NewMediaKind As Integer
+    Public OldSize As Integer
+    Public NewSize As Integer
+    Public EOScheck As Integer
+    Public BasicStart As Integer
+    Public PatchLocation As Integer
+    Public DefaultDrive As Integer
+    Public BlocksLeft As Integer
+    Public BlocksUsed As Integer
+    Public BlocksLeftLocation As Integer
+
     Public Sub New()
         InitializeComponent()
     End Sub
