@@ -161,7 +161,8 @@ Partial Public Class Form1
             ElseIf EntryName <> "DIRECTORY" Then
                 ' Attribute bit 2 marks a deleted file.
                 Dim Deleted As Boolean = (stuff(Entry + 12) And 4) <> 0
-                If Not Deleted Then BlocksUsed += Allocated
+                ' BOOT holds block 0, which the converter counts apart from the files.
+                If Not Deleted And EntryName <> "BOOT" Then BlocksUsed += Allocated
                 If Not Deleted And BasicStart = 0 And EntryName.StartsWith("SMARTBASIC") Then BasicStart = StartAt
                 ' ExportFile reads the blocks used in columns 5-6, the start block in 21-23 and the
                 ' bytes in the last block in 33-36.

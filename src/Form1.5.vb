@@ -483,7 +483,7 @@ JustReload:
 
         ' The screenshot name is cut back to the image name here, so NameOnly points at the
         ' renamed image.
-        NameOnly = Newname
+        NameOnly = Mid(Newname, 1, Len(Newname) - 4)
         ScrollPosition = ListBox1.TopIndex
         Exten = MediaChangeType
         DisplayInfo()

@@ -1,0 +1,175 @@
+Public Class MediaTests
+    Private ReadOnly Hello() As Byte = Media.Filled(1500, 1)
+    Private ReadOnly Program As New ProgramFolder()
+
+    Public Sub New()
+        File.WriteAllBytes(Program.Rom("GAME.DSK"), Media.Eos(160, True, New Media.EosFile With {.Name = "HELLO", .Data = Hello}, New Media.EosFile With {.Name = "OLD", .Data = Media.Filled(100, 2), .Deleted = True}))
+    End Sub
+
+    Private Function Rows(ByVal Main As Form1) As List(Of String)
+        Return Main.ListBox2.Items.Cast(Of String)().ToList()
+    End Function
+
+    <Fact>
+    Public Sub SelectingADiskShowsItsTypeSizeLoadButtonsAndDirectory()
+        Program.Run(
+            Sub(Main)
+                Main.ListBox1.SelectedIndex = 0
+                Assert.Empty(Rows(Main))
+                Assert.False(Main.ComboBox1.Visible)
+
+                ProgramFolder.SelectMedia(Main, "GAME")
+                Assert.Equal("GAME.DSK", Main.NameOnly)
+                Assert.Equal("Bootable: Disk - EOS", Main.ComboBox1.SelectedItem)
+                Assert.Equal("160K", Main.TextBox3.Text)
+                Assert.True(Main.Button18.Enabled)
+                Assert.False(Main.Button11.Enabled)
+                Assert.False(Main.Button23.Enabled)
+                Dim Listing As List(Of String) = Rows(Main)
+                Assert.Equal("    Volume: TESTVOL", Listing(0))
+                Dim HelloRow As String = Listing.Single(Function(Row) Row.Contains("HELLO"))
+                Assert.Equal({"02", "002", "0476"}, {Mid(HelloRow, 5, 2), Mid(HelloRow, 21, 3), Mid(HelloRow, 33, 4)})
+                Assert.DoesNotContain(Listing, Function(Row) Row.Contains("OLD"))
+                Assert.Equal("(Click to display deleted)", Listing.Last())
+                ' The values the converter reads: HELLO's 2 blocks and the BLOCKS LEFT entry.
+                Assert.Equal({2, 155, 1024 + 5 * 26 + 17}, {Main.BlocksUsed, Main.BlocksLeft, Main.BlocksLeftLocation})
+
+                Main.ListBox2.SelectedIndex = Listing.Count - 1
+                Assert.Contains(Rows(Main), Function(Row) Row.Contains("OLD") And Row.Contains("*"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ClickingAFileRowExportsItsBytes()
+        Program.Run(
+            Sub(Main)
+                ProgramFolder.SelectMedia(Main, "GAME")
+                Main.ListBox2.SelectedIndex = Rows(Main).FindIndex(Function(Row) Row.Contains("HELLO"))
+                Assert.Equal(Hello, File.ReadAllBytes(Path.Combine(Program.Root, "Virtual Evteno.wri")))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ByteEditorSavesAnEditInTheStoredOrder()
+        Program.Run(
+            Sub(Main)
+                ProgramFolder.SelectMedia(Main, "GAME")
+                Main.ListBox2.SelectedIndex = 0
+                Assert.True(Main.RichTextBox3.Visible)
+                ' Row 24, column 6 is byte 512, the first of sector 1, which a disk stores at 2560.
+                Main.Whole = 6 : Main.Whole2 = 24
+                Main.CalcPosition()
+                Main.TextBox2.Text = "77"
+                Main.ApplyLastEdit()
+                Main.Button10.PerformClick()
+                Dim Stored() As Byte = File.ReadAllBytes(Program.Rom("GAME.DSK"))
+                Assert.Equal(77, Stored(2560))
+                Assert.Equal(163840, Stored.Length)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChangingTheTypeRenamesTheImageAndItsNotes()
+        File.WriteAllText(Path.Combine(Program.Root, "desc", "GAME.DSK.rtf"), "{\rtf1 notes}")
+        Program.Run(
+            Sub(Main)
+                ProgramFolder.SelectMedia(Main, "GAME")
+                Main.ComboBox1.SelectedItem = "No Boot : Disk - EOS"
+                ProgramFolder.Raise(Main.ComboBox1, "SelectionChangeCommitted")
+                Assert.True(File.Exists(Program.Rom("GAME.DS2")))
+                Assert.False(File.Exists(Program.Rom("GAME.DSK")))
+                Assert.True(File.Exists(Path.Combine(Program.Root, "desc", "GAME.DS2.rtf")))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RenameMovesTheImageAndItsNotes()
+        File.WriteAllText(Path.Combine(Program.Root, "desc", "GAME.DSK.rtf"), "{\rtf1 notes}")
+        Program.Run(
+            Sub(Main)
+                ProgramFolder.SelectMedia(Main, "GAME")
+                Main.Button24.PerformClick()
+                Main.Button61.PerformClick()
+                Dim Box As Virtual_Evteno.BoxRename = Virtual_Evteno.My.MyProject.Forms.BoxRename
+                Assert.Equal("GAME", Box.TextBox1.Text)
+                Box.TextBox1.Text = "QUEST"
+                Box.Button26.PerformClick()
+                Assert.True(File.Exists(Program.Rom("QUEST.DSK")))
+                Assert.False(File.Exists(Program.Rom("GAME.DSK")))
+                Assert.True(File.Exists(Path.Combine(Program.Root, "desc", "QUEST.DSK.rtf")))
+                Assert.False(Main.Button61.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CopyMakesASecondImage()
+        Program.Run(
+            Sub(Main)
+                ProgramFolder.SelectMedia(Main, "GAME")
+                Main.Button24.PerformClick()
+                Main.Button63.PerformClick()
+                Dim Box As Virtual_Evteno.BoxCopy = Virtual_Evteno.My.MyProject.Forms.BoxCopy
+                Box.TextBox23.Text = "COPY"
+                Box.Button65.PerformClick()
+                Assert.Equal(File.ReadAllBytes(Program.Rom("GAME.DSK")), File.ReadAllBytes(Program.Rom("COPY.DSK")))
+                Assert.Contains(Main.ListBox1.Items.Cast(Of String)(), Function(Item) Mid(Item, 10).StartsWith("COPY "))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteKeyAsksThenYesDeletesTheImage()
+        Program.Run(
+            Sub(Main)
+                ProgramFolder.SelectMedia(Main, "GAME")
+                ProgramFolder.Raise(Main.ListBox1, "KeyDown", New KeyEventArgs(Keys.Delete))
+                Assert.True(Main.Panel11.Visible)
+                Assert.False(Main.ListBox1.Enabled)
+                Main.Button27.PerformClick()
+                Assert.False(File.Exists(Program.Rom("GAME.DSK")))
+                Assert.DoesNotContain(Main.ListBox1.Items.Cast(Of String)(), Function(Item) Item.EndsWith("?DSK"))
+                Assert.True(Main.ListBox1.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ConverterTurnsADataPackIntoA160kDisk()
+        Dim Pack() As Byte = Media.Eos(256, False, New Media.EosFile With {.Name = "HELLO", .Data = Hello})
+        File.WriteAllBytes(Program.Rom("DATA.DDP"), Pack)
+        Program.Run(
+            Sub(Main)
+                ProgramFolder.SelectMedia(Main, "DATA")
+                Dim Converter As Virtual_Evteno.BoxMediaConverter = Virtual_Evteno.My.MyProject.Forms.BoxMediaConverter
+                AddHandler Converter.Shown,
+                    Sub()
+                        Converter.RadioButton28.Checked = True
+                        Converter.Button55.PerformClick()
+                    End Sub
+                Main.Button24.PerformClick()
+                Main.Button60.PerformClick()
+                Assert.False(File.Exists(Program.Rom("DATA.DDP")))
+                Dim Disk() As Byte = Media.Interleave(File.ReadAllBytes(Program.Rom("DATA.DSK")))
+                Assert.Equal(163840, Disk.Length)
+                ' BLOCKS LEFT becomes 160 less HELLO's 2 blocks, 2 directory blocks and block 0.
+                Pack(1024 + 4 * 26 + 17) = 155
+                Assert.Equal(Pack.Take(163840), Disk)
+                Assert.Contains("The conversion is complete", Program.Messages)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavedNotesShowAgainForTheMedia()
+        Program.Run(
+            Sub(Main)
+                ProgramFolder.SelectMedia(Main, "GAME")
+                Main.RichTextBox2.Text = "A fine game"
+                ProgramFolder.Raise(Main.RichTextBox2, "KeyPress", New KeyPressEventArgs("e"c))
+                Main.Button1.PerformClick()
+                Assert.True(File.Exists(Path.Combine(Program.Root, "desc", "GAME.DSK.rtf")))
+                Main.RichTextBox2.Text = ""
+                Main.ListBox1.ClearSelected()
+                ProgramFolder.SelectMedia(Main, "GAME")
+                Assert.Contains("A fine game", Main.RichTextBox2.Text)
+            End Sub)
+    End Sub
+
+End Class
