@@ -25,8 +25,10 @@ Module DosBox
                 If Not File.Exists(Found) Then
                     Console.WriteLine("Illegal command: " & Command)
                 Else
-                    ' The program runs with C:\ as its working folder.
-                    Dim Run As Process = Process.Start(New ProcessStartInfo(Found, Line.Substring(Command.Length).Trim()) With {.UseShellExecute = False, .WorkingDirectory = Root})
+                    ' The program runs with C:\ as its working folder. Mono reads "\" in arguments as
+                    ' an escape, so each is doubled to reach the program as written.
+                    Dim Arguments As String = Line.Substring(Command.Length).Trim().Replace("\", "\\")
+                    Dim Run As Process = Process.Start(New ProcessStartInfo(Found, Arguments) With {.UseShellExecute = False, .WorkingDirectory = Root})
                     Run.WaitForExit()
                 End If
             End If
