@@ -152,7 +152,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton1
         '
-        Me.RadioButton1.AutoSize = True
+        Me.RadioButton1.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton1.ForeColor = System.Drawing.Color.White
         Me.RadioButton1.Location = New System.Drawing.Point(0, 18)
         Me.RadioButton1.Text = "DDP1"
@@ -160,7 +160,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton2
         '
-        Me.RadioButton2.AutoSize = True
+        Me.RadioButton2.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton2.ForeColor = System.Drawing.Color.White
         Me.RadioButton2.Location = New System.Drawing.Point(0, 38)
         Me.RadioButton2.Text = "DDP2"
@@ -168,7 +168,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton3
         '
-        Me.RadioButton3.AutoSize = True
+        Me.RadioButton3.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton3.ForeColor = System.Drawing.Color.White
         Me.RadioButton3.Location = New System.Drawing.Point(0, 58)
         Me.RadioButton3.Text = "DDP3"
@@ -176,7 +176,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton4
         '
-        Me.RadioButton4.AutoSize = True
+        Me.RadioButton4.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton4.ForeColor = System.Drawing.Color.White
         Me.RadioButton4.Location = New System.Drawing.Point(0, 78)
         Me.RadioButton4.Text = "DDP4"
@@ -184,7 +184,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton5
         '
-        Me.RadioButton5.AutoSize = True
+        Me.RadioButton5.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton5.ForeColor = System.Drawing.Color.White
         Me.RadioButton5.Location = New System.Drawing.Point(90, 18)
         Me.RadioButton5.Text = "LDrive1"
@@ -192,7 +192,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton6
         '
-        Me.RadioButton6.AutoSize = True
+        Me.RadioButton6.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton6.ForeColor = System.Drawing.Color.White
         Me.RadioButton6.Location = New System.Drawing.Point(90, 38)
         Me.RadioButton6.Text = "LDrive2"
@@ -200,7 +200,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton7
         '
-        Me.RadioButton7.AutoSize = True
+        Me.RadioButton7.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton7.ForeColor = System.Drawing.Color.White
         Me.RadioButton7.Location = New System.Drawing.Point(90, 58)
         Me.RadioButton7.Text = "LDrive3"
@@ -208,7 +208,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton8
         '
-        Me.RadioButton8.AutoSize = True
+        Me.RadioButton8.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton8.ForeColor = System.Drawing.Color.White
         Me.RadioButton8.Location = New System.Drawing.Point(90, 78)
         Me.RadioButton8.Text = "LDrive4"
@@ -216,7 +216,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton9
         '
-        Me.RadioButton9.AutoSize = True
+        Me.RadioButton9.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton9.ForeColor = System.Drawing.Color.White
         Me.RadioButton9.Location = New System.Drawing.Point(0, 18)
         Me.RadioButton9.Text = "DDP1"
@@ -224,7 +224,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton10
         '
-        Me.RadioButton10.AutoSize = True
+        Me.RadioButton10.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton10.ForeColor = System.Drawing.Color.White
         Me.RadioButton10.Location = New System.Drawing.Point(0, 38)
         Me.RadioButton10.Text = "DDP2"
@@ -232,7 +232,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton11
         '
-        Me.RadioButton11.AutoSize = True
+        Me.RadioButton11.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton11.ForeColor = System.Drawing.Color.White
         Me.RadioButton11.Location = New System.Drawing.Point(0, 58)
         Me.RadioButton11.Text = "DDP3"
@@ -240,7 +240,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton12
         '
-        Me.RadioButton12.AutoSize = True
+        Me.RadioButton12.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton12.ForeColor = System.Drawing.Color.White
         Me.RadioButton12.Location = New System.Drawing.Point(0, 78)
         Me.RadioButton12.Text = "DDP4"
@@ -248,7 +248,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton13
         '
-        Me.RadioButton13.AutoSize = True
+        Me.RadioButton13.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton13.ForeColor = System.Drawing.Color.White
         Me.RadioButton13.Location = New System.Drawing.Point(90, 18)
         Me.RadioButton13.Text = "LDrive1"
@@ -256,7 +256,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton14
         '
-        Me.RadioButton14.AutoSize = True
+        Me.RadioButton14.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton14.ForeColor = System.Drawing.Color.White
         Me.RadioButton14.Location = New System.Drawing.Point(90, 38)
         Me.RadioButton14.Text = "LDrive2"
@@ -264,7 +264,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton15
         '
-        Me.RadioButton15.AutoSize = True
+        Me.RadioButton15.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton15.ForeColor = System.Drawing.Color.White
         Me.RadioButton15.Location = New System.Drawing.Point(90, 58)
         Me.RadioButton15.Text = "LDrive3"
@@ -272,7 +272,7 @@ Partial Class BoxBlockCopy
         '
         'RadioButton16
         '
-        Me.RadioButton16.AutoSize = True
+        Me.RadioButton16.Size = New System.Drawing.Size(85, 18)
         Me.RadioButton16.ForeColor = System.Drawing.Color.White
         Me.RadioButton16.Location = New System.Drawing.Point(90, 78)
         Me.RadioButton16.Text = "LDrive4"
@@ -335,7 +335,7 @@ Partial Class BoxBlockCopy
         '
         'NumericUpDown2
         '
-        Me.NumericUpDown2.Location = New System.Drawing.Point(346, 164)
+        Me.NumericUpDown2.Location = New System.Drawing.Point(330, 164)
         Me.NumericUpDown2.Maximum = New Decimal(New Integer() {1440, 0, 0, 0})
         Me.NumericUpDown2.Size = New System.Drawing.Size(70, 20)
         Me.NumericUpDown2.Name = "NumericUpDown2"

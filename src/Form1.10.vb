@@ -36,9 +36,9 @@ Partial Public Class Form1
         ComboBox1.Visible = True
 
         DisableLoadButtons()
-        ' Panel7 takes the place of the old drive buttons, which would cover its own.
+        ' The load buttons' panel lies over Panel4 and Boot until the list is rebuilt.
         Panel7.Visible = True
-        Label18.Visible = False : Button3.Visible = False : Button4.Visible = False : Button5.Visible = False : Button6.Visible = False
+        Panel7.BringToFront()
         Dim DataButtons() As Button = {Button11, Button12, Button13, Button14}
         Dim DataDrives() As String = {DDP1, DDP2, DDP3, DDP4}
         Dim DiskButtons() As Button = {Button18, Button17, Button16, Button15}
@@ -62,6 +62,7 @@ Partial Public Class Form1
     End Sub
 
     Sub DisableLoadButtons()
+        Panel7.Visible = False
         For Each LoadButton As Button In New Button() {Button11, Button12, Button13, Button14, Button15, Button16, Button17, Button18, Button23}
             LoadButton.Enabled = False
             LoadButton.BackColor = Color.DimGray

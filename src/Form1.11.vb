@@ -18,7 +18,9 @@ Partial Public Class Form1
         Dim DataLabels() As Label = {Label22, Label23, Label40, Label41}
         Dim DataDrives() As String = {DDP1, DDP2, DDP3, DDP4}
         Dim DiskBoxes() As TextBox = {TextBox8, TextBox9, TextBox10, TextBox11}
-        Dim DiskLabels() As Label = {Label19, Label24, Label30, Label39}
+        ' TextBox8 (drive 1) lies lowest in the designer, under the label the designer calls
+        ' Floppy 4, so each box takes the label above it and that label takes its number.
+        Dim DiskLabels() As Label = {Label39, Label30, Label24, Label19}
         Dim DiskDrives() As String = {LDrive1, LDrive2, LDrive3, LDrive4}
         For Drive As Integer = 0 To 3
             DataBoxes(Drive).Text = DataDrives(Drive)
@@ -27,6 +29,7 @@ Partial Public Class Form1
             DiskBoxes(Drive).Text = DiskDrives(Drive)
             DiskBoxes(Drive).Visible = Drive < NumericUpDown2.Value
             DiskLabels(Drive).Visible = DiskBoxes(Drive).Visible
+            DiskLabels(Drive).Text = "Floppy " & (Drive + 1) & ": "
         Next
     End Sub
 
