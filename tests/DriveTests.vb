@@ -63,6 +63,20 @@ Public Class DriveTests
     End Sub
 
     <Fact>
+    Public Sub SaveStateIsFiledUnderTheBootMedia()
+        Program.Run(
+            Sub(Main)
+                LoadBoth(Main)
+                Main.CheckBox32.Checked = False
+                Main.CheckBox31.Checked = True
+                Main.Button2.PerformClick()
+                Assert.Contains("-autosnap 1", File.ReadAllLines(Path.Combine(Program.Root, "Adamem", "adamem.cfg")))
+                Assert.True(File.Exists(Path.Combine(Program.Root, "Snapshots", "GAME.DSK.STATE")))
+                Assert.False(Main.CheckBox31.Checked)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CartridgeBootsThroughItsButton()
         File.WriteAllBytes(Program.Rom("PLAY.ROM"), New Byte(8191) {})
         Program.Run(
