@@ -18,17 +18,18 @@ Public Class BoxBlockCopy
     ''' </summary>
     Private Function ChosenMedia(ByVal Destination As Boolean) As String
         Dim Drives() As RadioButton = Choices(Destination)
+        Dim Loaded() As String = DriveMedia()
         For Drive As Integer = 0 To 7
-            If Drives(Drive).Checked Then Return DriveMedia()(Drive)
+            If Drives(Drive).Checked Then Return Loaded(Drive)
         Next
         Return ""
     End Function
 
     ''' <summary>
-    ''' The image's bytes in block order: a disk's sector interleave is undone.
+    ''' Swaps a disk's sectors between stored and block order (the swap is its own inverse); a
+    ''' data pack's bytes are already in block order.
     ''' </summary>
-    Private Function ReadMedia(ByVal Media As String) As Byte()
-        Dim Bytes() As Byte = My.Computer.FileSystem.ReadAllBytes(Form1.RomPath & Media)
+    Private Function BlockOrder(ByVal Media As String, ByVal Bytes() As Byte) As Byte()
         If Form1.IsDataPack(UCase(Microsoft.VisualBasic.Right(Media, 3))) Then Return Bytes
         Return Form1.SwapSectors(Bytes)
     End Function
@@ -36,9 +37,12 @@ Public Class BoxBlockCopy
     ' Only drives that hold media can be chosen.
     Private Sub BoxBlockCopy_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If Not Visible Then Exit Sub
+        Dim Loaded() As String = DriveMedia()
+        Dim Sources() As RadioButton = Choices(False)
+        Dim Destinations() As RadioButton = Choices(True)
         For Drive As Integer = 0 To 7
-            Choices(False)(Drive).Enabled = DriveMedia()(Drive) <> ""
-            Choices(True)(Drive).Enabled = DriveMedia()(Drive) <> ""
+            Sources(Drive).Enabled = Loaded(Drive) <> ""
+            Destinations(Drive).Enabled = Loaded(Drive) <> ""
         Next
     End Sub
 
@@ -67,8 +71,8 @@ Public Class BoxBlockCopy
             Label7.Visible = True
             Exit Sub
         End If
-        Dim SourceBytes() As Byte = ReadMedia(Source)
-        Dim DestinationBytes() As Byte = ReadMedia(Destination)
+        Dim SourceBytes() As Byte = BlockOrder(Source, My.Computer.FileSystem.ReadAllBytes(Form1.RomPath & Source))
+        Dim DestinationBytes() As Byte = BlockOrder(Destination, My.Computer.FileSystem.ReadAllBytes(Form1.RomPath & Destination))
         Dim FirstByte As Integer = NumericUpDown1.Value * 1024
         Dim TargetByte As Integer = NumericUpDown2.Value * 1024
         Dim Length As Integer = NumericUpDown3.Value * 1024
@@ -78,8 +82,7 @@ Public Class BoxBlockCopy
             Exit Sub
         End If
         Array.Copy(SourceBytes, FirstByte, DestinationBytes, TargetByte, Length)
-        If Not Form1.IsDataPack(UCase(Microsoft.VisualBasic.Right(Destination, 3))) Then DestinationBytes = Form1.SwapSectors(DestinationBytes)
-        My.Computer.FileSystem.WriteAllBytes(Form1.RomPath & Destination, DestinationBytes, False)
+        My.Computer.FileSystem.WriteAllBytes(Form1.RomPath & Destination, BlockOrder(Destination, DestinationBytes), False)
         Label6.Visible = True
         Button67.Enabled = False
         Form1.Mes = 1

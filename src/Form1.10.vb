@@ -17,7 +17,7 @@ Partial Public Class Form1
         Next
         ListSelected = Item
         Cartridge = ""
-        If Exten = "DDP" Or Exten = "DD2" Or Exten = "DD3" Or Exten = "DD4" Then
+        If IsDataPack(Exten) Then
             MediaType = "Data Pack.BMP"
         ElseIf Exten = "DSK" Or Exten = "DS2" Or Exten = "DS3" Or Exten = "DS4" Then
             ' Disks larger than 320K are the 3.5 inch kind.
