@@ -357,7 +357,7 @@ SkipBlocksLeft:
 
         End If
 
-        Me.Hide()
+        Me.Close()
 
         If ldrive = 0 And lpatch = 0 Then MsgBox("The conversion is complete")
         If ldrive = 0 And lpatch = 1 Then MsgBox("The conversion is complete but it did not appear to contain an EOS file system. The free blocks amount was not updated")

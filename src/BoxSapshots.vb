@@ -42,7 +42,7 @@ Public Class BoxSapshots
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Form1.LoadSnapShot = "" 'skip was pressed - dont load a snapshot just start
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -54,7 +54,7 @@ Public Class BoxSapshots
         ' With nothing selected the item is Nothing, which equals "" here, so Start then loads no
         ' snapshot.
         If Form1.LoadSnapShot <> "" Then DropDate()
-        Me.Hide()
+        Me.Close()
 
     End Sub
 

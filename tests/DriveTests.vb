@@ -77,6 +77,37 @@ Public Class DriveTests
     End Sub
 
     <Fact>
+    Public Sub SnapshotModeFilesAStateThatTheNextBootOffersAndLoads()
+        Program.Run(
+            Sub(Main)
+                LoadBoth(Main)
+                Dim Box As Virtual_Evteno.BoxSapshots = Virtual_Evteno.My.MyProject.Forms.BoxSapshots
+                Dim Offered As New List(Of String)
+                ' Each boot shows the box again; its first item is chosen and Start pressed.
+                AddHandler Box.VisibleChanged,
+                    Sub()
+                        If Not Box.Visible Then Exit Sub
+                        Offered.Add(Box.ListBox1.Items(0))
+                        Box.ListBox1.SelectedIndex = 0
+                        Box.BeginInvoke(New MethodInvoker(AddressOf Box.Button2.PerformClick))
+                    End Sub
+                Main.CheckBox32.Checked = True
+                Main.CheckBox31.Checked = True
+                Main.Button2.PerformClick()
+                Dim Filed As String = Path.Combine(Program.Root, "Snapshots", "GAME.DSK.000.SNP")
+                Assert.True(File.Exists(Filed))
+                Assert.True(Main.Enabled)
+
+                Main.CheckBox31.Checked = True
+                Main.Button2.PerformClick()
+                Assert.StartsWith("GAME.DSK.000.SNP ", Offered(1))
+                Assert.Equal(File.ReadAllBytes(Filed), File.ReadAllBytes(Path.Combine(Program.Root, "Temp", "LDrive1X")))
+                Assert.StartsWith("Resumed C:\Temp\LDrive1X: ", File.ReadAllLines(Path.Combine(Program.Root, "Snapshots", "GAME.DSK.001.SNP"))(0))
+                Assert.True(Main.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CartridgeBootsThroughItsButton()
         File.WriteAllBytes(Program.Rom("PLAY.ROM"), New Byte(8191) {})
         Program.Run(

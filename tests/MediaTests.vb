@@ -153,6 +153,7 @@ Public Class MediaTests
                 Pack(1024 + 4 * 26 + 17) = 155
                 Assert.Equal(Pack.Take(163840), Disk)
                 Assert.Contains("The conversion is complete", Program.Messages)
+                Assert.True(Main.Enabled)
             End Sub)
     End Sub
 

@@ -4,7 +4,8 @@
 ' with a message naming any that is missing; with -printer writes to that file a line for each
 ' media it booted; leaves one screenshot picture in C:\Temp (ADAMEM.B00); with -autosnap 1 reads
 ' and writes a saved state beside the first media (its name with .SNP); with -snap reads the
-' file named.
+' file named when it is there, starts without it when it is not, and leaves the state it saves
+' for the user under that name with .S00.
 Module Adamem
 
     Function Main(ByVal Args() As String) As Integer
@@ -40,13 +41,12 @@ Module Adamem
             End If
             Booted.Add("Booted " & Name & ": " & File.ReadAllBytes(DosPath.Resolve(Root, Name)).Length & " bytes")
         Next
-        ' An autosnap state that isn't there yet is made on exit; a -snap state must be there.
+        ' A state that isn't there yet is made on exit; one that is there is resumed.
+        Dim State As New List(Of String)
         If Snap IsNot Nothing AndAlso File.Exists(DosPath.Resolve(Root, Snap)) Then
-            File.ReadAllBytes(DosPath.Resolve(Root, Snap))
-        ElseIf Snap IsNot Nothing And Not AutoSnap Then
-            Console.WriteLine("adamem: cannot open " & Snap)
-            Return 1
+            State.Add("Resumed " & Snap & ": " & File.ReadAllBytes(DosPath.Resolve(Root, Snap)).Length & " bytes")
         End If
+        State.AddRange(Booted)
 
         If Printer IsNot Nothing Then File.WriteAllLines(DosPath.Resolve(Root, Printer), Booted)
         Using Screen As New System.Drawing.Bitmap(256, 192)
@@ -55,7 +55,11 @@ Module Adamem
             End Using
             Screen.Save(Path.Combine(DosPath.Resolve(Root, "C:\Temp"), "ADAMEM.B00"), System.Drawing.Imaging.ImageFormat.Png)
         End Using
-        If AutoSnap And Media.Count > 0 Then File.WriteAllLines(DosPath.Resolve(Root, Snap), Booted)
+        If AutoSnap And Media.Count > 0 Then
+            File.WriteAllLines(DosPath.Resolve(Root, Snap), State)
+        ElseIf Snap IsNot Nothing Then
+            File.WriteAllLines(DosPath.Resolve(Root, Snap & ".S00"), State)
+        End If
         Return 0
     End Function
 
