@@ -6,9 +6,9 @@ Public Class BoxCopy
     Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button65.Click
 
         Form1.Oldname = Form1.RomPath & Form1.NameOnly
-        ' Keeps the last four characters of the original name as the extension, e.g. "game.rom"
-        ' gives ".rom"; assumes a three-letter extension.
-        Form1.Newname = Form1.RomPath & TextBox23.Text & Mid(Form1.NameOnly, Len(Form1.NameOnly) - 3, 4)
+        ' Keeps the original name's extension, dot included, e.g. "game.rom" gives ".rom"; a name
+        ' without one adds nothing.
+        Form1.Newname = Form1.RomPath & TextBox23.Text & Path.GetExtension(Form1.NameOnly)
 
         If Form1.Oldname = Form1.Newname OrElse My.Computer.FileSystem.FileExists(Form1.Newname) Then
             MsgBox("That name already exists. Try again:")

@@ -97,7 +97,8 @@ Public Class BoxMediaConverter
 
 SkipEOS:
 
-        myStream.Close()
+        ' The stream is Nothing when the image could not be opened, and temp then stays empty.
+        If myStream IsNot Nothing Then myStream.Close()
 
         If temp(1076) = 68 And temp(1077) = 73 And temp(1078) = 82 And temp(1079) = 69 And temp(1080) = 67 Then
             If temp(1081) = 84 And temp(1082) = 79 And temp(1083) = 82 And temp(1084) = 89 And temp(1085) = 3 Then
@@ -195,6 +196,7 @@ SkipEOS:
             Loop
         End If
 SkipOut:
+        On Error GoTo 0
 
         If CheckBox32.Checked = True Then
             If Form1.BasicStart = 0 Then
@@ -228,7 +230,7 @@ SkipBasicPatch:
             ' 2048 (size*1024+1024) shifts up by 2048. The gap is then zeroed.
             Dim movesize As Integer = CInt((NumericUpDown1.Value - outfile(1095)) * 1024)
             Dim StartLengths As Integer = outfile(1095) * 1024 + 1024
-            System.Array.Copy(outfile, StartLengths, outfile, StartLengths + movesize, 165000 - StartLengths)
+            System.Array.Copy(outfile, StartLengths, outfile, StartLengths + movesize, outfile.Length - movesize - StartLengths)
             For kkk As Integer = StartLengths To StartLengths + movesize - 1
                 outfile(kkk) = 0
             Next
@@ -270,12 +272,13 @@ SkipDirSize:
                 GoTo SkipBlocksLeft
             End If
             ' Free blocks equal capacity minus used blocks, directory blocks and one more. On a
-            ' 160k disk with 50 used and a 2-block directory, that gives 107.
-            If RadioButton29.Checked = True Then blocksleft = CInt((256 - (Form1.BlocksUsed + NumericUpDown1.Value + 1)))
-            If RadioButton28.Checked = True Then blocksleft = CInt((160 - (Form1.BlocksUsed + NumericUpDown1.Value + 1)))
-            If RadioButton27.Checked = True Then blocksleft = CInt((320 - (Form1.BlocksUsed + NumericUpDown1.Value + 1)))
-            If RadioButton23.Checked = True Then blocksleft = CInt((720 - (Form1.BlocksUsed + NumericUpDown1.Value + 1)))
-            If RadioButton22.Checked = True Then blocksleft = CInt((1440 - (Form1.BlocksUsed + NumericUpDown1.Value + 1)))
+            ' 160k disk with 50 used and a 2-block directory, that gives 107. The directory size
+            ' is byte 1095, which an enlarged directory has already been given.
+            If RadioButton29.Checked = True Then blocksleft = CInt((256 - (Form1.BlocksUsed + outfile(1095) + 1)))
+            If RadioButton28.Checked = True Then blocksleft = CInt((160 - (Form1.BlocksUsed + outfile(1095) + 1)))
+            If RadioButton27.Checked = True Then blocksleft = CInt((320 - (Form1.BlocksUsed + outfile(1095) + 1)))
+            If RadioButton23.Checked = True Then blocksleft = CInt((720 - (Form1.BlocksUsed + outfile(1095) + 1)))
+            If RadioButton22.Checked = True Then blocksleft = CInt((1440 - (Form1.BlocksUsed + outfile(1095) + 1)))
             If blocksleft < 0 Then blocksleft = 0
             ' The count is stored low byte first: 700 becomes 188 then 2, since 700 = 2*256 + 188.
             If blocksleft < 256 Then
@@ -287,30 +290,33 @@ SkipDirSize:
                 outfile(Form1.BlocksLeftLocation) = CByte(j)
                 outfile(Form1.BlocksLeftLocation + 1) = CByte(binary)
             End If
-            ' This must run after every patch so the re-interleaved copy in temp carries them.
-            If Form1.NewMediaKind = 1 Then
-                Array.Copy(outfile, 0, temp, 0, temp.Length)
-            Else
-                i = 0
-                On Error GoTo SkipTemp
-                Do
-                    Array.Copy(outfile, i, temp, i, 512)
-                    Array.Copy(outfile, i + 512, temp, i + 2560, 512)
-                    Array.Copy(outfile, i + 1024, temp, i + 1024, 512)
-                    Array.Copy(outfile, i + 1536, temp, i + 3584, 512)
-                    Array.Copy(outfile, i + 2048, temp, i + 2048, 512)
-                    Array.Copy(outfile, i + 2560, temp, i + 512, 512)
-                    Array.Copy(outfile, i + 3072, temp, i + 3072, 512)
-                    Array.Copy(outfile, i + 3584, temp, i + 1536, 512)
-                    If i >= (1572864) Then
-                        Exit Do
-                    End If
-                    i = i + 4096
-                Loop
-            End If
-SkipTemp:
         End If
 SkipBlocksLeft:
+        ' This must run after every patch, whichever were applied, so the re-interleaved copy in
+        ' temp carries them.
+        If Form1.NewMediaKind = 1 Then
+            Array.Copy(outfile, 0, temp, 0, temp.Length)
+        Else
+            i = 0
+            On Error GoTo SkipTemp
+            Do
+                Array.Copy(outfile, i, temp, i, 512)
+                Array.Copy(outfile, i + 512, temp, i + 2560, 512)
+                Array.Copy(outfile, i + 1024, temp, i + 1024, 512)
+                Array.Copy(outfile, i + 1536, temp, i + 3584, 512)
+                Array.Copy(outfile, i + 2048, temp, i + 2048, 512)
+                Array.Copy(outfile, i + 2560, temp, i + 512, 512)
+                Array.Copy(outfile, i + 3072, temp, i + 3072, 512)
+                Array.Copy(outfile, i + 3584, temp, i + 1536, 512)
+                If i >= (1572864) Then
+                    Exit Do
+                End If
+                i = i + 4096
+            Loop
+        End If
+SkipTemp:
+        ' Later errors, such as a failed write, are not sent back to a label above.
+        On Error GoTo 0
 
         If Form1.NewMediaKind = 2 Then
             Array.Copy(temp, 0, outfile, 0, MediaCount)
@@ -353,7 +359,12 @@ SkipBlocksLeft:
                 newtype = "UNK"
             End If
             lname = Microsoft.VisualBasic.Left(lname, Len(lname) - 3) & newtype
+            ' A media that already has the new name is not replaced; the converted one keeps its
+            ' old name.
+            On Error Resume Next
             My.Computer.FileSystem.RenameFile(Form1.RomPath & Form1.NameOnly, lname)
+            If Err.Number <> 0 Then MsgBox("The media could not be renamed to " & lname & ": " & Err.Description)
+            On Error GoTo 0
 
         End If
 

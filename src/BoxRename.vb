@@ -10,14 +10,20 @@ Public Class BoxRename
         '*** RENAME ROM FILE ***
 
         Form1.Oldname = Form1.RomPath & Form1.NameOnly
-        ' The old name's last four characters are kept as the extension, so "Play" for "Game.dsk"
-        ' gives "Play.dsk".
-        Form1.Newname = TextBox1.Text & Mid(Form1.NameOnly, Len(Form1.NameOnly) - 3, 4)
+        ' The old name's extension is kept, so "Play" for "Game.dsk" gives "Play.dsk".
+        Form1.Newname = TextBox1.Text & Path.GetExtension(Form1.NameOnly)
         ' Going through a temporary name lets a change of letter case alone take effect.
         My.Computer.FileSystem.RenameFile(Form1.Oldname, "VA-TMP-NME.tmp")
-        My.Computer.FileSystem.RenameFile(Form1.RomPath & "VA-TMP-NME.tmp", Form1.Newname)
+        Try
+            My.Computer.FileSystem.RenameFile(Form1.RomPath & "VA-TMP-NME.tmp", Form1.Newname)
+        Catch Problem As Exception
+            ' A name that exists or can't be a file name: the image gets its own name back.
+            My.Computer.FileSystem.RenameFile(Form1.RomPath & "VA-TMP-NME.tmp", Form1.NameOnly)
+            MessageBox.Show(Problem.Message, "Can't Rename")
+            Exit Sub
+        End Try
         ' Lets the renamed entry be reselected after the list is rebuilt.
-        Form1.ListSelected = Replace(Form1.ListSelected, Mid(Form1.NameOnly, 1, Len(Form1.NameOnly) - 4), Mid(Form1.Newname, 1, Len(Form1.Newname) - 4))
+        Form1.ListSelected = Replace(Form1.ListSelected, Path.GetFileNameWithoutExtension(Form1.NameOnly), Path.GetFileNameWithoutExtension(Form1.Newname))
         Form1.ListBox1.Refresh()
         Form1.ScrollPosition = Form1.ListBox1.TopIndex
 

@@ -8,7 +8,9 @@ Public Class BoxSapshots
 
         ListBox1.Items.Clear()
 
-        For Each EvtenoFile In My.Computer.FileSystem.GetFiles(Form1.MyAppPath & "\Snapshots", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, Form1.BootItem & "*.*")
+        ' Only this media's names, BootItem and eight characters more, are matched: another media
+        ' whose name begins with BootItem has snapshots of its own.
+        For Each EvtenoFile In My.Computer.FileSystem.GetFiles(Form1.MyAppPath & "\Snapshots", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, Form1.BootItem & ".???.???")
             ' Only names whose three characters before the last four are digits are listed.
             MyYes = Mid(EvtenoFile, Len(EvtenoFile) - 6, 1)
             If Asc(MyYes) < 48 Or Asc(MyYes) > 57 Then

@@ -61,14 +61,15 @@ Partial Public Class Form1
                 ' DrawImage with three points maps the image to the upper-left, upper-right and
                 ' lower-left corners, so it is stretched to 1075 by 300 whatever its own size.
                 e.Graphics.DrawImage(myBmp, destPara)
+                myBmp.Dispose()
             End If
         End If
 
         myBmp = New Bitmap(MyAppPath & "/Evteno Pics/BG2.BMP")
-        If RadioButton8.Checked = True Then myBmp = New Bitmap(MyAppPath & "/Evteno Pics/BG1.BMP")
+        If RadioButton8.Checked = True Then myBmp.Dispose() : myBmp = New Bitmap(MyAppPath & "/Evteno Pics/BG1.BMP")
         ' With none of the six controller options chosen, BG2 is used even when RadioButton8 is
         ' checked.
-        If RadioButton3.Checked = False And RadioButton4.Checked = False And RadioButton1.Checked = False And RadioButton2.Checked = False And RadioButton14.Checked = False And RadioButton13.Checked = False Then myBmp = New Bitmap(MyAppPath & "/Evteno Pics/BG2.BMP")
+        If RadioButton3.Checked = False And RadioButton4.Checked = False And RadioButton1.Checked = False And RadioButton2.Checked = False And RadioButton14.Checked = False And RadioButton13.Checked = False Then myBmp.Dispose() : myBmp = New Bitmap(MyAppPath & "/Evteno Pics/BG2.BMP")
         ' White becomes transparent so whatever was drawn earlier shows through. Every later
         ' picture does the same.
         myBmp.MakeTransparent(Color.White)
@@ -79,15 +80,20 @@ Partial Public Class Form1
             Dim destPara0 As Point() = {p2, p3, p4}
             e.Graphics.DrawImage(myBmp, destPara0)
         End If
+        ' Each picture is released once drawn, or here when the desk is not drawn.
+        myBmp.Dispose()
         'Changed 10/25/14 for new PC sizes
         myBmp = New Bitmap(MyAppPath & "/Evteno Pics/Evteno 0 Tape Drives (No Tape).bmp")
         If NumericUpDown1.Value = 0 Then
+            myBmp.Dispose()
             myBmp = New Bitmap(MyAppPath & "/Evteno Pics/Evteno 0 Tape Drives (No Tape).bmp")
         End If
         If NumericUpDown1.Value = 1 Then
+            myBmp.Dispose()
             myBmp = New Bitmap(MyAppPath & "/Evteno Pics/Evteno 1 Tape Drive (No Tape).bmp")
         End If
         If NumericUpDown1.Value > 1 Then
+            myBmp.Dispose()
             myBmp = New Bitmap(MyAppPath & "/Evteno Pics/Evteno 2 Tape Drives (No Tape).bmp")
         End If
         myBmp.MakeTransparent(Color.White)
@@ -102,11 +108,13 @@ Partial Public Class Form1
         Dim p6 As New Point(PicX, PicY + PicHeight)
         Dim destinationPara As Point() = {p0, p1, p6}
         e.Graphics.DrawImage(myBmp, destinationPara)
+        myBmp.Dispose()
         ' NumericUpDown1 also picked the tape picture above: 0, 1, or 2 for anything over 1.
         ' Values of 3 and 4 add the DDP3 and DDP4 units to the right of the machine.
         If NumericUpDown1.Value < 4 Then GoTo 1
         myBmp = New Bitmap(MyAppPath & "/Evteno Pics/ColecoDDP4.bmp")
         If DDP4 <> "" Then
+            myBmp.Dispose()
             myBmp = New Bitmap(MyAppPath & "/Evteno Pics/ColecoDDP4-Full.bmp")
         End If
         myBmp.MakeTransparent(Color.White)
@@ -118,10 +126,12 @@ Partial Public Class Form1
         p6 = New Point(PicXStart + 535, 158 + PicHeight)
         Dim destPara4 As Point() = {p0, p1, p6}
         e.Graphics.DrawImage(myBmp, destPara4)
+        myBmp.Dispose()
 1:
         If NumericUpDown1.Value < 3 Then GoTo 2
         myBmp = New Bitmap(MyAppPath & "/Evteno Pics/ColecoDDP3.bmp")
         If DDP3 <> "" Then
+            myBmp.Dispose()
             myBmp = New Bitmap(MyAppPath & "/Evteno Pics/ColecoDDP3-Full.bmp")
         End If
         myBmp.MakeTransparent(Color.White)
@@ -140,6 +150,7 @@ Partial Public Class Form1
         End If
         Dim destPara3 As Point() = {p0, p1, p6}
         e.Graphics.DrawImage(myBmp, destPara3)
+        myBmp.Dispose()
 2:
         ' Back records where the printer was drawn on this paint (1 means lowered to y 150) and
         ' picks which printer click area UnLoadDrives tests. It stays 0 when RadioButton12 hides
@@ -166,6 +177,7 @@ Partial Public Class Form1
         p6 = New Point(PicXStart - 240, PicY + PicHeight)
         Dim destPara6 As Point() = {p0, p1, p6}
         e.Graphics.DrawImage(myBmp, destPara6)
+        myBmp.Dispose()
 4:
         If RadioButton3.Checked = False And RadioButton13.Checked = False Then GoTo 71
         myBmp = New Bitmap(MyAppPath & "/Evteno Pics/Wheel.bmp")
@@ -179,6 +191,7 @@ Partial Public Class Form1
         p6 = New Point(PicX - 240, PicY + PicHeight)
         Dim destPara11 As Point() = {p0, p1, p6}
         e.Graphics.DrawImage(myBmp, destPara11)
+        myBmp.Dispose()
 71:
         If RadioButton4.Checked = False And RadioButton14.Checked = False Then GoTo 7
 
@@ -193,6 +206,7 @@ Partial Public Class Form1
         p6 = New Point(PicXStart - 250, PicY + 25 + PicHeight)
         Dim destPara1 As Point() = {p0, p1, p6}
         e.Graphics.DrawImage(myBmp, destPara1)
+        myBmp.Dispose()
 7:
 
         If RadioButton1.Checked = False Then GoTo 8
@@ -207,6 +221,7 @@ Partial Public Class Form1
         p6 = New Point(PicXStart - 83, PicY + PicHeight)
         Dim destPara8 As Point() = {p0, p1, p6}
         e.Graphics.DrawImage(myBmp, destPara8)
+        myBmp.Dispose()
 8:
 
         If RadioButton2.Checked = False Then GoTo 9
@@ -221,6 +236,7 @@ Partial Public Class Form1
         p6 = New Point(PicXStart - 133, PicY - 7 + PicHeight)
         Dim destPara9 As Point() = {p0, p1, p6}
         e.Graphics.DrawImage(myBmp, destPara9)
+        myBmp.Dispose()
 9:
         If DDP1 = "" Then GoTo 10
         ' Both disk drive pictures are drawn only when a path is loaded; an empty drive shows the
@@ -235,6 +251,7 @@ Partial Public Class Form1
         p6 = New Point(PicXStart + 32, 199 + PicHeight)
         Dim destPara5 As Point() = {p0, p1, p6}
         e.Graphics.DrawImage(myBmp, destPara5)
+        myBmp.Dispose()
 10:
         If DDP2 = "" Then GoTo 11
         myBmp = Image.FromFile(MyAppPath & "/Evteno Pics/DDP2-Full.bmp")
@@ -247,6 +264,7 @@ Partial Public Class Form1
         p6 = New Point(PicXStart + 131, 199 + PicHeight)
         Dim destPara2 As Point() = {p0, p1, p6}
         e.Graphics.DrawImage(myBmp, destPara2)
+        myBmp.Dispose()
 11:
 
         'Put the tape drives on the right, to be slid left over like cards in a deck, with left one(s) ''floating''.
@@ -273,6 +291,7 @@ Partial Public Class Form1
         p6 = New Point(PicX, PicY + PicHeight)
         Dim destPara7 As Point() = {p0, p1, p6}
         e.Graphics.DrawImage(myBmp, destPara7)
+        myBmp.Dispose()
 
 12:
         If NumericUpDown2.Value < 3 Then GoTo 13
@@ -290,6 +309,7 @@ Partial Public Class Form1
         p6 = New Point(PicX, PicY + PicHeight)
         Dim destPara10 As Point() = {p0, p1, p6}
         e.Graphics.DrawImage(myBmp, destPara10)
+        myBmp.Dispose()
 13:
         If NumericUpDown2.Value < 2 Then GoTo 14
         If LDrive2 <> "" Then
@@ -306,6 +326,7 @@ Partial Public Class Form1
         p6 = New Point(PicX, PicY + PicHeight)
         Dim destPara12 As Point() = {p0, p1, p6}
         e.Graphics.DrawImage(myBmp, destPara12)
+        myBmp.Dispose()
 14:
 
         If NumericUpDown2.Value < 1 Then GoTo 15
@@ -325,6 +346,7 @@ Partial Public Class Form1
         p6 = New Point(PicX, PicY + PicHeight)
         Dim destPara15 As Point() = {p0, p1, p6}
         e.Graphics.DrawImage(myBmp, destPara15)
+        myBmp.Dispose()
 15:
     End Sub
 

@@ -28,7 +28,7 @@ Partial Public Class Form1
             My.Computer.FileSystem.CopyFile(MyAppPath & "\Default.ini", MyAppPath & "\Vadam-Settings.ini")
         End If
         Dim iniLine As String
-        Dim MYFILE As New System.IO.StreamReader(MyAppPath & "\Vadam-Settings.ini")
+        Using MYFILE As New System.IO.StreamReader(MyAppPath & "\Vadam-Settings.ini")
         iniLine = MYFILE.ReadLine 'Read line 1
         ' Settings are read by position, so every ReadLine, including the discarded ones, must
         ' stay in the same order as the file is written. Each line is converted implicitly. Text
@@ -141,7 +141,7 @@ Partial Public Class Form1
             RomBrowse = RomDefault
         End If
         BGFile = MYFILE.ReadLine
-        MYFILE.Close()          'Close the reader
+        End Using               'Close the reader, also when a line above throws
 
         If CheckBox32.Checked = True Then
             CheckBox31.Text = "Snapshot"

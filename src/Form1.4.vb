@@ -533,14 +533,14 @@ ErrMsg:
             Dim ImageData As Byte()
             Dim FileStream As System.IO.FileStream = Nothing
             ' The whole file is read into memory and the stream is closed before the image is
-            ' built, so the image file is not held open.
+            ' built, so the image file is not held open. The memory stream stays with the image,
+            ' which reads from it for as long as it lives.
             FileStream = System.IO.File.Open(RomPath & ScreenShot, IO.FileMode.Open, IO.FileAccess.Read)
             ReDim ImageData(FileStream.Length)
             FileStream.Read(ImageData, 0, Convert.ToInt32(FileStream.Length))
             FileStream.Close()
             Dim MyImage As New System.IO.MemoryStream(ImageData)
             PictureBox6.Image = System.Drawing.Image.FromStream(MyImage)
-            MyImage.Dispose()
 
         Catch ioex As IO.IOException
             MessageBox.Show(ioex.Message, "Error Opening Image")

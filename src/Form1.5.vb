@@ -291,7 +291,7 @@ MakeVisible:
 
     End Sub
     Public Sub ApplyLastAsciiEdit()
-        If stuff(BlockByte) <> Val(TextBox1.Text) Then
+        If stuff(BlockByte) <> Asc(TextBox1.Text) Then
             Button10.BackColor = Color.Red
         End If
         stuff(BlockByte) = (Asc(TextBox1.Text))
@@ -380,7 +380,9 @@ SaveDone:
         System.Diagnostics.Process.Start("Virtual Evteno.wri")
         Exit Sub
 SelectOther:
-        ' Any parse or write error clears the selection without exporting anything.
+        ' Any parse or write error clears the selection without exporting anything. The export
+        ' file is closed if it was opened.
+        If F IsNot Nothing Then F.Close()
         ListBox2.ClearSelected()
     End Sub
 
@@ -453,11 +455,10 @@ EndHere1:
 
     Public Sub ChangeMediaType()
 
-        ' The new name replaces the last three characters; for example, "GAME.DSK" becomes
-        ' "GAME.DDP".
-        If File.Exists(RomPath & Mid(NameOnly, 1, Len(NameOnly) - 3) & MediaChangeType) Then MessageBox.Show("Media Type Already Exists With That name!") : Exit Sub
+        ' The new type replaces the extension; for example, "GAME.DSK" becomes "GAME.DDP".
+        If File.Exists(RomPath & Path.GetFileNameWithoutExtension(NameOnly) & "." & MediaChangeType) Then MessageBox.Show("Media Type Already Exists With That name!") : Exit Sub
         Oldname = RomPath & NameOnly
-        Newname = Mid(NameOnly, 1, Len(NameOnly) - 3) & MediaChangeType
+        Newname = Path.GetFileNameWithoutExtension(NameOnly) & "." & MediaChangeType
         My.Computer.FileSystem.RenameFile(Oldname, Newname)
 
         Oldname = MyAppPath & "\desc\" & NameOnly & ".rtf"

@@ -91,8 +91,11 @@ Partial Public Class Form1
         Refresh()
         MediaType = "Data Pack.BMP"
         PPath = MyAppPath & "/Evteno Pics/Data Pack.BMP"
-        ' Each picture box gets its own Image loaded from the same file.
+        ' Each picture box gets its own Image loaded from the same file, and the one it had is
+        ' released.
+        If PictureBox3.Image IsNot Nothing Then PictureBox3.Image.Dispose()
         PictureBox3.Image = Image.FromFile(PPath)
+        If PictureBox7.Image IsNot Nothing Then PictureBox7.Image.Dispose()
         PictureBox7.Image = Image.FromFile(PPath)
     End Sub
 
@@ -195,7 +198,7 @@ Partial Public Class Form1
 
         Button62.BackColor = Color.FromArgb(100, 96, 97)
 
-        Button62.Enabled = True
+        Button62.Enabled = False
     End Sub
     Sub LFloppyMediaSwitch()
         Dim PPath As String
@@ -204,7 +207,9 @@ Partial Public Class Form1
         Refresh()
         MediaType = "Floppy Disk.BMP"
         PPath = MyAppPath & "/Evteno Pics/" & MediaType
+        If PictureBox3.Image IsNot Nothing Then PictureBox3.Image.Dispose()
         PictureBox3.Image = Image.FromFile(PPath)
+        If PictureBox7.Image IsNot Nothing Then PictureBox7.Image.Dispose()
         PictureBox7.Image = Image.FromFile(PPath)
     End Sub
 
@@ -704,8 +709,8 @@ Partial Public Class Form1
         TextBox2.Top = 0
         testcount2 = 0
         BinCount = 0
-        'move to specific block
-        StartBlock = CInt(Val(TextBox21.Text) * 1024)
+        'move to specific block; a value past the end is held at EditLength, which the check below refuses
+        StartBlock = CInt(Math.Min(Val(TextBox21.Text) * 1024, EditLength))
 
         If StartBlock > (EditLength - 1) Then
             MsgBox("That block does not exist!")
@@ -728,9 +733,8 @@ Partial Public Class Form1
         BoxRename.Show()
         BoxRename.Left = Me.Left + 235 'set position
         BoxRename.Top = Me.Top + 366
-        ' Removes the last four characters, the dot and a three-letter extension, so "Game.DDP"
-        ' shows as "Game".
-        BoxRename.TextBox1.Text = Mid(NameOnly, 1, Len(NameOnly) - 4)  'this is file name only
+        ' Removes the dot and the extension, so "Game.DDP" shows as "Game".
+        BoxRename.TextBox1.Text = Path.GetFileNameWithoutExtension(NameOnly)  'this is file name only
         BoxRename.TextBox1.Focus()
     End Sub
     Private Sub Button60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button60.Click
@@ -748,7 +752,7 @@ Partial Public Class Form1
         BoxCopy.Left = Me.Left + 235 'set position
         BoxCopy.Top = Me.Top + 366
         ' Same trimming as the rename box: "Game.DDP" becomes "Game".
-        BoxCopy.TextBox23.Text = Mid(NameOnly, 1, Len(NameOnly) - 4)  'this is file name only
+        BoxCopy.TextBox23.Text = Path.GetFileNameWithoutExtension(NameOnly)  'this is file name only
         BoxCopy.TextBox23.Focus()
     End Sub
 

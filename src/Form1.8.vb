@@ -23,6 +23,7 @@ Partial Public Class Form1
         ' If the file or folder is missing, the StreamReader constructor throws before any control
         ' is touched, so every colour stays as it was.
         myFil = New StreamReader(MyAppPath & "/Evteno Pics/" & myTheme)
+        Try
         ThemeItem = myFil.ReadLine
         ThemeItem = 6
         ' Each value is converted to a whole number for Color.FromArgb, which builds an opaque
@@ -815,8 +816,10 @@ Partial Public Class Form1
         ColorB = myFil.ReadLine
         Me.BackColor = Color.FromArgb(ColorR, ColorG, ColorB)
         ' The check box copies below use colours already on the controls, not the file, so they
-        ' can run after the reader is closed.
+        ' can run after the reader is closed. It is closed also when a line above throws.
+        Finally
         myFil.Close()
+        End Try
         CheckBox7.ForeColor = CheckBox2.ForeColor
         CheckBox4.ForeColor = CheckBox2.ForeColor
         CheckBox9.ForeColor = CheckBox2.ForeColor

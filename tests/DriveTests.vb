@@ -83,11 +83,13 @@ Public Class DriveTests
                 LoadBoth(Main)
                 Dim Box As Virtual_Evteno.BoxSapshots = Virtual_Evteno.My.MyProject.Forms.BoxSapshots
                 Dim Offered As New List(Of String)
+                Dim Counted As New List(Of Integer)
                 ' Each boot shows the box again; its first item is chosen and Start pressed.
                 AddHandler Box.VisibleChanged,
                     Sub()
                         If Not Box.Visible Then Exit Sub
                         Offered.Add(Box.ListBox1.Items(0))
+                        Counted.Add(Box.ListBox1.Items.Count)
                         Box.ListBox1.SelectedIndex = 0
                         Box.BeginInvoke(New MethodInvoker(AddressOf Box.Button2.PerformClick))
                     End Sub
@@ -98,9 +100,12 @@ Public Class DriveTests
                 Assert.True(File.Exists(Filed))
                 Assert.True(Main.Enabled)
 
+                ' A media whose name begins with this one's has snapshots of its own.
+                File.WriteAllText(Path.Combine(Program.Root, "Snapshots", "GAME.DSK.DSK.007.SNP"), "other")
                 Main.CheckBox31.Checked = True
                 Main.Button2.PerformClick()
                 Assert.StartsWith("GAME.DSK.000.SNP ", Offered(1))
+                Assert.Equal(1, Counted(1))
                 Assert.Equal(File.ReadAllBytes(Filed), File.ReadAllBytes(Path.Combine(Program.Root, "Temp", "LDrive1X")))
                 Assert.StartsWith("Resumed C:\Temp\LDrive1X: ", File.ReadAllLines(Path.Combine(Program.Root, "Snapshots", "GAME.DSK.001.SNP"))(0))
                 Assert.True(Main.Enabled)

@@ -65,6 +65,11 @@ Public Class MediaTests
                 Dim Stored() As Byte = File.ReadAllBytes(Program.Rom("GAME.DSK"))
                 Assert.Equal(77, Stored(2560))
                 Assert.Equal(163840, Stored.Length)
+
+                ' A kilobyte entry past the end of the image, however large, is refused.
+                Main.TextBox21.Text = "99999999"
+                Main.Button54.PerformClick()
+                Assert.Equal({"That block does not exist!"}, Program.Messages)
             End Sub)
     End Sub
 
@@ -85,6 +90,7 @@ Public Class MediaTests
     <Fact>
     Public Sub RenameMovesTheImageAndItsNotes()
         File.WriteAllText(Path.Combine(Program.Root, "desc", "GAME.DSK.rtf"), "{\rtf1 notes}")
+        File.WriteAllBytes(Program.Rom("OTHER.DSK"), New Byte(163839) {})
         Program.Run(
             Sub(Main)
                 ProgramFolder.SelectMedia(Main, "GAME")
@@ -92,6 +98,13 @@ Public Class MediaTests
                 Main.Button61.PerformClick()
                 Dim Box As Virtual_Evteno.BoxRename = Virtual_Evteno.My.MyProject.Forms.BoxRename
                 Assert.Equal("GAME", Box.TextBox1.Text)
+                ' A name that is taken leaves the image under its own name.
+                Box.TextBox1.Text = "OTHER"
+                Box.Button26.PerformClick()
+                Assert.Single(Program.Messages)
+                Assert.Equal({"GAME.DSK", "OTHER.DSK"}, Directory.GetFiles(Path.Combine(Program.Root, "Roms")).Select(Function(Name) Path.GetFileName(Name)).OrderBy(Function(Name) Name))
+
+                Main.Button61.PerformClick()
                 Box.TextBox1.Text = "QUEST"
                 Box.Button26.PerformClick()
                 Assert.True(File.Exists(Program.Rom("QUEST.DSK")))
@@ -103,6 +116,7 @@ Public Class MediaTests
 
     <Fact>
     Public Sub CopyMakesASecondImage()
+        File.WriteAllText(Program.Rom("NOTES.TEXT"), "notes")
         Program.Run(
             Sub(Main)
                 ProgramFolder.SelectMedia(Main, "GAME")
@@ -113,6 +127,15 @@ Public Class MediaTests
                 Box.Button65.PerformClick()
                 Assert.Equal(File.ReadAllBytes(Program.Rom("GAME.DSK")), File.ReadAllBytes(Program.Rom("COPY.DSK")))
                 Assert.Contains(Main.ListBox1.Items.Cast(Of String)(), Function(Item) Mid(Item, 10).StartsWith("COPY "))
+
+                ' An extension that isn't three letters long is kept whole.
+                ProgramFolder.SelectMedia(Main, "NOTES")
+                Main.Button24.PerformClick()
+                Main.Button63.PerformClick()
+                Assert.Equal("NOTES", Box.TextBox23.Text)
+                Box.TextBox23.Text = "MEMO"
+                Box.Button65.PerformClick()
+                Assert.Equal("notes", File.ReadAllText(Program.Rom("MEMO.TEXT")))
             End Sub)
     End Sub
 
@@ -131,29 +154,92 @@ Public Class MediaTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Opens the converter on a media from its menu; Use picks the options and presses a button.
+    ''' The box is shown again for each conversion.
+    ''' </summary>
+    Private Sub UseConverter(ByVal Main As Form1, ByVal Name As String, ByVal Use As Action(Of Virtual_Evteno.BoxMediaConverter))
+        ProgramFolder.SelectMedia(Main, Name)
+        Dim Converter As Virtual_Evteno.BoxMediaConverter = Virtual_Evteno.My.MyProject.Forms.BoxMediaConverter
+        Dim Shown As EventHandler = Nothing
+        Shown = Sub()
+                    If Not Converter.Visible Then Exit Sub
+                    RemoveHandler Converter.VisibleChanged, Shown
+                    Use(Converter)
+                End Sub
+        AddHandler Converter.VisibleChanged, Shown
+        Main.Button24.PerformClick()
+        Main.Button60.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub ConverterTurnsADataPackIntoA160kDisk()
         Dim Pack() As Byte = Media.Eos(256, False, New Media.EosFile With {.Name = "HELLO", .Data = Hello})
         File.WriteAllBytes(Program.Rom("DATA.DDP"), Pack)
+        Dim Raw() As Byte = Media.Filled(262144, 8)
+        File.WriteAllBytes(Program.Rom("RAW.DDP"), Raw)
         Program.Run(
             Sub(Main)
-                ProgramFolder.SelectMedia(Main, "DATA")
-                Dim Converter As Virtual_Evteno.BoxMediaConverter = Virtual_Evteno.My.MyProject.Forms.BoxMediaConverter
-                AddHandler Converter.Shown,
-                    Sub()
+                ' An image that can't be opened shows no EOS directory, and Cancel closes the box.
+                Using Locked As New FileStream(Program.Rom("DATA.DDP"), FileMode.Open, FileAccess.Read, FileShare.Read)
+                    UseConverter(Main, "DATA",
+                        Sub(Converter)
+                            Assert.Equal("No EOS Directory", Converter.Label4.Text)
+                            Converter.Button56.PerformClick()
+                        End Sub)
+                End Using
+
+                UseConverter(Main, "DATA",
+                    Sub(Converter)
                         Converter.RadioButton28.Checked = True
                         Converter.Button55.PerformClick()
-                    End Sub
-                Main.Button24.PerformClick()
-                Main.Button60.PerformClick()
+                    End Sub)
                 Assert.False(File.Exists(Program.Rom("DATA.DDP")))
                 Dim Disk() As Byte = Media.Interleave(File.ReadAllBytes(Program.Rom("DATA.DSK")))
                 Assert.Equal(163840, Disk.Length)
-                ' BLOCKS LEFT becomes 160 less HELLO's 2 blocks, 2 directory blocks and block 0.
-                Pack(1024 + 4 * 26 + 17) = 155
+                ' BLOCKS LEFT becomes 160 less HELLO's 2 blocks, 1 directory block and block 0.
+                Pack(1024 + 4 * 26 + 17) = 156
                 Assert.Equal(Pack.Take(163840), Disk)
                 Assert.Contains("The conversion is complete", Program.Messages)
                 Assert.True(Main.Enabled)
+
+                ' With no EOS directory there is no free count to update, and the disk is still
+                ' written in the stored order.
+                UseConverter(Main, "RAW",
+                    Sub(Converter)
+                        Converter.RadioButton28.Checked = True
+                        Converter.Button55.PerformClick()
+                    End Sub)
+                Assert.Equal(Media.Interleave(Raw.Take(163840).ToArray()), File.ReadAllBytes(Program.Rom("RAW.DSK")))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ConverterGrowsTheDirectoryOfA320kDisk()
+        Dim Large() As Byte = Media.Filled(250 * 1024, 9)
+        File.WriteAllBytes(Program.Rom("BIG.DSK"), Media.Eos(320, True, New Media.EosFile With {.Name = "LARGE", .Data = Large}))
+        Program.Run(
+            Sub(Main)
+                UseConverter(Main, "BIG",
+                    Sub(Converter)
+                        Converter.RadioButton29.Checked = True
+                        Converter.CheckBox1.Checked = True
+                        Converter.NumericUpDown1.Value = 2
+                        ' A media named as the data pack would be is there already.
+                        File.WriteAllBytes(Program.Rom("BIG.DDP"), New Byte(262143) {})
+                        Converter.Button55.PerformClick()
+                    End Sub)
+                Assert.StartsWith("The media could not be renamed to BIG.DDP", Program.Messages(0))
+                Assert.Equal("The conversion is complete", Program.Messages(1))
+                Dim Pack() As Byte = File.ReadAllBytes(Program.Rom("BIG.DSK"))
+                Assert.Equal(262144, Pack.Length)
+                ' Everything after the directory moves up one block, to the end of the image.
+                Assert.Equal(Large, Pack.Skip(3 * 1024).Take(Large.Length))
+                Assert.Equal(New Byte(1023) {}, Pack.Skip(2048).Take(1024))
+                Assert.Equal({2, 3}, {Pack(1095), Pack(1024 + 3 * 26 + 13)})
+                ' 256 less LARGE's 250 blocks, 2 directory blocks and block 0.
+                Assert.Equal(3, Pack(1024 + 4 * 26 + 17))
+                Assert.Equal(New Byte(262143) {}, File.ReadAllBytes(Program.Rom("BIG.DDP")))
             End Sub)
     End Sub
 
