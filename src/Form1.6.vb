@@ -709,7 +709,7 @@ Partial Public Class Form1
         TextBox2.Top = 0
         testcount2 = 0
         BinCount = 0
-        'move to specific block; a value past the end is held at EditLength, which the check below refuses
+        'move to specific block; past the end it is held at EditLength, which the check refuses
         StartBlock = CInt(Math.Min(Val(TextBox21.Text) * 1024, EditLength))
 
         If StartBlock > (EditLength - 1) Then
