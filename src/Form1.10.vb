@@ -29,6 +29,7 @@ Partial Public Class Form1
         Else
             MediaType = "Unknown.BMP"
         End If
+        If PictureBox7.Image IsNot Nothing Then PictureBox7.Image.Dispose()
         PictureBox7.Image = Image.FromFile(MyAppPath & "/Evteno Pics/" & MediaType)
         PictureBox7.Visible = True : PictureBox7.Enabled = True
         ' The item order of ComboBox1; an unknown extension selects nothing.
@@ -87,7 +88,10 @@ Partial Public Class Form1
         If File.Exists(RomPath & ScreenShot) Then
             NewScreenshot()
         Else
+            ' The picture it replaces is released, as the screenshot viewer does.
+            Dim Replaced As Image = PictureBox6.Image
             PictureBox6.Image = Image.FromFile(MyAppPath & "/Evteno Pics/Evteno-Logo.bmp")
+            If Replaced IsNot Nothing Then Replaced.Dispose()
         End If
         ' The screenshots CopyShot filed for this media, NAME-NNN.png, for the PictureBox6 viewer.
         scount = 0 : CurrentScreenShot = 0

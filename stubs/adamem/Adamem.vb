@@ -35,11 +35,12 @@ Module Adamem
         Dim Booted As New List(Of String)
         If AutoSnap And Media.Count > 0 Then Snap = Path.ChangeExtension(Media(0), ".SNP")
         For Each Name As String In Media
-            If Not File.Exists(DosPath.Resolve(Root, Name)) Then
+            Dim Found As String = DosPath.Resolve(Root, Name)
+            If Not File.Exists(Found) Then
                 Console.WriteLine("adamem: cannot open " & Name)
                 Return 1
             End If
-            Booted.Add("Booted " & Name & ": " & File.ReadAllBytes(DosPath.Resolve(Root, Name)).Length & " bytes")
+            Booted.Add("Booted " & Name & ": " & New FileInfo(Found).Length & " bytes")
         Next
         ' A state that isn't there yet is made on exit; one that is there is resumed.
         Dim State As New List(Of String)
