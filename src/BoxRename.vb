@@ -1,6 +1,3 @@
-''' <summary>
-''' Comments for BoxRename.vb and BoxSapshots.vb, keyed to their line numbers:
-''' </summary>
 Public Class BoxRename
 
     Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click

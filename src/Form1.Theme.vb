@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "Section 28"
+#Region "Theme"
 
     ''' <summary>
     ''' Opens Theme&lt;n&gt;.dat for the current Theme and paints the form and its controls from it.
