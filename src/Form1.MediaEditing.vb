@@ -10,7 +10,7 @@ Partial Public Class Form1
         ' "GAME.DDP" gives "LDRIVE4.DDP". File.Copy throws if the temp file already exists.
         FileDest = MyAppPath & "\Temp\" & "LDRIVE4." & Mid(LDrive4, Len(LDrive4) - 2, 3)
         System.IO.File.Copy(FileSource, FileDest)
-        ' Each drive gets its own three slots in stuff4 (10, 13, 16, 19, 22), so the saved header
+        ' Each drive gets its own three slots in SavedHeaders (10, 13, 16, 19, 22), so the saved header
         ' bytes never overlap.
         LoadD = 10
         WPcheck()
@@ -49,29 +49,29 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' With write protection on, the first three bytes of the temp copy are saved to stuff4 and
+    ''' With write protection on, the first three bytes of the temp copy are saved to SavedHeaders and
     ''' replaced with fixed values. WPcheckBack must run with the same FileDest and LoadD to put
     ''' them back.
     ''' </summary>
     Public Sub WPcheck()
         If CheckBox30.Checked = False Then Exit Sub
-        stuff3 = My.Computer.FileSystem.ReadAllBytes(FileDest)
-        stuff4(LoadD) = stuff3(0)
-        stuff4(LoadD + 1) = stuff3(1)
-        stuff4(LoadD + 2) = stuff3(2)
-        stuff3(0) = 195
-        stuff3(1) = 231
-        stuff3(2) = 252
-        My.Computer.FileSystem.WriteAllBytes(FileDest, stuff3, 0)
+        StagedBytes = My.Computer.FileSystem.ReadAllBytes(FileDest)
+        SavedHeaders(LoadD) = StagedBytes(0)
+        SavedHeaders(LoadD + 1) = StagedBytes(1)
+        SavedHeaders(LoadD + 2) = StagedBytes(2)
+        StagedBytes(0) = 195
+        StagedBytes(1) = 231
+        StagedBytes(2) = 252
+        My.Computer.FileSystem.WriteAllBytes(FileDest, StagedBytes, 0)
     End Sub
 
     Public Sub WPcheckBack()
         If CheckBox30.Checked = False Then Exit Sub
-        stuff3 = My.Computer.FileSystem.ReadAllBytes(FileDest)
-        stuff3(0) = stuff4(LoadD)
-        stuff3(1) = stuff4(LoadD + 1)
-        stuff3(2) = stuff4(LoadD + 2)
-        My.Computer.FileSystem.WriteAllBytes(FileDest, stuff3, 0)
+        StagedBytes = My.Computer.FileSystem.ReadAllBytes(FileDest)
+        StagedBytes(0) = SavedHeaders(LoadD)
+        StagedBytes(1) = SavedHeaders(LoadD + 1)
+        StagedBytes(2) = SavedHeaders(LoadD + 2)
+        My.Computer.FileSystem.WriteAllBytes(FileDest, StagedBytes, 0)
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -105,7 +105,7 @@ CantSave:
             Loop
             RichTextBox3.AppendText("         " & Block & "   ")
             Do
-                Fix = stuff(testcount)
+                Fix = MediaBytes(testcount)
                 Do Until Len(Fix) >= 3
                     Fix = "0" & Fix
                 Loop
@@ -140,7 +140,7 @@ MakeVisible:
         testcount2 = testcount - 21
         Do
             If testcount2 > StartBlock + 1024 - 1 Then Exit Sub
-            FixAscii = stuff(testcount2)
+            FixAscii = MediaBytes(testcount2)
             ' Bytes outside printable ASCII are shown as '-' so the column stays aligned.
             If FixAscii < 32 Or FixAscii > 126 Then FixAscii = 45
             RichTextBox3.AppendText(Chr(FixAscii))
@@ -260,7 +260,7 @@ MakeVisible:
         Dim AsciiCol As Integer = Int(CursorX / 7)
         Dim AsciiRow As Integer = Int(CursorY / 14)
         BlockByte = AsciiCol + StartBlock + ((AsciiRow - 1) * 22) - 90
-        Block = stuff(BlockByte)
+        Block = MediaBytes(BlockByte)
         TextBox1.Text = Chr(Block)
         TextBox1.Left = ((AsciiCol * 7)) + 134
         TextBox1.Top = (AsciiRow * 14) + 35
@@ -278,7 +278,7 @@ MakeVisible:
         ' Row 0 is the header, so data rows start at 1. For example, row 2, column 3 is StartBlock
         ' + 25.
         BlockByte = Whole + StartBlock + ((Whole2 - 1) * 22)
-        Block = stuff(BlockByte)
+        Block = MediaBytes(BlockByte)
         Do Until Len(Block) >= 3
             Block = "0" & Block
         Loop
@@ -291,10 +291,10 @@ MakeVisible:
 
     End Sub
     Public Sub ApplyLastAsciiEdit()
-        If stuff(BlockByte) <> Asc(TextBox1.Text) Then
+        If MediaBytes(BlockByte) <> Asc(TextBox1.Text) Then
             Button10.BackColor = Color.Red
         End If
-        stuff(BlockByte) = (Asc(TextBox1.Text))
+        MediaBytes(BlockByte) = (Asc(TextBox1.Text))
     End Sub
     Public Sub ApplyLastEdit()
         If Whole < 0 Or Whole > 21 Then Exit Sub
@@ -302,17 +302,17 @@ MakeVisible:
         If Whole2 = 47 And Whole > 11 Then Exit Sub
         ' A byte can hold only 0 to 255, so larger entries are ignored.
         If Val(TextBox2.Text) > 255 Then Exit Sub
-        If stuff(BlockByte) <> Val(TextBox2.Text) Then
+        If MediaBytes(BlockByte) <> Val(TextBox2.Text) Then
             ' Red marks unsaved changes; Button10 turns it gray again after saving.
             Button10.BackColor = Color.Red
         End If
-        stuff(BlockByte) = Val(TextBox2.Text)
+        MediaBytes(BlockByte) = Val(TextBox2.Text)
         ' Each text row is 132 characters: 9 spaces, a 7-digit offset, 3 spaces, 22 * 4 for the
         ' bytes, 2 spaces, 22 ASCII characters and a line feed. A byte's ASCII character sits 90
         ' characters after its decimal value (88 + 2).
         RichTextBox3.SelectionStart = Whole * 4 + 151 + ((Whole2 - 1) * 132)
         RichTextBox3.SelectionLength = 3
-        FixAscii = stuff(BlockByte)
+        FixAscii = MediaBytes(BlockByte)
         Do Until Len(FixAscii) >= 3
             FixAscii = "0" & FixAscii
         Loop
@@ -334,7 +334,7 @@ MakeVisible:
         ' Data-pack types hold their bytes in stored order, so they are written back without
         ' reordering.
         If Exten = "DDP" Or Exten = "DD2" Or Exten = "DD3" Or Exten = "DD4" Then
-            My.Computer.FileSystem.WriteAllBytes(RomPath & NameOnly, stuff, 0)
+            My.Computer.FileSystem.WriteAllBytes(RomPath & NameOnly, MediaBytes, 0)
             GoTo SaveDone
         End If
 
@@ -343,23 +343,23 @@ start2:
         ' Disk images are stored with 512-byte sectors interleaved, so within each 4096-byte group
         ' sectors 1 and 5 and sectors 3 and 7 trade places; the others stay put. The mapping is
         ' its own inverse and matches the one applied on load.
-        Array.Copy(stuff, DblX, stuff2, DblX, 512)
-        Array.Copy(stuff, DblX + 512, stuff2, DblX + 2560, 512)
-        Array.Copy(stuff, DblX + 1024, stuff2, DblX + 1024, 512)
-        Array.Copy(stuff, DblX + 1536, stuff2, DblX + 3584, 512)
-        Array.Copy(stuff, DblX + 2048, stuff2, DblX + 2048, 512)
-        Array.Copy(stuff, DblX + 2560, stuff2, DblX + 512, 512)
-        Array.Copy(stuff, DblX + 3072, stuff2, DblX + 3072, 512)
-        Array.Copy(stuff, DblX + 3584, stuff2, DblX + 1536, 512)
+        Array.Copy(MediaBytes, DblX, StoredBytes, DblX, 512)
+        Array.Copy(MediaBytes, DblX + 512, StoredBytes, DblX + 2560, 512)
+        Array.Copy(MediaBytes, DblX + 1024, StoredBytes, DblX + 1024, 512)
+        Array.Copy(MediaBytes, DblX + 1536, StoredBytes, DblX + 3584, 512)
+        Array.Copy(MediaBytes, DblX + 2048, StoredBytes, DblX + 2048, 512)
+        Array.Copy(MediaBytes, DblX + 2560, StoredBytes, DblX + 512, 512)
+        Array.Copy(MediaBytes, DblX + 3072, StoredBytes, DblX + 3072, 512)
+        Array.Copy(MediaBytes, DblX + 3584, StoredBytes, DblX + 1536, 512)
         ' 384 * 4096 = 1,572,864. On a smaller image an Array.Copy runs past the end first, and
-        ' the error handler jumps to EndHere, which still writes stuff2.
+        ' the error handler jumps to EndHere, which still writes StoredBytes.
         If DblX >= (384 * 4096) Then GoTo EndHere
         DblX += 4096
         GoTo start2
 
 EndHere:
 
-        My.Computer.FileSystem.WriteAllBytes(RomPath & NameOnly, stuff2, 0)
+        My.Computer.FileSystem.WriteAllBytes(RomPath & NameOnly, StoredBytes, 0)
 SaveDone:
         Button10.BackColor = Color.Gray
     End Sub
@@ -374,7 +374,7 @@ SaveDone:
         BlockLength = Val(Mid(ListBox2.SelectedItem, 33, 4))
         Dim F As New FileStream("Virtual Evteno.wri", FileMode.Create)
         ' For example, 3 blocks with 200 bytes in the last one writes 2 * 1024 + 200 = 2248 bytes.
-        F.Write(stuff, BlockOffset * 1024, (BlockNumber - 1) * 1024 + BlockLength)
+        F.Write(MediaBytes, BlockOffset * 1024, (BlockNumber - 1) * 1024 + BlockLength)
         F.Close()
         ' Opens the exported file in the program associated with its extension.
         System.Diagnostics.Process.Start("Virtual Evteno.wri")
@@ -393,8 +393,8 @@ SelectOther:
         If Mid(ListBox2.SelectedItem, 2, 1) = Nothing Then ListBox2.ClearSelected() : Exit Sub
 
         System.Threading.Thread.Sleep(500)
-        stuff = My.Computer.FileSystem.ReadAllBytes(RomPath & NameOnly)
-        stuff2 = My.Computer.FileSystem.ReadAllBytes(RomPath & NameOnly)
+        MediaBytes = My.Computer.FileSystem.ReadAllBytes(RomPath & NameOnly)
+        StoredBytes = My.Computer.FileSystem.ReadAllBytes(RomPath & NameOnly)
         ' Bounds the block paging in Button8 and UpdateBlock.
         EditLength = FileLen(RomPath & NameOnly)
         On Error GoTo EndHere1
@@ -404,16 +404,16 @@ SelectOther:
 
 start:
 
-        ' Undoes the disk sector interleave: stuff2 is a second, independent read of the file, so
+        ' Undoes the disk sector interleave: StoredBytes is a second, independent read of the file, so
         ' it serves as the source here and later as the save buffer.
-        Array.Copy(stuff2, DblX, stuff, DblX, 512)
-        Array.Copy(stuff2, DblX + 2560, stuff, DblX + 512, 512)
-        Array.Copy(stuff2, DblX + 1024, stuff, DblX + 1024, 512)
-        Array.Copy(stuff2, DblX + 3584, stuff, DblX + 1536, 512)
-        Array.Copy(stuff2, DblX + 2048, stuff, DblX + 2048, 512)
-        Array.Copy(stuff2, DblX + 512, stuff, DblX + 2560, 512)
-        Array.Copy(stuff2, DblX + 3072, stuff, DblX + 3072, 512)
-        Array.Copy(stuff2, DblX + 1536, stuff, DblX + 3584, 512)
+        Array.Copy(StoredBytes, DblX, MediaBytes, DblX, 512)
+        Array.Copy(StoredBytes, DblX + 2560, MediaBytes, DblX + 512, 512)
+        Array.Copy(StoredBytes, DblX + 1024, MediaBytes, DblX + 1024, 512)
+        Array.Copy(StoredBytes, DblX + 3584, MediaBytes, DblX + 1536, 512)
+        Array.Copy(StoredBytes, DblX + 2048, MediaBytes, DblX + 2048, 512)
+        Array.Copy(StoredBytes, DblX + 512, MediaBytes, DblX + 2560, 512)
+        Array.Copy(StoredBytes, DblX + 3072, MediaBytes, DblX + 3072, 512)
+        Array.Copy(StoredBytes, DblX + 1536, MediaBytes, DblX + 3584, 512)
         If DblX >= (384 * 4096) Then GoTo EndHere1
         DblX += 4096
         GoTo start

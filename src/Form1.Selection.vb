@@ -126,7 +126,7 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' Reads the selected image into stuff and lists its EOS directory in ListBox2. The directory
+    ''' Reads the selected image into MediaBytes and lists its EOS directory in ListBox2. The directory
     ''' starts at block 1 with 26-byte entries: the name (12 bytes, ended by 3), the attribute at
     ''' +12, the start block at +13 (4 bytes, low first), blocks allocated at +17, blocks used at
     ''' +19 and bytes in the last block at +21 (2 bytes each). The first entry names the volume,
@@ -135,28 +135,28 @@ Partial Public Class Form1
     Sub ReadFat()
         ListBox2.Items.Clear()
         BlocksUsed = 0 : BlocksLeft = 0 : BlocksLeftLocation = 0 : BasicStart = 0
-        stuff = My.Computer.FileSystem.ReadAllBytes(RomPath & NameOnly)
-        If Not IsDataPack(Exten) Then stuff = SwapSectors(stuff)
+        MediaBytes = My.Computer.FileSystem.ReadAllBytes(RomPath & NameOnly)
+        If Not IsDataPack(Exten) Then MediaBytes = SwapSectors(MediaBytes)
         If Exten = "DS3" Or Exten = "DS4" Or Exten = "DD3" Or Exten = "DD4" Then
             ListBox2.Items.Add("CP/M File System")
             Exit Sub
         End If
         ' The same signature the converter tests: DIRECTORY in the third entry.
-        If stuff.Length < 2048 OrElse System.Text.Encoding.ASCII.GetString(stuff, 1076, 10) <> "DIRECTORY" & Chr(3) Then
+        If MediaBytes.Length < 2048 OrElse System.Text.Encoding.ASCII.GetString(MediaBytes, 1076, 10) <> "DIRECTORY" & Chr(3) Then
             ListBox2.Items.Add("     No File")
             Exit Sub
         End If
-        Dim DirectoryEnd As Integer = Math.Min(1024 + stuff(1095) * 1024, stuff.Length) - 26
+        Dim DirectoryEnd As Integer = Math.Min(1024 + MediaBytes(1095) * 1024, MediaBytes.Length) - 26
         For Entry As Integer = 1024 To DirectoryEnd Step 26
             Dim EntryName As String = ""
             For Letter As Integer = Entry To Entry + 11
-                If stuff(Letter) = 3 Then Exit For
-                EntryName = EntryName & Chr(stuff(Letter))
+                If MediaBytes(Letter) = 3 Then Exit For
+                EntryName = EntryName & Chr(MediaBytes(Letter))
             Next
-            Dim StartAt As Integer = BitConverter.ToInt32(stuff, Entry + 13)
-            Dim Allocated As Integer = BitConverter.ToUInt16(stuff, Entry + 17)
-            Dim Used As Integer = BitConverter.ToUInt16(stuff, Entry + 19)
-            Dim LastBytes As Integer = BitConverter.ToUInt16(stuff, Entry + 21)
+            Dim StartAt As Integer = BitConverter.ToInt32(MediaBytes, Entry + 13)
+            Dim Allocated As Integer = BitConverter.ToUInt16(MediaBytes, Entry + 17)
+            Dim Used As Integer = BitConverter.ToUInt16(MediaBytes, Entry + 19)
+            Dim LastBytes As Integer = BitConverter.ToUInt16(MediaBytes, Entry + 21)
             If Entry = 1024 Then
                 ListBox2.Items.Add("    Volume: " & EntryName)
             ElseIf EntryName = "BLOCKS LEFT" Then
@@ -165,7 +165,7 @@ Partial Public Class Form1
                 Exit For
             ElseIf EntryName <> "DIRECTORY" Then
                 ' Attribute bit 2 marks a deleted file.
-                Dim Deleted As Boolean = (stuff(Entry + 12) And 4) <> 0
+                Dim Deleted As Boolean = (MediaBytes(Entry + 12) And 4) <> 0
                 ' BOOT holds block 0, which the converter counts apart from the files.
                 If Not Deleted And EntryName <> "BOOT" Then BlocksUsed += Allocated
                 If Not Deleted And BasicStart = 0 And EntryName.StartsWith("SMARTBASIC") Then BasicStart = StartAt

@@ -19,7 +19,7 @@ Partial Public Class Form1
     Public LDrive3 As String = ""
     Public LDrive4 As String = ""
 
-    Public stuff4(24) As Byte
+    Public SavedHeaders(24) As Byte
     ''' <summary>
     ''' The bound is the last index, so this holds 1474561 zero bytes, one more than 1474560.
     ''' </summary>
@@ -50,9 +50,9 @@ Partial Public Class Form1
     Public FileSource As String = ""
     Public FileDest As String = ""
     Public LoadD As Integer
-    Public stuff() As Byte
-    Public stuff2() As Byte
-    Public stuff3() As Byte
+    Public MediaBytes() As Byte
+    Public StoredBytes() As Byte
+    Public StagedBytes() As Byte
     Public StartBlock As Integer
     Public EditLength As Integer
     Public testcount As Integer
