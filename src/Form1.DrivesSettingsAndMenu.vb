@@ -275,10 +275,10 @@ Partial Public Class Form1
     Private Sub TextBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox8.Click
         If TextBox8.Text = "" Then Exit Sub 'disable if no media
 
-        ' The floppy boxes share Whole = 580 and differ only by their drive's row position plus
+        ' The floppy boxes share ClickX = 580 and differ only by their drive's row position plus
         ' 25.
-        Whole = 580
-        Whole2 = LDrive1Pos + 25
+        ClickX = 580
+        ClickY = LDrive1Pos + 25
         Call UnLoadDrives()
         TextBox2.Focus()
     End Sub
@@ -286,8 +286,8 @@ Partial Public Class Form1
     Private Sub TextBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox9.Click
         If TextBox9.Text = "" Then Exit Sub 'disable if no media
 
-        Whole = 580
-        Whole2 = LDrive2Pos + 25
+        ClickX = 580
+        ClickY = LDrive2Pos + 25
         Call UnLoadDrives()
         TextBox2.Focus()
     End Sub
@@ -295,8 +295,8 @@ Partial Public Class Form1
     Private Sub TextBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox10.Click
         If TextBox10.Text = "" Then Exit Sub 'disable if no media
 
-        Whole = 580
-        Whole2 = LDrive3Pos + 25
+        ClickX = 580
+        ClickY = LDrive3Pos + 25
         Call UnLoadDrives()
         TextBox2.Focus()
     End Sub
@@ -304,16 +304,16 @@ Partial Public Class Form1
     Private Sub TextBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox11.Click
         If TextBox11.Text = "" Then Exit Sub 'disable if no media
 
-        Whole = 580
-        Whole2 = LDrive4Pos + 25
+        ClickX = 580
+        ClickY = LDrive4Pos + 25
         Call UnLoadDrives()
         TextBox2.Focus()
     End Sub
     Private Sub TextBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4.Click
         If TextBox4.Text = "" Then Exit Sub 'disable if no media
 
-        Whole = 220
-        Whole2 = 220
+        ClickX = 220
+        ClickY = 220
         Call UnLoadDrives()
         TextBox2.Focus()
     End Sub
@@ -321,8 +321,8 @@ Partial Public Class Form1
     Private Sub TextBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox5.Click
         If TextBox5.Text = "" Then Exit Sub 'disable if no media
 
-        Whole = 330
-        Whole2 = 180
+        ClickX = 330
+        ClickY = 180
         Call UnLoadDrives()
         TextBox2.Focus()
     End Sub
@@ -330,16 +330,16 @@ Partial Public Class Form1
     Private Sub TextBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox6.Click
         If TextBox6.Text = "" Then Exit Sub 'disable if no media
 
-        Whole = 800
-        Whole2 = 100
+        ClickX = 800
+        ClickY = 100
         Call UnLoadDrives()
         TextBox2.Focus()
     End Sub
     Private Sub TextBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox7.Click
         If TextBox7.Text = "" Then Exit Sub 'disable if no media
 
-        Whole = 800
-        Whole2 = 180
+        ClickX = 800
+        ClickY = 180
         Call UnLoadDrives()
         TextBox2.Focus()
     End Sub
@@ -422,13 +422,13 @@ Partial Public Class Form1
         If Not TextBox2.Text = Nothing And Val(TextBox2.Text) < 256 Then
             ApplyLastEdit()
         End If
-        ' Whole is the cell across a row (0 to 21) and Whole2 is the row; a 22nd step wraps to the
+        ' ClickX is the cell across a row (0 to 21) and ClickY is the row; a 22nd step wraps to the
         ' start of the next row.
-        Whole += 1
-        If Whole > 21 Then Whole = 0 : Whole2 += 1
+        ClickX += 1
+        If ClickX > 21 Then ClickX = 0 : ClickY += 1
         ' Past row 47 the handler returns before CalcPosition, so the cursor is not moved on
         ' screen.
-        If Whole2 > 47 Then Exit Sub
+        If ClickY > 47 Then Exit Sub
         ' A cursor inside the ASCII pane (x 630 to 779, y 20 to 666) goes to AsciiEdit. This check
         ' comes before the row 47 limit, so that limit does not apply there.
         If CursorX > 629 And CursorX < 780 And CursorY > 19 And CursorY < 667 Then
@@ -436,7 +436,7 @@ Partial Public Class Form1
             Exit Sub
         End If
         ' The hex pane's last row ends after cell 11.
-        If Whole2 = 47 And Whole > 11 Then Exit Sub
+        If ClickY = 47 And ClickX > 11 Then Exit Sub
 
         CalcPosition()
     End Sub
@@ -444,10 +444,10 @@ Partial Public Class Form1
     Private Sub TextBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
         If e.KeyValue <> 13 Then Exit Sub 'Enter key
         ApplyLastAsciiEdit()
-        Whole += 1
+        ClickX += 1
         ' Same wrapping as the hex pane, but with no row 47 cell limit.
-        If Whole > 21 Then Whole = 0 : Whole2 += 1
-        If Whole2 > 47 Then Exit Sub
+        If ClickX > 21 Then ClickX = 0 : ClickY += 1
+        If ClickY > 47 Then Exit Sub
         CalcPosition()
 
     End Sub

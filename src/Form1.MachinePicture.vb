@@ -33,8 +33,8 @@ Partial Public Class Form1
     'PicXStart: 377 = drive width, 1 -> 488 Calc other DDP's
     Public MyAppPath As String
     Public PicXStart As Integer
-    Public Whole As Integer
-    Public Whole2 As Integer
+    Public ClickX As Integer
+    Public ClickY As Integer
     Public LDrive1Pos
     Public LDrive2Pos
     Public LDrive3Pos
@@ -355,8 +355,8 @@ Partial Public Class Form1
         ' MousePosition is in screen coordinates. Every rectangle in UnLoadDrives is in the space
         ' left after subtracting the form location and the fixed 139 and 65, so changing either
         ' offset moves all of them. Int drops any fraction.
-        Whole = Int(MousePosition.X - Me.Location.X - 139)
-        Whole2 = Int(MousePosition.Y - Me.Location.Y - 65)
+        ClickX = Int(MousePosition.X - Me.Location.X - 139)
+        ClickY = Int(MousePosition.Y - Me.Location.Y - 65)
         UnLoadDrives()
 
     End Sub
@@ -372,80 +372,80 @@ Partial Public Class Form1
         Process = System.Diagnostics.Process.Start(Info)
     End Sub
     ''' <summary>
-    ''' Hit tests on Whole and Whole2 as set by Form1_Click. The eject tests are separate Ifs, each
+    ''' Hit tests on ClickX and ClickY as set by Form1_Click. The eject tests are separate Ifs, each
     ''' acting only on a loaded drive.
     ''' </summary>
     Sub UnLoadDrives()
 
         ' This area does not exit, so the later tests still run for the same click.
-        If Whole > 416 And Whole < 553 And Whole2 > 159 And Whole2 < 213 Then
+        If ClickX > 416 And ClickX < 553 And ClickY > 159 And ClickY < 213 Then
             'Probably a good idea to release tape bar here checked on both sides
             ClearEvtenoOut()
             UpdateDriveLabels()
             Invalidate()
         End If
         ' Exit Sub skips the eject and printer tests; none of their areas overlap this one.
-        If Whole > 207 And Whole < 496 And Whole2 > 64 And Whole2 < 130 Then
+        If ClickX > 207 And ClickX < 496 And ClickY > 64 And ClickY < 130 Then
             'In area of the keyboard
             Displaykeyboard()
             Exit Sub
         End If
         'Unload
-        If DDP1 <> "" And Whole > 214 And Whole < 300 And Whole2 > 165 And Whole2 < 296 Then
+        If DDP1 <> "" And ClickX > 214 And ClickX < 300 And ClickY > 165 And ClickY < 296 Then
             DDP1 = ""
             TextBox4.Text = ""
             Invalidate()
             GetFileList()
         End If
-        If DDP2 <> "" And Whole > 325 And Whole < 398 And Whole2 > 165 And Whole2 < 296 Then
+        If DDP2 <> "" And ClickX > 325 And ClickX < 398 And ClickY > 165 And ClickY < 296 Then
             DDP2 = ""
             TextBox5.Text = ""
             Invalidate()
             GetFileList()
         End If
-        If DDP3 <> "" And Whole > 728 And Whole < 831 And Whole2 > 89 And Whole2 < 151 Then
+        If DDP3 <> "" And ClickX > 728 And ClickX < 831 And ClickY > 89 And ClickY < 151 Then
             DDP3 = ""
             TextBox6.Text = ""
             Invalidate()
             GetFileList()
         End If
-        If DDP4 <> "" And Whole > 728 And Whole < 831 And Whole2 > 163 And Whole2 < 226 Then
+        If DDP4 <> "" And ClickX > 728 And ClickX < 831 And ClickY > 163 And ClickY < 226 Then
             DDP4 = ""
             TextBox7.Text = ""
             Invalidate()
             GetFileList()
         End If
         'Different drives on RHS
-        If LDrive1 <> "" And Whole > 570 And Whole < 711 And Whole2 > LDrive1Pos + 23 And Whole2 < LDrive1Pos + 64 Then 'Changed to drives 2 -> Three
+        If LDrive1 <> "" And ClickX > 570 And ClickX < 711 And ClickY > LDrive1Pos + 23 And ClickY < LDrive1Pos + 64 Then 'Changed to drives 2 -> Three
             LDrive1 = ""
             TextBox8.Text = ""
             Invalidate()
             GetFileList()
         End If
-        If LDrive2 <> "" And Whole > 570 And Whole < 711 And Whole2 > LDrive2Pos + 23 And Whole2 < LDrive2Pos + 64 Then 'Changed to drives 2 -> Three
+        If LDrive2 <> "" And ClickX > 570 And ClickX < 711 And ClickY > LDrive2Pos + 23 And ClickY < LDrive2Pos + 64 Then 'Changed to drives 2 -> Three
             LDrive2 = ""
             TextBox9.Text = ""
             Invalidate()
             GetFileList()
         End If
-        If LDrive3 <> "" And Whole > 570 And Whole < 711 And Whole2 > LDrive3Pos + 23 And Whole2 < LDrive3Pos + 64 Then 'Changed to drives 2 -> Three
+        If LDrive3 <> "" And ClickX > 570 And ClickX < 711 And ClickY > LDrive3Pos + 23 And ClickY < LDrive3Pos + 64 Then 'Changed to drives 2 -> Three
             LDrive3 = ""
             TextBox10.Text = ""
             Invalidate()
             GetFileList()
         End If
-        If LDrive4 <> "" And Whole > 570 And Whole < 711 And Whole2 > LDrive4Pos + 23 And Whole2 < LDrive4Pos + 64 Then 'Changed to drives 2 -> Three
+        If LDrive4 <> "" And ClickX > 570 And ClickX < 711 And ClickY > LDrive4Pos + 23 And ClickY < LDrive4Pos + 64 Then 'Changed to drives 2 -> Three
             LDrive4 = ""
             TextBox11.Text = ""
             Invalidate()
             GetFileList()
         End If
         'Open up File Manager box for printer
-        If RadioButton8.Checked = True And Back = 1 And Whole > -49 And Whole < 181 And Whole2 > 118 And Whole2 < 232 Then
+        If RadioButton8.Checked = True And Back = 1 And ClickX > -49 And ClickX < 181 And ClickY > 118 And ClickY < 232 Then
             Process.Start(MyAppPath & "\Printer\")
 
 
-        ElseIf RadioButton8.Checked = True And Back = 0 And Whole > -49 And Whole < 181 And Whole2 > -13 And Whole2 < 100 Then
+        ElseIf RadioButton8.Checked = True And Back = 0 And ClickX > -49 And ClickX < 181 And ClickY > -13 And ClickY < 100 Then
             Process.Start(MyAppPath & "\Printer\")
 
         End If

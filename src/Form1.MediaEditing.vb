@@ -247,8 +247,8 @@ MakeVisible:
         ' wide and 14 pixels tall.
         CursorX = (Cursor.Position.X - Left) - 139
         CursorY = (Cursor.Position.Y - Top) - 65
-        Whole = Int(CursorX / 28)
-        Whole2 = Int(CursorY / 14)
+        ClickX = Int(CursorX / 28)
+        ClickY = Int(CursorY / 14)
         ' Clicks in the ASCII column are not handled as byte cells.
         If CursorX > 629 And CursorX < 780 And CursorY > 19 And CursorY < 667 Then Exit Sub
         CalcPosition()
@@ -271,20 +271,20 @@ MakeVisible:
     End Sub
     Public Sub CalcPosition()
 
-        If Whole < 0 Or Whole > 21 Then Exit Sub
-        If Whole2 < 1 Or Whole2 > 47 Then Exit Sub
+        If ClickX < 0 Or ClickX > 21 Then Exit Sub
+        If ClickY < 1 Or ClickY > 47 Then Exit Sub
         ' 1024 = 46 * 22 + 12, so the 47th row of a block holds only 12 bytes (columns 0 to 11).
-        If Whole2 = 47 And Whole > 11 Then Exit Sub
+        If ClickY = 47 And ClickX > 11 Then Exit Sub
         ' Row 0 is the header, so data rows start at 1. For example, row 2, column 3 is StartBlock
         ' + 25.
-        BlockByte = Whole + StartBlock + ((Whole2 - 1) * 22)
+        BlockByte = ClickX + StartBlock + ((ClickY - 1) * 22)
         Block = MediaBytes(BlockByte)
         Do Until Len(Block) >= 3
             Block = "0" & Block
         Loop
         TextBox2.Text = Block
-        TextBox2.Left = ((Whole * 28)) + 134
-        TextBox2.Top = (Whole2 * 14) + 35
+        TextBox2.Left = ((ClickX * 28)) + 134
+        TextBox2.Top = (ClickY * 14) + 35
         TextBox2.Focus()
         TextBox2.SelectionStart = 0
         TextBox2.SelectionLength = 4
@@ -297,9 +297,9 @@ MakeVisible:
         MediaBytes(BlockByte) = (Asc(TextBox1.Text))
     End Sub
     Public Sub ApplyLastEdit()
-        If Whole < 0 Or Whole > 21 Then Exit Sub
-        If Whole2 < 1 Or Whole2 > 47 Then Exit Sub
-        If Whole2 = 47 And Whole > 11 Then Exit Sub
+        If ClickX < 0 Or ClickX > 21 Then Exit Sub
+        If ClickY < 1 Or ClickY > 47 Then Exit Sub
+        If ClickY = 47 And ClickX > 11 Then Exit Sub
         ' A byte can hold only 0 to 255, so larger entries are ignored.
         If Val(TextBox2.Text) > 255 Then Exit Sub
         If MediaBytes(BlockByte) <> Val(TextBox2.Text) Then
@@ -310,14 +310,14 @@ MakeVisible:
         ' Each text row is 132 characters: 9 spaces, a 7-digit offset, 3 spaces, 22 * 4 for the
         ' bytes, 2 spaces, 22 ASCII characters and a line feed. A byte's ASCII character sits 90
         ' characters after its decimal value (88 + 2).
-        RichTextBox3.SelectionStart = Whole * 4 + 151 + ((Whole2 - 1) * 132)
+        RichTextBox3.SelectionStart = ClickX * 4 + 151 + ((ClickY - 1) * 132)
         RichTextBox3.SelectionLength = 3
         FixAscii = MediaBytes(BlockByte)
         Do Until Len(FixAscii) >= 3
             FixAscii = "0" & FixAscii
         Loop
         RichTextBox3.SelectedText = FixAscii
-        RichTextBox3.SelectionStart = Whole + 151 + ((Whole2 - 1) * 132) + 90
+        RichTextBox3.SelectionStart = ClickX + 151 + ((ClickY - 1) * 132) + 90
         RichTextBox3.SelectionLength = 1
         BlockAscii = FixAscii
         If BlockAscii < 32 Or BlockAscii > 126 Then BlockAscii = 45

@@ -140,7 +140,7 @@ Public Class DriveTests
                 Assert.Contains("GAME", Listed(Main))
                 Assert.DoesNotContain("DATA", Listed(Main))
                 ' The eject area ejects every drive.
-                Main.Whole = 450 : Main.Whole2 = 180
+                Main.ClickX = 450 : Main.ClickY = 180
                 Main.UnLoadDrives()
                 Assert.Equal("", Main.DDP1)
                 Assert.Contains("DATA", Listed(Main))

@@ -57,7 +57,7 @@ Public Class MediaTests
                 Main.ListBox2.SelectedIndex = 0
                 Assert.True(Main.RichTextBox3.Visible)
                 ' Row 24, column 6 is byte 512, the first of sector 1, which a disk stores at 2560.
-                Main.Whole = 6 : Main.Whole2 = 24
+                Main.ClickX = 6 : Main.ClickY = 24
                 Main.CalcPosition()
                 Main.TextBox2.Text = "77"
                 Main.ApplyLastEdit()
