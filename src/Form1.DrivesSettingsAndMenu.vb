@@ -347,7 +347,7 @@ Partial Public Class Form1
     Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
         TextBox2.Left = 0 'remove text boxes to make editing faster
         TextBox2.Top = 0
-        testcount2 = 0
+        RowByte = 0
         BinCount = 0
         'increase block for series scan
         StartBlock += 8 * 640 'add 8 lines
@@ -358,7 +358,7 @@ Partial Public Class Form1
             StartBlock -= 8 * 640 ' remove
             Exit Sub
         End If
-        testcount = StartBlock
+        DrawByte = StartBlock
         Call BinaryShow()
         UpdateBlock()
         ReadDiskContents()
@@ -368,7 +368,7 @@ Partial Public Class Form1
     Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         TextBox2.Left = 0 'remove text boxes to make editing faster
         TextBox2.Top = 0
-        testcount2 = 0
+        RowByte = 0
         BinCount = 0
         'decrease block for series scan
         StartBlock = StartBlock - (8 * 640) 'remove 8 lines
@@ -379,7 +379,7 @@ Partial Public Class Form1
             StartBlock = 0
             Exit Sub
         End If
-        testcount = StartBlock
+        DrawByte = StartBlock
         Call BinaryShow()
         UpdateBlock()
         ReadDiskContents()
@@ -389,7 +389,7 @@ Partial Public Class Form1
         If Val(TextBox16.Text) < 0 Then Exit Sub
         TextBox2.Left = 0  'remove text boxes to make editing faster
         TextBox2.Top = 0
-        testcount2 = 0
+        RowByte = 0
         BinCount = 0
         'move to specific block
         Try
@@ -407,7 +407,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        testcount = StartBlock
+        DrawByte = StartBlock
         Call BinaryShow()
 
         UpdateBlock()
@@ -707,7 +707,7 @@ Partial Public Class Form1
         If Val(TextBox21.Text) < 0 Then Exit Sub
         TextBox2.Left = 0  'remove text boxes to make editing faster
         TextBox2.Top = 0
-        testcount2 = 0
+        RowByte = 0
         BinCount = 0
         'move to specific block; past the end it is held at EditLength, which the check refuses
         StartBlock = CInt(Math.Min(Val(TextBox21.Text) * 1024, EditLength))
@@ -717,7 +717,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        testcount = StartBlock
+        DrawByte = StartBlock
         Call BinaryShow()
 
         UpdateBlock()

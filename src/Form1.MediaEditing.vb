@@ -98,35 +98,35 @@ CantSave:
 
         On Error GoTo MakeVisible
         Do
-            Block = testcount
-            If testcount > StartBlock + 1024 - 1 Then Exit Do
+            Block = DrawByte
+            If DrawByte > StartBlock + 1024 - 1 Then Exit Do
             Do Until Len(Block) >= 7
                 Block = "0" & Block
             Loop
             RichTextBox3.AppendText("         " & Block & "   ")
             Do
-                Fix = MediaBytes(testcount)
+                Fix = MediaBytes(DrawByte)
                 Do Until Len(Fix) >= 3
                     Fix = "0" & Fix
                 Loop
                 ' This guard never fires before the check below ends the row, so a short final row
                 ' is not padded.
-                If testcount > StartBlock + 1024 - 1 Then
+                If DrawByte > StartBlock + 1024 - 1 Then
                     RichTextBox3.AppendText("    ")
                 Else
                     RichTextBox3.AppendText(Fix & " ")
 
                 End If
-                ' testcount2 counts 0 to 21 within the row, so 21 marks the 22nd byte.
-                If testcount2 = 21 Then
-                    testcount2 = 0
+                ' RowByte counts 0 to 21 within the row, so 21 marks the 22nd byte.
+                If RowByte = 21 Then
+                    RowByte = 0
                     GetASCII()
                     RichTextBox3.AppendText(vbLf)
-                    testcount += 1
+                    DrawByte += 1
                     Exit Do
                 End If
-                testcount += 1
-                testcount2 += 1
+                DrawByte += 1
+                RowByte += 1
             Loop
         Loop
 MakeVisible:
@@ -137,18 +137,18 @@ MakeVisible:
         RichTextBox3.Text = RichTextBox3.Text & "  "
         ' Goes back to the first byte of the row just drawn and prints it and the 21 bytes after
         ' it.
-        testcount2 = testcount - 21
+        RowByte = DrawByte - 21
         Do
-            If testcount2 > StartBlock + 1024 - 1 Then Exit Sub
-            FixAscii = MediaBytes(testcount2)
+            If RowByte > StartBlock + 1024 - 1 Then Exit Sub
+            FixAscii = MediaBytes(RowByte)
             ' Bytes outside printable ASCII are shown as '-' so the column stays aligned.
             If FixAscii < 32 Or FixAscii > 126 Then FixAscii = 45
             RichTextBox3.AppendText(Chr(FixAscii))
-            If testcount2 >= testcount Then Exit Do
-            testcount2 += 1
+            If RowByte >= DrawByte Then Exit Do
+            RowByte += 1
         Loop
         ' ReadDiskContents relies on this reset to begin the next row at column 0.
-        testcount2 = 0
+        RowByte = 0
     End Sub
 
     Private Sub BinaryShow()
@@ -197,7 +197,7 @@ MakeVisible:
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         TextBox2.Left = 0
         TextBox2.Top = 0
-        testcount2 = 0
+        RowByte = 0
         BinCount = 0
         StartBlock += 1024
         ' EditLength is the file size, so a block may start only before the last byte.
@@ -206,7 +206,7 @@ MakeVisible:
             StartBlock = StartBlock - 1024
             Exit Sub
         End If
-        testcount = StartBlock
+        DrawByte = StartBlock
         BinaryShow()
         UpdateBlock()
         ReadDiskContents()
@@ -215,12 +215,12 @@ MakeVisible:
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         TextBox2.Left = 0
         TextBox2.Top = 0
-        testcount2 = 0
+        RowByte = 0
         BinCount = 0
         StartBlock -= 1024
         ' Clamps at the first block and returns without redrawing.
         If StartBlock < 0 Then StartBlock = 0 : Exit Sub
-        testcount = StartBlock
+        DrawByte = StartBlock
         BinaryShow()
         UpdateBlock()
         ReadDiskContents()
@@ -426,8 +426,8 @@ EndHere1:
         If Mid(ListBox2.SelectedItem, 1, 12) <> "    Volume: " And Mid(ListBox2.SelectedItem, 1, 12) <> "     No File" And Mid(ListBox2.SelectedItem, 1, 12) <> "CP/M File Sy" Then ExportFile() : Exit Sub
 
 
-        testcount = 0
-        testcount2 = 0
+        DrawByte = 0
+        RowByte = 0
         BinCount = 0
         StartBlock = 0
         TextBox2.Visible = True

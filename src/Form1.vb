@@ -55,8 +55,8 @@ Partial Public Class Form1
     Public StagedBytes() As Byte
     Public StartBlock As Integer
     Public EditLength As Integer
-    Public testcount As Integer
-    Public testcount2 As Integer
+    Public DrawByte As Integer
+    Public RowByte As Integer
     Public Block As String = ""
     Public FixAscii As String = ""
     Public BlockAscii As Integer
