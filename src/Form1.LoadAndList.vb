@@ -276,15 +276,15 @@ Partial Public Class Form1
         ' 1, or the GoTo loops never reach their end positions.
         Dim SpeedDelay As Integer = TrackBar11.Value
         PW = 67 : PH = 78
-        Dim puzzleSize As New Point(PW, PH)
-        PictureBox7.Size = puzzleSize : PictureBox3.Size = puzzleSize
+        Dim PictureSize As New Point(PW, PH)
+        PictureBox7.Size = PictureSize : PictureBox3.Size = PictureSize
         MoveX = 429 : MoveY = 15
         Move2X = 437 : Move2Y = 315
 NextMoveCart:
         MoveX = MoveX + SpeedDelay
         Move2X = Move2X + SpeedDelay
-        Dim puzzleLoc As New Point(MoveX, MoveY)
-        PictureBox7.Location = puzzleLoc
+        Dim PictureLoc As New Point(MoveX, MoveY)
+        PictureBox7.Location = PictureLoc
         PictureBox7.Refresh()
         If MoveX < PicXStart + 258 Then GoTo NextMoveCart
 NextMoveCart2:
@@ -296,11 +296,11 @@ NextMoveCart2:
             PictureBox3.Visible = True
             CartSpeed = 1
         End If
-        puzzleLoc = New Point(MoveX, MoveY)
-        Dim puzzleLoc2 = New Point(Move2X, Move2Y)
-        PictureBox7.Location = puzzleLoc
+        PictureLoc = New Point(MoveX, MoveY)
+        Dim PictureLoc2 = New Point(Move2X, Move2Y)
+        PictureBox7.Location = PictureLoc
         PictureBox7.Refresh()
-        PictureBox3.Location = puzzleLoc2
+        PictureBox3.Location = PictureLoc2
         PictureBox3.Refresh()
         ' Worked example with SpeedDelay 5: MoveY runs 15 → -195 in 42 steps, and the second
         ' picture rises from 315 to 105. The next loop then lowers it to 150 in 9 steps while its
@@ -309,10 +309,10 @@ NextMoveCart2:
 NextMoveCart3:
         Move2Y = Move2Y + SpeedDelay
         PH = PH - SpeedDelay
-        puzzleSize = New Point(PW, PH)
-        puzzleLoc2 = New Point(Move2X, Move2Y)
-        PictureBox3.Location = puzzleLoc2
-        PictureBox3.Size = puzzleSize
+        PictureSize = New Point(PW, PH)
+        PictureLoc2 = New Point(Move2X, Move2Y)
+        PictureBox3.Location = PictureLoc2
+        PictureBox3.Size = PictureSize
         PictureBox3.Refresh()
         If Move2Y < 150 Then GoTo NextMoveCart3
         Call EnableBootButton()
@@ -329,8 +329,8 @@ NextMoveCart3:
         Dim CartSpeed As Integer = 0
         Dim SpeedDelay As Integer = TrackBar11.Value
         PW = 92 : PH = 57
-        Dim puzzleSize As New Point(PW, PH)
-        PictureBox7.Size = puzzleSize : PictureBox3.Size = puzzleSize
+        Dim PictureSize As New Point(PW, PH)
+        PictureBox7.Size = PictureSize : PictureBox3.Size = PictureSize
         MoveX = 429 : MoveY = 15
         Move2X = 437 : Move2Y = 315
 NextMoveCart2:
@@ -340,11 +340,11 @@ NextMoveCart2:
             PictureBox3.Visible = True
             CartSpeed = 1
         End If
-        Dim puzzleLoc = New Point(MoveX, MoveY)
-        Dim puzzleLoc2 = New Point(Move2X, Move2Y)
-        PictureBox7.Location = puzzleLoc
+        Dim PictureLoc = New Point(MoveX, MoveY)
+        Dim PictureLoc2 = New Point(Move2X, Move2Y)
+        PictureBox7.Location = PictureLoc
         PictureBox7.Refresh()
-        PictureBox3.Location = puzzleLoc2
+        PictureBox3.Location = PictureLoc2
         PictureBox3.Refresh()
         ' Each loop stops on the first step that reaches or passes its target. The end point can
         ' therefore overshoot DriveDestX or DriveDestY by up to SpeedDelay - 1 pixels.
@@ -353,9 +353,9 @@ NextMoveCart2:
 NextMoveCart3:
         MoveX = MoveX + SpeedDelay
         Move2X = Move2X + SpeedDelay
-        puzzleLoc = New Point(MoveX, MoveY)
-        puzzleLoc2 = New Point(Move2X, Move2Y)
-        PictureBox3.Location = puzzleLoc2
+        PictureLoc = New Point(MoveX, MoveY)
+        PictureLoc2 = New Point(Move2X, Move2Y)
+        PictureBox3.Location = PictureLoc2
         PictureBox3.Refresh()
         If MoveX < DriveDestX Then GoTo NextMoveCart3
         PictureBox3.Visible = False
@@ -365,9 +365,9 @@ NextMoveCart3:
 FixX:
         MoveX = MoveX - SpeedDelay
         Move2X = Move2X - SpeedDelay
-        puzzleLoc = New Point(MoveX, MoveY)
-        puzzleLoc2 = New Point(Move2X, Move2Y)
-        PictureBox3.Location = puzzleLoc2
+        PictureLoc = New Point(MoveX, MoveY)
+        PictureLoc2 = New Point(Move2X, Move2Y)
+        PictureBox3.Location = PictureLoc2
         PictureBox3.Refresh()
         If MoveX > DriveDestX Then GoTo FixX
         PictureBox3.Visible = False
@@ -387,17 +387,17 @@ FixX:
         Else
             PW = 110 : PH = 106
         End If
-        Dim puzzleSize As New Point(PW, PH)
-        PictureBox7.Size = puzzleSize : PictureBox3.Size = puzzleSize
+        Dim PictureSize As New Point(PW, PH)
+        PictureBox7.Size = PictureSize : PictureBox3.Size = PictureSize
         MoveX = 429 : MoveY = 15
         Move2X = 437 : Move2Y = 315
         Call HideLabels()
 NextMoveFloppy:
         MoveX = MoveX + SpeedDelay
         Move2X = Move2X + SpeedDelay
-        Dim puzzleLoc = New Point(MoveX, MoveY)
-        Dim puzzleLoc2 = New Point(Move2X, Move2Y)
-        PictureBox7.Location = puzzleLoc
+        Dim PictureLoc = New Point(MoveX, MoveY)
+        Dim PictureLoc2 = New Point(Move2X, Move2Y)
+        PictureBox7.Location = PictureLoc
         PictureBox7.Refresh()
         If MoveX < DriveDestX Then GoTo NextMoveFloppy
         PictureBox7.Visible = False : PictureBox7.Enabled = False
@@ -409,11 +409,11 @@ NextMoveFloppy2:
             PictureBox3.Visible = True
             FloppySpeed = 1
         End If
-        puzzleLoc = New Point(MoveX, MoveY)
-        puzzleLoc2 = New Point(Move2X, Move2Y)
-        PictureBox7.Location = puzzleLoc
+        PictureLoc = New Point(MoveX, MoveY)
+        PictureLoc2 = New Point(Move2X, Move2Y)
+        PictureBox7.Location = PictureLoc
         PictureBox7.Refresh()
-        PictureBox3.Location = puzzleLoc2
+        PictureBox3.Location = PictureLoc2
         PictureBox3.Refresh()
         If MoveY > DriveDestY Then GoTo NextMoveFloppy2
         If MoveX >= DriveDestX Then GoTo NextMoveFloppy3
