@@ -44,8 +44,8 @@ Public Class BoxMediaConverter
         Label69.Text = Form1.NameOnly
         ' Size is in kilobytes, rounded by CInt, so 163840 bytes gives 160.
         Form1.OldSize = CInt(FileLen(Form1.RomPath & Form1.NameOnly) / 1024)
-        If Form1.MediaKind = 1 Then Label90.Text = "DDP - " & CStr(Form1.OldSize) & "k"
-        If Form1.MediaKind = 2 Then Label90.Text = "Disk - " & CStr(Form1.OldSize) & "k"
+        If Form1.MediaKind = 1 Then Label90.Text = "DDP - " & Form1.OldSize & "k"
+        If Form1.MediaKind = 2 Then Label90.Text = "Disk - " & Form1.OldSize & "k"
 
         Form1.PictureBox7.Visible = False
         Form1.ComboBox1.Visible = False
@@ -112,7 +112,7 @@ SkipEOS:
                 End If
                 GroupBox3.Text = "Options"
                 CheckBox31.Checked = True
-                Label4.Text = CStr(temp(1095)) & " blocks"
+                Label4.Text = temp(1095) & " blocks"
                 ' EOScheck keeps the directory size and stays 0 when the signature is not found.
                 Form1.EOScheck = temp(1095)
                 ' The minimum is the current size plus one, capped at 8, so the directory can only
@@ -147,20 +147,17 @@ SkipEOS:
 
         Dim temp(1650000) As Byte
         Dim outfile(1650000) As Byte
-        Dim i, blocks, j, blocksused, blocksleft, binary, EOScount As Integer
-        Dim ldrive, lpatch As Integer
-        Dim newtype, lname, s As String
+        Dim i, j, blocksleft, binary As Integer
+        Dim DrivePatchSkipped, FreeBlocksSkipped As Integer
+        Dim newtype, lname As String
 
-        EOScount = 0
-        ldrive = 0
-        lpatch = 0
+        DrivePatchSkipped = 0
+        FreeBlocksSkipped = 0
 
         ' Label91 stays empty until a target type is picked, since MediaConverter clears it.
         If Label91.Text = "" Then MsgBox("You didn't select a new type. Try again.") : GoTo RefreshList
 
-        Dim MediaCount As Integer = 0
-
-        MediaCount = 1650000
+        Dim MediaCount As Integer = 1650000
 
         Dim myStream As New FileStream(Form1.RomPath & Form1.NameOnly, FileMode.Open)
         myStream.Read(temp, 0, 1475560)
@@ -200,20 +197,20 @@ SkipOut:
 
         If CheckBox32.Checked = True Then
             If Form1.BasicStart = 0 Then
-                ' ldrive = 1 and lpatch = 1 mark skipped patches and choose the closing message.
-                ldrive = 1
+                ' Each flag set to 1 marks a skipped patch; together they choose the closing message.
+                DrivePatchSkipped = 1
                 GoTo SkipBasicPatch
             End If
             ' The patch byte sits at BasicStart*1024 + 16385. With BasicStart 3 it is at 19457.
             ' The version text is read from the 22 bytes at +834..+855 of the same block.
             Form1.PatchLocation = Form1.BasicStart * 1024 + 16385
-            Form1.DefaultDrive = CInt(outfile(Form1.PatchLocation))
-            Dim vdchk As String = ""
+            Form1.DefaultDrive = outfile(Form1.PatchLocation)
+            Dim VersionText As String = ""
             For i = Form1.BasicStart * 1024 + 834 To Form1.BasicStart * 1024 + 855
-                vdchk = vdchk & Chr(outfile(i))
+                VersionText = VersionText & Chr(outfile(i))
             Next
-            If vdchk <> "Coleco SmartBASIC V1.0" Then
-                ldrive = 1
+            If VersionText <> "Coleco SmartBASIC V1.0" Then
+                DrivePatchSkipped = 1
                 GoTo SkipBasicPatch
             End If
 
@@ -231,30 +228,30 @@ SkipBasicPatch:
             Dim movesize As Integer = CInt((NumericUpDown1.Value - outfile(1095)) * 1024)
             Dim StartLengths As Integer = outfile(1095) * 1024 + 1024
             System.Array.Copy(outfile, StartLengths, outfile, StartLengths + movesize, outfile.Length - movesize - StartLengths)
-            For kkk As Integer = StartLengths To StartLengths + movesize - 1
-                outfile(kkk) = 0
+            For GapByte As Integer = StartLengths To StartLengths + movesize - 1
+                outfile(GapByte) = 0
             Next
 
             ' Directory entries are 26 bytes apart, starting at 1089. An entry's first byte is
             ' moved up by the growth while at least one of the four byte groups at offsets 13 to
             ' 23 matches. The loop ends at the first entry where none match.
             Dim StartIDs As Integer = 1089
-            Dim idchk As Integer = 0
+            Dim Mismatches As Integer = 0
             Do
-                idchk = 0
+                Mismatches = 0
                 ' Running past 12000 jumps over the header updates below, leaving the directory
                 ' size bytes unchanged.
                 If StartIDs > 12000 Then
                     GoTo SkipDirSize
                 End If
-                If outfile(StartIDs + 13) <> 66 Or outfile(StartIDs + 14) <> 76 Or outfile(StartIDs + 15) <> 79 Then idchk = idchk + 1
-                If outfile(StartIDs + 16) <> 67 Or outfile(StartIDs + 17) <> 75 Or outfile(StartIDs + 18) <> 83 Then idchk = idchk + 1
-                If outfile(StartIDs + 19) <> 32 Or outfile(StartIDs + 20) <> 76 Or outfile(StartIDs + 21) <> 69 Then idchk = idchk + 1
-                If outfile(StartIDs + 22) <> 70 Or outfile(StartIDs + 23) <> 84 Then idchk = idchk + 1
-                If idchk < 4 Then
+                If outfile(StartIDs + 13) <> 66 Or outfile(StartIDs + 14) <> 76 Or outfile(StartIDs + 15) <> 79 Then Mismatches = Mismatches + 1
+                If outfile(StartIDs + 16) <> 67 Or outfile(StartIDs + 17) <> 75 Or outfile(StartIDs + 18) <> 83 Then Mismatches = Mismatches + 1
+                If outfile(StartIDs + 19) <> 32 Or outfile(StartIDs + 20) <> 76 Or outfile(StartIDs + 21) <> 69 Then Mismatches = Mismatches + 1
+                If outfile(StartIDs + 22) <> 70 Or outfile(StartIDs + 23) <> 84 Then Mismatches = Mismatches + 1
+                If Mismatches < 4 Then
                     outfile(StartIDs) = CByte(outfile(StartIDs) + NumericUpDown1.Value - outfile(1095))
                 End If
-                If idchk >= 4 Then Exit Do
+                If Mismatches >= 4 Then Exit Do
                 StartIDs = StartIDs + 26
             Loop
             ' Bytes 1093 and 1095 take the new size and 1115 takes size+1. Byte 1119 drops by the
@@ -268,25 +265,25 @@ SkipDirSize:
 
         If CheckBox31.Checked = True Then
             If Form1.BlocksLeft = 0 Then
-                lpatch = 1
+                FreeBlocksSkipped = 1
                 GoTo SkipBlocksLeft
             End If
             ' Free blocks equal capacity minus used blocks, directory blocks and one more. On a
             ' 160k disk with 50 used and a 2-block directory, that gives 107. The directory size
             ' is byte 1095, which an enlarged directory has already been given.
-            If RadioButton29.Checked = True Then blocksleft = CInt((256 - (Form1.BlocksUsed + outfile(1095) + 1)))
-            If RadioButton28.Checked = True Then blocksleft = CInt((160 - (Form1.BlocksUsed + outfile(1095) + 1)))
-            If RadioButton27.Checked = True Then blocksleft = CInt((320 - (Form1.BlocksUsed + outfile(1095) + 1)))
-            If RadioButton23.Checked = True Then blocksleft = CInt((720 - (Form1.BlocksUsed + outfile(1095) + 1)))
-            If RadioButton22.Checked = True Then blocksleft = CInt((1440 - (Form1.BlocksUsed + outfile(1095) + 1)))
+            If RadioButton29.Checked = True Then blocksleft = 256 - (Form1.BlocksUsed + outfile(1095) + 1)
+            If RadioButton28.Checked = True Then blocksleft = 160 - (Form1.BlocksUsed + outfile(1095) + 1)
+            If RadioButton27.Checked = True Then blocksleft = 320 - (Form1.BlocksUsed + outfile(1095) + 1)
+            If RadioButton23.Checked = True Then blocksleft = 720 - (Form1.BlocksUsed + outfile(1095) + 1)
+            If RadioButton22.Checked = True Then blocksleft = 1440 - (Form1.BlocksUsed + outfile(1095) + 1)
             If blocksleft < 0 Then blocksleft = 0
             ' The count is stored low byte first: 700 becomes 188 then 2, since 700 = 2*256 + 188.
             If blocksleft < 256 Then
                 outfile(Form1.BlocksLeftLocation) = CByte(blocksleft)
-                outfile(Form1.BlocksLeftLocation + 1) = CByte(0)
+                outfile(Form1.BlocksLeftLocation + 1) = 0
             Else
                 binary = blocksleft \ 256
-                j = CInt(blocksleft - (binary * 256))
+                j = blocksleft - (binary * 256)
                 outfile(Form1.BlocksLeftLocation) = CByte(j)
                 outfile(Form1.BlocksLeftLocation + 1) = CByte(binary)
             End If
@@ -370,10 +367,10 @@ SkipTemp:
 
         Me.Close()
 
-        If ldrive = 0 And lpatch = 0 Then MsgBox("The conversion is complete")
-        If ldrive = 0 And lpatch = 1 Then MsgBox("The conversion is complete but it did not appear to contain an EOS file system. The free blocks amount was not updated")
-        If ldrive = 1 And lpatch = 0 Then MsgBox("The conversion is complete but SmartBasic 1.0 was not recognized. The default drive patch was not applied.")
-        If ldrive = 1 And lpatch = 1 Then MsgBox("The conversion is complete but SmartBasic 1.0 and an EOS file system were not recognized. No patches were applied.")
+        If DrivePatchSkipped = 0 And FreeBlocksSkipped = 0 Then MsgBox("The conversion is complete")
+        If DrivePatchSkipped = 0 And FreeBlocksSkipped = 1 Then MsgBox("The conversion is complete but it did not appear to contain an EOS file system. The free blocks amount was not updated")
+        If DrivePatchSkipped = 1 And FreeBlocksSkipped = 0 Then MsgBox("The conversion is complete but SmartBasic 1.0 was not recognized. The default drive patch was not applied.")
+        If DrivePatchSkipped = 1 And FreeBlocksSkipped = 1 Then MsgBox("The conversion is complete but SmartBasic 1.0 and an EOS file system were not recognized. No patches were applied.")
 
 RefreshList:
         Form1.ScrollSkip = 1
