@@ -3,7 +3,7 @@ Public Class BoxSapshots
     Private Sub BoxSapshots_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
-        Dim MyYes As String
+        Dim Digit As String
         Dim EvtenoFile, filename As String
 
         ListBox1.Items.Clear()
@@ -12,16 +12,16 @@ Public Class BoxSapshots
         ' whose name begins with BootItem has snapshots of its own.
         For Each EvtenoFile In My.Computer.FileSystem.GetFiles(Form1.MyAppPath & "\Snapshots", Microsoft.VisualBasic.FileIO.SearchOption.SearchAllSubDirectories, Form1.BootItem & ".???.???")
             ' Only names whose three characters before the last four are digits are listed.
-            MyYes = Mid(EvtenoFile, Len(EvtenoFile) - 6, 1)
-            If Asc(MyYes) < 48 Or Asc(MyYes) > 57 Then
+            Digit = Mid(EvtenoFile, Len(EvtenoFile) - 6, 1)
+            If Asc(Digit) < 48 Or Asc(Digit) > 57 Then
                 Continue For
             End If
-            MyYes = Mid(EvtenoFile, Len(EvtenoFile) - 5, 1)
-            If Asc(MyYes) < 48 Or Asc(MyYes) > 57 Then
+            Digit = Mid(EvtenoFile, Len(EvtenoFile) - 5, 1)
+            If Asc(Digit) < 48 Or Asc(Digit) > 57 Then
                 Continue For
             End If
-            MyYes = Mid(EvtenoFile, Len(EvtenoFile) - 4, 1)
-            If Asc(MyYes) < 48 Or Asc(MyYes) > 57 Then
+            Digit = Mid(EvtenoFile, Len(EvtenoFile) - 4, 1)
+            If Asc(Digit) < 48 Or Asc(Digit) > 57 Then
                 Continue For
             End If
             filename = Form1.BootItem & Microsoft.VisualBasic.Right(EvtenoFile, 8)
