@@ -403,7 +403,7 @@ Partial Public Class Form1
         If StartBlock > (EditLength - 1) Then
             ' EditLength - 1 is the last valid address, so this tells the user the highest value
             ' to enter.
-            MsgBox("Error - The data ends at address " & CStr((EditLength - 1)))
+            MsgBox("Error - The data ends at address " & (EditLength - 1))
             Exit Sub
         End If
 
@@ -415,8 +415,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBox2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox2.KeyDown
-        ' KeyValue 13 is Enter; every other key is left to the text box.
-        If e.KeyValue <> 13 Then Exit Sub 'Enter key
+        ' Every key but Enter is left to the text box.
+        If e.KeyValue <> Keys.Enter Then Exit Sub
         ' Only values below 256 fit in one byte. An empty box writes nothing but still moves the
         ' cursor on.
         If Not TextBox2.Text = Nothing And Val(TextBox2.Text) < 256 Then
@@ -442,7 +442,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TextBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
-        If e.KeyValue <> 13 Then Exit Sub 'Enter key
+        If e.KeyValue <> Keys.Enter Then Exit Sub
         ApplyLastAsciiEdit()
         ClickX += 1
         ' Same wrapping as the hex pane, but with no row 47 cell limit.
@@ -480,24 +480,20 @@ Partial Public Class Form1
         Dim FileName As String = ""
         Dim i As Integer
         Dim FileTest As String
-        Dim m As String
-        Dim nextfile As String
 
         '=================== add smartbasic software
         For Each foundFile As String In My.Computer.FileSystem.GetFiles(MyAppPath & "\Patches\Smartbasic 1.0")
             ' GetFiles returns full paths, so a separator ("\" or "/") is found before i reaches 0.
-            nextfile = foundFile
-            m = nextfile
-            i = Len(m)
+            i = Len(foundFile)
             Do
                 ' Walks back from the last character to the last "\" or "/". For example,
                 ' "...\Smartbasic 1.0\PATCH.DSK" gives "PATCH.DSK".
-                FileTest = Mid$(m, i, 1)
+                FileTest = Mid$(foundFile, i, 1)
                 If FileTest Like "[\/]" Then
                     Exit Do
                 Else
                     ' Characters are prepended, so FileName must be emptied before the next file.
-                    FileName = CStr(FileTest) & FileName
+                    FileName = FileTest & FileName
                 End If
                 i = i - 1
             Loop
@@ -517,31 +513,31 @@ Partial Public Class Form1
     End Sub
 
     Private Sub TrackBar11_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar11.Scroll
-        Label4.Text = CStr(TrackBar11.Value)
+        Label4.Text = TrackBar11.Value
     End Sub
 
     Private Sub TrackBar5_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar5.Scroll
-        Label35.Text = CStr(TrackBar5.Value)
+        Label35.Text = TrackBar5.Value
     End Sub
 
     Private Sub TrackBar7_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar7.Scroll
-        Label43.Text = CStr(TrackBar7.Value)
+        Label43.Text = TrackBar7.Value
     End Sub
 
     Private Sub TrackBar6_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar6.Scroll
-        Label49.Text = CStr(TrackBar6.Value)
+        Label49.Text = TrackBar6.Value
     End Sub
 
     Private Sub TrackBar8_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar8.Scroll
-        Label50.Text = CStr(TrackBar8.Value)
+        Label50.Text = TrackBar8.Value
     End Sub
 
     Private Sub TrackBar9_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar9.Scroll
-        Label52.Text = CStr(TrackBar9.Value)
+        Label52.Text = TrackBar9.Value
     End Sub
 
     Private Sub TrackBar10_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar10.Scroll
-        Label55.Text = CStr(TrackBar10.Value)
+        Label55.Text = TrackBar10.Value
     End Sub
     Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         'settings file

@@ -375,7 +375,7 @@ ErrMsg:
 
             ' Numbers are padded to three digits, so 5 becomes "005" and 42 becomes "042". num
             ' starts at 0 and the first unused name is taken.
-            PrintNum = Val(num)
+            PrintNum = num
 
             If Len(PrintNum) = 1 Then PrintNum = "0" & PrintNum
 
@@ -409,17 +409,16 @@ ErrMsg:
 
         FileNoPath = ""
         Dim index As Integer
-        Dim charLtr, directory, FileName As String
+        Dim charLtr, FileName As String
 
         ' FileNoPath is built one character at a time from the end of the path back to the last
         ' "\" or "/", so it has to be empty before each file.
         For Each FileName In My.Computer.FileSystem.GetFiles(MyAppPath & "\Temp\")
 
-            directory = FileName
             index = Len(FileName)
             
             Do
-                charLtr = Mid(directory, index, 1)
+                charLtr = Mid(FileName, index, 1)
                 If charLtr Like "[\/]" Then Exit Do
                 FileNoPath = charLtr & FileNoPath
                 index = index - 1
@@ -443,7 +442,7 @@ ErrMsg:
         Dim ScreenNum As String
         Dim newFileName As String
         Do
-            ScreenNum = Val(CountShot)
+            ScreenNum = CountShot
 
             If Len(ScreenNum) = 1 Then ScreenNum = "0" & ScreenNum
 
@@ -465,22 +464,17 @@ ErrMsg:
     End Sub
     Sub CopySnapShot()
         Dim SnapshotBoot As String
-        Dim SNP, loadnum As String
-        loadnum = ""
-        ' loadnum is always empty here, so each BootItem has a single .STATE file, replaced on
-        ' every run.
-        SNP = BootItem & loadnum & ".SNP"
-
-        If System.IO.File.Exists(MyAppPath & "\Snapshots\" & BootItem & loadnum & ".STATE") = True Then IO.File.Delete(MyAppPath & "\Snapshots\" & BootItem & loadnum & ".STATE")
+        ' Each BootItem has a single .STATE file, replaced on every run.
+        If System.IO.File.Exists(MyAppPath & "\Snapshots\" & BootItem & ".STATE") = True Then IO.File.Delete(MyAppPath & "\Snapshots\" & BootItem & ".STATE")
         SnapshotBoot = MyAppPath & "\Temp\" & FileNoPath
-        System.IO.File.Copy(SnapshotBoot, MyAppPath & "\Snapshots\" & BootItem & loadnum & ".STATE")
+        System.IO.File.Copy(SnapshotBoot, MyAppPath & "\Snapshots\" & BootItem & ".STATE")
 
     End Sub
     Sub CopyUserSnapShot()
         Dim ScreenNum As String
         Dim newFileName As String
         Do
-            ScreenNum = Val(CountShot)
+            ScreenNum = CountShot
 
             If Len(ScreenNum) = 1 Then ScreenNum = "0" & ScreenNum
 

@@ -354,22 +354,21 @@ Partial Public Class Form1
     Private Sub Form1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
         ' MousePosition is in screen coordinates. Every rectangle in UnLoadDrives is in the space
         ' left after subtracting the form location and the fixed 139 and 65, so changing either
-        ' offset moves all of them. Int drops any fraction.
-        ClickX = Int(MousePosition.X - Me.Location.X - 139)
-        ClickY = Int(MousePosition.Y - Me.Location.Y - 65)
+        ' offset moves all of them.
+        ClickX = MousePosition.X - Me.Location.X - 139
+        ClickY = MousePosition.Y - Me.Location.Y - 65
         UnLoadDrives()
 
     End Sub
     Sub Displaykeyboard()
 
         Dim Info As New System.Diagnostics.ProcessStartInfo()
-        Dim Process As System.Diagnostics.Process
 
         Info.WorkingDirectory = MyAppPath
 
         Info.FileName = "keyboard.exe"
         Info.WindowStyle = ProcessWindowStyle.Normal
-        Process = System.Diagnostics.Process.Start(Info)
+        System.Diagnostics.Process.Start(Info)
     End Sub
     ''' <summary>
     ''' Hit tests on ClickX and ClickY as set by Form1_Click. The eject tests are separate Ifs, each

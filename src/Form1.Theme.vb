@@ -19,7 +19,7 @@ Partial Public Class Form1
         Dim myFil As StreamReader 'read to file
         ' For Theme = 3 this gives "Theme3.dat", which is opened from the "Evteno Pics" folder under
         ' MyAppPath.
-        Dim myTheme As String = "Theme" & CStr(Theme) & ".dat"
+        Dim myTheme As String = "Theme" & Theme & ".dat"
         ' If the file or folder is missing, the StreamReader constructor throws before any control
         ' is touched, so every colour stays as it was.
         myFil = New StreamReader(MyAppPath & "/Evteno Pics/" & myTheme)
@@ -881,8 +881,8 @@ Partial Public Class Form1
             Button28.ForeColor, Button28.BackColor, Button27.ForeColor, Button27.BackColor, _
             Button20.ForeColor, Button20.BackColor, Button19.ForeColor, Button19.BackColor, _
             TextBox4.ForeColor, TextBox4.BackColor, ListBox1.BackColor, ListBox1.ForeColor, Me.BackColor}
-        Dim myFil As New StreamWriter(MyAppPath & "/Evteno Pics/Theme" & CStr(Theme) & ".dat")
-        myFil.WriteLine("Theme" & CStr(Theme))
+        Dim myFil As New StreamWriter(MyAppPath & "/Evteno Pics/Theme" & Theme & ".dat")
+        myFil.WriteLine("Theme" & Theme)
         For Each Colour As Color In Colours
             myFil.WriteLine(Colour.R)
             myFil.WriteLine(Colour.G)
