@@ -271,30 +271,30 @@ Partial Public Class Form1
             Call LaunchEvteno()
             Exit Sub
         End If
-        Dim CartSpeed As Integer = 0
+        Dim SlotShown As Integer = 0
         ' Each animation step moves the pictures by this many pixels. The value must be at least
         ' 1, or the GoTo loops never reach their end positions.
-        Dim SpeedDelay As Integer = TrackBar11.Value
+        Dim StepSize As Integer = TrackBar11.Value
         PW = 67 : PH = 78
         Dim PictureSize As New Point(PW, PH)
         PictureBox7.Size = PictureSize : PictureBox3.Size = PictureSize
         MoveX = 429 : MoveY = 15
         Move2X = 437 : Move2Y = 315
 NextMoveCart:
-        MoveX = MoveX + SpeedDelay
-        Move2X = Move2X + SpeedDelay
+        MoveX = MoveX + StepSize
+        Move2X = Move2X + StepSize
         Dim PictureLoc As New Point(MoveX, MoveY)
         PictureBox7.Location = PictureLoc
         PictureBox7.Refresh()
         If MoveX < PicXStart + 258 Then GoTo NextMoveCart
 NextMoveCart2:
-        MoveY = MoveY - SpeedDelay
-        Move2Y = Move2Y - SpeedDelay
-        ' CartSpeed makes PictureBox3 appear only once, on the first step that reaches y 2 or
+        MoveY = MoveY - StepSize
+        Move2Y = Move2Y - StepSize
+        ' SlotShown makes PictureBox3 appear only once, on the first step that reaches y 2 or
         ' less.
-        If MoveY <= 2 And CartSpeed = 0 Then
+        If MoveY <= 2 And SlotShown = 0 Then
             PictureBox3.Visible = True
-            CartSpeed = 1
+            SlotShown = 1
         End If
         PictureLoc = New Point(MoveX, MoveY)
         Dim PictureLoc2 = New Point(Move2X, Move2Y)
@@ -302,13 +302,13 @@ NextMoveCart2:
         PictureBox7.Refresh()
         PictureBox3.Location = PictureLoc2
         PictureBox3.Refresh()
-        ' Worked example with SpeedDelay 5: MoveY runs 15 → -195 in 42 steps, and the second
+        ' Worked example with StepSize 5: MoveY runs 15 → -195 in 42 steps, and the second
         ' picture rises from 315 to 105. The next loop then lowers it to 150 in 9 steps while its
         ' height shrinks 78 → 33.
         If MoveY > -195 Then GoTo NextMoveCart2
 NextMoveCart3:
-        Move2Y = Move2Y + SpeedDelay
-        PH = PH - SpeedDelay
+        Move2Y = Move2Y + StepSize
+        PH = PH - StepSize
         PictureSize = New Point(PW, PH)
         PictureLoc2 = New Point(Move2X, Move2Y)
         PictureBox3.Location = PictureLoc2
@@ -326,19 +326,19 @@ NextMoveCart3:
             Me.Invalidate()
             Exit Sub
         End If
-        Dim CartSpeed As Integer = 0
-        Dim SpeedDelay As Integer = TrackBar11.Value
+        Dim SlotShown As Integer = 0
+        Dim StepSize As Integer = TrackBar11.Value
         PW = 92 : PH = 57
         Dim PictureSize As New Point(PW, PH)
         PictureBox7.Size = PictureSize : PictureBox3.Size = PictureSize
         MoveX = 429 : MoveY = 15
         Move2X = 437 : Move2Y = 315
 NextMoveCart2:
-        MoveY = MoveY - SpeedDelay
-        Move2Y = Move2Y - SpeedDelay
-        If MoveY < 1 And CartSpeed = 0 Then
+        MoveY = MoveY - StepSize
+        Move2Y = Move2Y - StepSize
+        If MoveY < 1 And SlotShown = 0 Then
             PictureBox3.Visible = True
-            CartSpeed = 1
+            SlotShown = 1
         End If
         Dim PictureLoc = New Point(MoveX, MoveY)
         Dim PictureLoc2 = New Point(Move2X, Move2Y)
@@ -347,12 +347,12 @@ NextMoveCart2:
         PictureBox3.Location = PictureLoc2
         PictureBox3.Refresh()
         ' Each loop stops on the first step that reaches or passes its target. The end point can
-        ' therefore overshoot DriveDestX or DriveDestY by up to SpeedDelay - 1 pixels.
+        ' therefore overshoot DriveDestX or DriveDestY by up to StepSize - 1 pixels.
         If MoveY > DriveDestY Then GoTo NextMoveCart2
         If MoveX >= DriveDestX Then GoTo FixX
 NextMoveCart3:
-        MoveX = MoveX + SpeedDelay
-        Move2X = Move2X + SpeedDelay
+        MoveX = MoveX + StepSize
+        Move2X = Move2X + StepSize
         PictureLoc = New Point(MoveX, MoveY)
         PictureLoc2 = New Point(Move2X, Move2Y)
         PictureBox3.Location = PictureLoc2
@@ -363,8 +363,8 @@ NextMoveCart3:
         Me.Invalidate()
         Exit Sub
 FixX:
-        MoveX = MoveX - SpeedDelay
-        Move2X = Move2X - SpeedDelay
+        MoveX = MoveX - StepSize
+        Move2X = Move2X - StepSize
         PictureLoc = New Point(MoveX, MoveY)
         PictureLoc2 = New Point(Move2X, Move2Y)
         PictureBox3.Location = PictureLoc2
@@ -379,8 +379,8 @@ FixX:
             Me.Invalidate()
             Exit Sub
         End If
-        Dim FloppySpeed As Integer = 0
-        Dim SpeedDelay As Integer = TrackBar11.Value
+        Dim SlotShown As Integer = 0
+        Dim StepSize As Integer = TrackBar11.Value
         ' The small floppy uses an 85x88 picture, and every other floppy uses 110x106.
         If MediaType = "Floppy Small.BMP" Then
             PW = 85 : PH = 88
@@ -393,8 +393,8 @@ FixX:
         Move2X = 437 : Move2Y = 315
         Call HideLabels()
 NextMoveFloppy:
-        MoveX = MoveX + SpeedDelay
-        Move2X = Move2X + SpeedDelay
+        MoveX = MoveX + StepSize
+        Move2X = Move2X + StepSize
         Dim PictureLoc = New Point(MoveX, MoveY)
         Dim PictureLoc2 = New Point(Move2X, Move2Y)
         PictureBox7.Location = PictureLoc
@@ -402,12 +402,12 @@ NextMoveFloppy:
         If MoveX < DriveDestX Then GoTo NextMoveFloppy
         PictureBox7.Visible = False : PictureBox7.Enabled = False
 NextMoveFloppy2:
-        MoveY = MoveY - SpeedDelay
-        Move2Y = Move2Y - SpeedDelay
-        If MoveY < 14 And FloppySpeed = 0 Then
+        MoveY = MoveY - StepSize
+        Move2Y = Move2Y - StepSize
+        If MoveY < 14 And SlotShown = 0 Then
             PictureBox7.Visible = False : PictureBox7.Enabled = False
             PictureBox3.Visible = True
-            FloppySpeed = 1
+            SlotShown = 1
         End If
         PictureLoc = New Point(MoveX, MoveY)
         PictureLoc2 = New Point(Move2X, Move2Y)
