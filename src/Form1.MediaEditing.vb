@@ -94,7 +94,7 @@ CantSave:
     ''' decimal value. Any error, such as reading past the end of the image, drops to MakeVisible.
     ''' </summary>
     Public Sub ReadDiskContents()
-        Dim Fix As String
+        Dim ByteText As String
 
         On Error GoTo MakeVisible
         Do
@@ -105,16 +105,16 @@ CantSave:
             Loop
             RichTextBox3.AppendText("         " & Block & "   ")
             Do
-                Fix = MediaBytes(DrawByte)
-                Do Until Len(Fix) >= 3
-                    Fix = "0" & Fix
+                ByteText = MediaBytes(DrawByte)
+                Do Until Len(ByteText) >= 3
+                    ByteText = "0" & ByteText
                 Loop
                 ' This guard never fires before the check below ends the row, so a short final row
                 ' is not padded.
                 If DrawByte > StartBlock + 1024 - 1 Then
                     RichTextBox3.AppendText("    ")
                 Else
-                    RichTextBox3.AppendText(Fix & " ")
+                    RichTextBox3.AppendText(ByteText & " ")
 
                 End If
                 ' RowByte counts 0 to 21 within the row, so 21 marks the 22nd byte.
@@ -229,15 +229,15 @@ MakeVisible:
     Public Sub UpdateBlock()
         crblock = (StartBlock / 1024)
         If crblock < 0 Then crblock = 0
-        Dim tmp As Integer
-        tmp = StartBlock - crblock * 1024
+        Dim OffsetInBlock As Integer
+        OffsetInBlock = StartBlock - crblock * 1024
         Label32.Text = crblock
         If crblock * 1024 > EditLength - 1 Then
             Label32.Text = crblock - 1
             Exit Sub
         End If
-        If tmp < 0 Then Label32.Text = crblock - 1 & "+" & crblock & "  " & "(" & crblock & " starts at " & crblock * 1024 & ")"
-        If tmp > 0 And (crblock + 1) * 1024 < StartBlock Then Label32.Text = crblock & "+" & crblock + 1 & "  " & "(" & crblock + 1 & " starts at " & (crblock + 1) * 1024 & ")"
+        If OffsetInBlock < 0 Then Label32.Text = crblock - 1 & "+" & crblock & "  " & "(" & crblock & " starts at " & crblock * 1024 & ")"
+        If OffsetInBlock > 0 And (crblock + 1) * 1024 < StartBlock Then Label32.Text = crblock & "+" & crblock + 1 & "  " & "(" & crblock + 1 & " starts at " & (crblock + 1) * 1024 & ")"
     End Sub
 
     Private Sub RichTextBox3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RichTextBox3.Click
@@ -327,7 +327,7 @@ MakeVisible:
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
 
-        Dim DblX As Integer = 0
+        Dim GroupStart As Integer = 0
 
         On Error GoTo EndHere
 
@@ -343,18 +343,18 @@ start2:
         ' Disk images are stored with 512-byte sectors interleaved, so within each 4096-byte group
         ' sectors 1 and 5 and sectors 3 and 7 trade places; the others stay put. The mapping is
         ' its own inverse and matches the one applied on load.
-        Array.Copy(MediaBytes, DblX, StoredBytes, DblX, 512)
-        Array.Copy(MediaBytes, DblX + 512, StoredBytes, DblX + 2560, 512)
-        Array.Copy(MediaBytes, DblX + 1024, StoredBytes, DblX + 1024, 512)
-        Array.Copy(MediaBytes, DblX + 1536, StoredBytes, DblX + 3584, 512)
-        Array.Copy(MediaBytes, DblX + 2048, StoredBytes, DblX + 2048, 512)
-        Array.Copy(MediaBytes, DblX + 2560, StoredBytes, DblX + 512, 512)
-        Array.Copy(MediaBytes, DblX + 3072, StoredBytes, DblX + 3072, 512)
-        Array.Copy(MediaBytes, DblX + 3584, StoredBytes, DblX + 1536, 512)
+        Array.Copy(MediaBytes, GroupStart, StoredBytes, GroupStart, 512)
+        Array.Copy(MediaBytes, GroupStart + 512, StoredBytes, GroupStart + 2560, 512)
+        Array.Copy(MediaBytes, GroupStart + 1024, StoredBytes, GroupStart + 1024, 512)
+        Array.Copy(MediaBytes, GroupStart + 1536, StoredBytes, GroupStart + 3584, 512)
+        Array.Copy(MediaBytes, GroupStart + 2048, StoredBytes, GroupStart + 2048, 512)
+        Array.Copy(MediaBytes, GroupStart + 2560, StoredBytes, GroupStart + 512, 512)
+        Array.Copy(MediaBytes, GroupStart + 3072, StoredBytes, GroupStart + 3072, 512)
+        Array.Copy(MediaBytes, GroupStart + 3584, StoredBytes, GroupStart + 1536, 512)
         ' 384 * 4096 = 1,572,864. On a smaller image an Array.Copy runs past the end first, and
         ' the error handler jumps to EndHere, which still writes StoredBytes.
-        If DblX >= (384 * 4096) Then GoTo EndHere
-        DblX += 4096
+        If GroupStart >= (384 * 4096) Then GoTo EndHere
+        GroupStart += 4096
         GoTo start2
 
 EndHere:
@@ -387,7 +387,7 @@ SelectOther:
     End Sub
 
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
-        Dim DblX As Integer = 0
+        Dim GroupStart As Integer = 0
         EditLength = 0
 
         If Mid(ListBox2.SelectedItem, 2, 1) = Nothing Then ListBox2.ClearSelected() : Exit Sub
@@ -406,16 +406,16 @@ start:
 
         ' Undoes the disk sector interleave: StoredBytes is a second, independent read of the file, so
         ' it serves as the source here and later as the save buffer.
-        Array.Copy(StoredBytes, DblX, MediaBytes, DblX, 512)
-        Array.Copy(StoredBytes, DblX + 2560, MediaBytes, DblX + 512, 512)
-        Array.Copy(StoredBytes, DblX + 1024, MediaBytes, DblX + 1024, 512)
-        Array.Copy(StoredBytes, DblX + 3584, MediaBytes, DblX + 1536, 512)
-        Array.Copy(StoredBytes, DblX + 2048, MediaBytes, DblX + 2048, 512)
-        Array.Copy(StoredBytes, DblX + 512, MediaBytes, DblX + 2560, 512)
-        Array.Copy(StoredBytes, DblX + 3072, MediaBytes, DblX + 3072, 512)
-        Array.Copy(StoredBytes, DblX + 1536, MediaBytes, DblX + 3584, 512)
-        If DblX >= (384 * 4096) Then GoTo EndHere1
-        DblX += 4096
+        Array.Copy(StoredBytes, GroupStart, MediaBytes, GroupStart, 512)
+        Array.Copy(StoredBytes, GroupStart + 2560, MediaBytes, GroupStart + 512, 512)
+        Array.Copy(StoredBytes, GroupStart + 1024, MediaBytes, GroupStart + 1024, 512)
+        Array.Copy(StoredBytes, GroupStart + 3584, MediaBytes, GroupStart + 1536, 512)
+        Array.Copy(StoredBytes, GroupStart + 2048, MediaBytes, GroupStart + 2048, 512)
+        Array.Copy(StoredBytes, GroupStart + 512, MediaBytes, GroupStart + 2560, 512)
+        Array.Copy(StoredBytes, GroupStart + 3072, MediaBytes, GroupStart + 3072, 512)
+        Array.Copy(StoredBytes, GroupStart + 1536, MediaBytes, GroupStart + 3584, 512)
+        If GroupStart >= (384 * 4096) Then GoTo EndHere1
+        GroupStart += 4096
         GoTo start
 
 EndHere1:
