@@ -44,7 +44,7 @@ Partial Public Class Form1
     Public wall As Integer
     ''' <summary>
     ''' Draws back to front (wall, desk, machine, disk units, printer, controllers, disk drives,
-    ''' tape drives), so later pictures cover earlier ones. It also sets PicXStart, Back and the
+    ''' tape drives), so later pictures cover earlier ones. It also sets PicXStart, PrinterLowered and the
     ''' LDrive positions that UnLoadDrives reads, so click tests follow the layout of the last
     ''' paint.
     ''' </summary>
@@ -152,10 +152,10 @@ Partial Public Class Form1
         e.Graphics.DrawImage(myBmp, destPara3)
         myBmp.Dispose()
 2:
-        ' Back records where the printer was drawn on this paint (1 means lowered to y 150) and
+        ' PrinterLowered records where the printer was drawn on this paint (1 means lowered to y 150) and
         ' picks which printer click area UnLoadDrives tests. It stays 0 when RadioButton12 hides
         ' the printer.
-        Back = 0
+        PrinterLowered = 0
         If RadioButton12.Checked = True Then
             'Printer removed BG change code
             GoTo 4
@@ -170,7 +170,7 @@ Partial Public Class Form1
         ' space they would use.
         If RadioButton3.Checked = False And RadioButton4.Checked = False And RadioButton1.Checked = False And RadioButton2.Checked = False And RadioButton14.Checked = False And RadioButton13.Checked = False Then
             PicY = 150
-            Back = 1
+            PrinterLowered = 1
         End If
         p0 = New Point(PicXStart - 240, PicY)
         p1 = New Point(PicXStart - 240 + PicWidth, PicY)
@@ -440,11 +440,11 @@ Partial Public Class Form1
             GetFileList()
         End If
         'Open up File Manager box for printer
-        If RadioButton8.Checked = True And Back = 1 And ClickX > -49 And ClickX < 181 And ClickY > 118 And ClickY < 232 Then
+        If RadioButton8.Checked = True And PrinterLowered = 1 And ClickX > -49 And ClickX < 181 And ClickY > 118 And ClickY < 232 Then
             Process.Start(MyAppPath & "\Printer\")
 
 
-        ElseIf RadioButton8.Checked = True And Back = 0 And ClickX > -49 And ClickX < 181 And ClickY > -13 And ClickY < 100 Then
+        ElseIf RadioButton8.Checked = True And PrinterLowered = 0 And ClickX > -49 And ClickX < 181 And ClickY > -13 And ClickY < 100 Then
             Process.Start(MyAppPath & "\Printer\")
 
         End If

@@ -6,7 +6,7 @@ Partial Public Class Form1
 
     Public Theme As Integer = 1
     Public DrawIt As Integer = 0
-    Public Back As Integer = 0
+    Public PrinterLowered As Integer = 0
 
 
     Public DDP1 As String = ""
