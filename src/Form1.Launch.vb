@@ -277,62 +277,62 @@ Partial Public Class Form1
         Else
 
             ' The emulator may have written to the staged image, so it is moved back over the
-            ' original in RomPath. The LoadD values here step by three per drive and must match
+            ' original in RomPath. The HeaderSlot values here step by three per drive and must match
             ' the ones used when the drive was loaded.
             If LDrive1 <> Nothing Then
                 FileSource = MyAppPath & "\Temp\LDRIVE1." & Mid(LDrive1, (Len(LDrive1) - 2), 3)
                 FileDest = RomPath & LDrive1
                 CopyBack()
-                LoadD = 1
+                HeaderSlot = 1
                 WPcheckBack()
             End If
             If LDrive2 <> Nothing Then
                 FileSource = MyAppPath & "\Temp\LDRIVE2." & Mid(LDrive2, (Len(LDrive2) - 2), 3)
                 FileDest = RomPath & LDrive2
                 CopyBack()
-                LoadD = 4
+                HeaderSlot = 4
                 WPcheckBack()
             End If
             If LDrive3 <> Nothing Then
                 FileSource = MyAppPath & "\Temp\LDRIVE3." & Mid(LDrive3, (Len(LDrive3) - 2), 3)
                 FileDest = RomPath & LDrive3
                 CopyBack()
-                LoadD = 7
+                HeaderSlot = 7
                 WPcheckBack()
             End If
             If LDrive4 <> Nothing Then
                 FileSource = MyAppPath & "\Temp\LDRIVE4." & Mid(LDrive4, (Len(LDrive4) - 2), 3)
                 FileDest = RomPath & LDrive4
                 CopyBack()
-                LoadD = 10
+                HeaderSlot = 10
                 WPcheckBack()
             End If
             If DDP1 <> Nothing Then
                 FileSource = MyAppPath & "\Temp\DDP1." & Mid(DDP1, (Len(DDP1) - 2), 3)
                 FileDest = RomPath & DDP1
                 CopyBack()
-                LoadD = 13
+                HeaderSlot = 13
                 WPcheckBack()
             End If
             If DDP2 <> Nothing Then
                 FileSource = MyAppPath & "\Temp\DDP2." & Mid(DDP2, (Len(DDP2) - 2), 3)
                 FileDest = RomPath & DDP2
                 CopyBack()
-                LoadD = 16
+                HeaderSlot = 16
                 WPcheckBack()
             End If
             If DDP3 <> Nothing Then
                 FileSource = MyAppPath & "\Temp\DDP3." & Mid(DDP3, (Len(DDP3) - 2), 3)
                 FileDest = RomPath & DDP3
                 CopyBack()
-                LoadD = 19
+                HeaderSlot = 19
                 WPcheckBack()
             End If
             If DDP4 <> Nothing Then
                 FileSource = MyAppPath & "\Temp\DDP4." & Mid(DDP4, (Len(DDP4) - 2), 3)
                 FileDest = RomPath & DDP4
                 CopyBack()
-                LoadD = 22
+                HeaderSlot = 22
                 WPcheckBack()
             End If
             ' A cartridge boot refreshes the file list and preview for the cartridge, with
@@ -559,21 +559,21 @@ ErrMsg:
         FileSource = RomPath & LDrive1
         FileDest = MyAppPath & "\Temp\LDRIVE1." & Mid(LDrive1, (Len(LDrive1) - 2), 3)
         File.Copy(FileSource, FileDest)
-        LoadD = 1
+        HeaderSlot = 1
         WPcheck()
     End Sub
     Sub LoadLDRIVE2()
         FileSource = RomPath & LDrive2
         FileDest = MyAppPath & "\Temp\LDRIVE2." & Mid(LDrive2, (Len(LDrive2) - 2), 3)
         File.Copy(FileSource, FileDest)
-        LoadD = 4
+        HeaderSlot = 4
         WPcheck()
     End Sub
     Sub LoadLDRIVE3()
         FileSource = RomPath & LDrive3
         FileDest = MyAppPath & "\Temp\LDRIVE3." & Mid(LDrive3, (Len(LDrive3) - 2), 3)
         File.Copy(FileSource, FileDest)
-        LoadD = 7
+        HeaderSlot = 7
         WPcheck()
     End Sub
 

@@ -12,7 +12,7 @@ Partial Public Class Form1
         System.IO.File.Copy(FileSource, FileDest)
         ' Each drive gets its own three slots in SavedHeaders (10, 13, 16, 19, 22), so the saved header
         ' bytes never overlap.
-        LoadD = 10
+        HeaderSlot = 10
         WPcheck()
     End Sub
 
@@ -20,7 +20,7 @@ Partial Public Class Form1
         FileSource = RomPath & DDP1
         FileDest = MyAppPath & "\Temp\" & "DDP1." & Mid(DDP1, Len(DDP1) - 2, 3)
         System.IO.File.Copy(FileSource, FileDest)
-        LoadD = 13
+        HeaderSlot = 13
         WPcheck()
     End Sub
 
@@ -28,7 +28,7 @@ Partial Public Class Form1
         FileSource = RomPath & DDP2
         FileDest = MyAppPath & "\Temp\" & "DDP2." & Mid(DDP2, Len(DDP2) - 2, 3)
         System.IO.File.Copy(FileSource, FileDest)
-        LoadD = 16
+        HeaderSlot = 16
         WPcheck()
     End Sub
 
@@ -36,7 +36,7 @@ Partial Public Class Form1
         FileSource = RomPath & DDP3
         FileDest = MyAppPath & "\Temp\" & "DDP3." & Mid(DDP3, Len(DDP3) - 2, 3)
         System.IO.File.Copy(FileSource, FileDest)
-        LoadD = 19
+        HeaderSlot = 19
         WPcheck()
     End Sub
 
@@ -44,21 +44,21 @@ Partial Public Class Form1
         FileSource = RomPath & DDP4
         FileDest = MyAppPath & "\Temp\" & "DDP4." & Mid(DDP4, Len(DDP4) - 2, 3)
         System.IO.File.Copy(FileSource, FileDest)
-        LoadD = 22
+        HeaderSlot = 22
         WPcheck()
     End Sub
 
     ''' <summary>
     ''' With write protection on, the first three bytes of the temp copy are saved to SavedHeaders and
-    ''' replaced with fixed values. WPcheckBack must run with the same FileDest and LoadD to put
+    ''' replaced with fixed values. WPcheckBack must run with the same FileDest and HeaderSlot to put
     ''' them back.
     ''' </summary>
     Public Sub WPcheck()
         If CheckBox30.Checked = False Then Exit Sub
         StagedBytes = My.Computer.FileSystem.ReadAllBytes(FileDest)
-        SavedHeaders(LoadD) = StagedBytes(0)
-        SavedHeaders(LoadD + 1) = StagedBytes(1)
-        SavedHeaders(LoadD + 2) = StagedBytes(2)
+        SavedHeaders(HeaderSlot) = StagedBytes(0)
+        SavedHeaders(HeaderSlot + 1) = StagedBytes(1)
+        SavedHeaders(HeaderSlot + 2) = StagedBytes(2)
         StagedBytes(0) = 195
         StagedBytes(1) = 231
         StagedBytes(2) = 252
@@ -68,9 +68,9 @@ Partial Public Class Form1
     Public Sub WPcheckBack()
         If CheckBox30.Checked = False Then Exit Sub
         StagedBytes = My.Computer.FileSystem.ReadAllBytes(FileDest)
-        StagedBytes(0) = SavedHeaders(LoadD)
-        StagedBytes(1) = SavedHeaders(LoadD + 1)
-        StagedBytes(2) = SavedHeaders(LoadD + 2)
+        StagedBytes(0) = SavedHeaders(HeaderSlot)
+        StagedBytes(1) = SavedHeaders(HeaderSlot + 1)
+        StagedBytes(2) = SavedHeaders(HeaderSlot + 2)
         My.Computer.FileSystem.WriteAllBytes(FileDest, StagedBytes, 0)
     End Sub
 

@@ -49,7 +49,7 @@ Partial Public Class Form1
     Public BootFile As String = ""
     Public FileSource As String = ""
     Public FileDest As String = ""
-    Public LoadD As Integer
+    Public HeaderSlot As Integer
     Public MediaBytes() As Byte
     Public StoredBytes() As Byte
     Public StagedBytes() As Byte
