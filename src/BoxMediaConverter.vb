@@ -147,7 +147,7 @@ SkipEOS:
 
         Dim temp(1650000) As Byte
         Dim outfile(1650000) As Byte
-        Dim i, j, blocksleft, binary As Integer
+        Dim i, LowByte, blocksleft, HighByte As Integer
         Dim DrivePatchSkipped, FreeBlocksSkipped As Integer
         Dim newtype, lname As String
 
@@ -282,10 +282,10 @@ SkipDirSize:
                 outfile(Form1.BlocksLeftLocation) = CByte(blocksleft)
                 outfile(Form1.BlocksLeftLocation + 1) = 0
             Else
-                binary = blocksleft \ 256
-                j = blocksleft - (binary * 256)
-                outfile(Form1.BlocksLeftLocation) = CByte(j)
-                outfile(Form1.BlocksLeftLocation + 1) = CByte(binary)
+                HighByte = blocksleft \ 256
+                LowByte = blocksleft - (HighByte * 256)
+                outfile(Form1.BlocksLeftLocation) = CByte(LowByte)
+                outfile(Form1.BlocksLeftLocation + 1) = CByte(HighByte)
             End If
         End If
 SkipBlocksLeft:
