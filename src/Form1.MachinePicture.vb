@@ -54,13 +54,9 @@ Partial Public Class Form1
             If BGFile <> "" Then
 
                 myBmp = New Bitmap(BGFile)
-                Dim p2 As New Point(0, 0)
-                Dim p3 As New Point(1075, 0)
-                Dim p4 As New Point(0, 300)
-                Dim destPara As Point() = {p2, p3, p4}
                 ' DrawImage with three points maps the image to the upper-left, upper-right and
                 ' lower-left corners, so it is stretched to 1075 by 300 whatever its own size.
-                e.Graphics.DrawImage(myBmp, destPara)
+                e.Graphics.DrawImage(myBmp, {New Point(0, 0), New Point(1075, 0), New Point(0, 300)})
                 myBmp.Dispose()
             End If
         End If
@@ -74,11 +70,7 @@ Partial Public Class Form1
         ' picture does the same.
         myBmp.MakeTransparent(Color.White)
         If desk <> 0 Then
-            Dim p2 As New Point(0, 0)
-            Dim p3 As New Point(1075, 0)
-            Dim p4 As New Point(0, 300)
-            Dim destPara0 As Point() = {p2, p3, p4}
-            e.Graphics.DrawImage(myBmp, destPara0)
+            e.Graphics.DrawImage(myBmp, {New Point(0, 0), New Point(1075, 0), New Point(0, 300)})
         End If
         ' Each picture is released once drawn, or here when the desk is not drawn.
         myBmp.Dispose()
@@ -103,11 +95,10 @@ Partial Public Class Form1
         Dim PicWidth As Integer = 377
         Dim PicHeight As Integer = 180
         PicXStart = PicX
-        Dim p0 As New Point(PicX, PicY)
-        Dim p1 As New Point(PicX + PicWidth, PicY)
-        Dim p6 As New Point(PicX, PicY + PicHeight)
-        Dim destinationPara As Point() = {p0, p1, p6}
-        e.Graphics.DrawImage(myBmp, destinationPara)
+        Dim UpperLeft As New Point(PicX, PicY)
+        Dim UpperRight As New Point(PicX + PicWidth, PicY)
+        Dim LowerLeft As New Point(PicX, PicY + PicHeight)
+        e.Graphics.DrawImage(myBmp, {UpperLeft, UpperRight, LowerLeft})
         myBmp.Dispose()
         ' NumericUpDown1 also picked the tape picture above: 0, 1, or 2 for anything over 1.
         ' Values of 3 and 4 add the DDP3 and DDP4 units to the right of the machine.
@@ -121,11 +112,10 @@ Partial Public Class Form1
         PicWidth = 114
         PicHeight = 107
         'Position of point (0,0) relative to what is done in evteno.bmp. Origin is upper left corner of screen
-        p0 = New Point(PicXStart + 535, 158)
-        p1 = New Point(PicXStart + 535 + PicWidth, 158)
-        p6 = New Point(PicXStart + 535, 158 + PicHeight)
-        Dim destPara4 As Point() = {p0, p1, p6}
-        e.Graphics.DrawImage(myBmp, destPara4)
+        UpperLeft = New Point(PicXStart + 535, 158)
+        UpperRight = New Point(PicXStart + 535 + PicWidth, 158)
+        LowerLeft = New Point(PicXStart + 535, 158 + PicHeight)
+        e.Graphics.DrawImage(myBmp, {UpperLeft, UpperRight, LowerLeft})
         myBmp.Dispose()
 1:
         If NumericUpDown1.Value < 3 Then GoTo 2
@@ -139,17 +129,16 @@ Partial Public Class Form1
 
         PicWidth = 114
         PicHeight = 107
-        p0 = New Point(PicXStart + 535, 86)
-        p1 = New Point(PicXStart + 535 + PicWidth, 86)
-        p6 = New Point(PicXStart + 535, 86 + PicHeight)
+        UpperLeft = New Point(PicXStart + 535, 86)
+        UpperRight = New Point(PicXStart + 535 + PicWidth, 86)
+        LowerLeft = New Point(PicXStart + 535, 86 + PicHeight)
         'Added 3 DDp meaning DDP3 on top, swapping 3 and 4
         If NumericUpDown1.Value = 3 Then
-            p0 = New Point(PicXStart + 535, 158)
-            p1 = New Point(PicXStart + 535 + PicWidth, 158)
-            p6 = New Point(PicXStart + 535, 158 + PicHeight)
+            UpperLeft = New Point(PicXStart + 535, 158)
+            UpperRight = New Point(PicXStart + 535 + PicWidth, 158)
+            LowerLeft = New Point(PicXStart + 535, 158 + PicHeight)
         End If
-        Dim destPara3 As Point() = {p0, p1, p6}
-        e.Graphics.DrawImage(myBmp, destPara3)
+        e.Graphics.DrawImage(myBmp, {UpperLeft, UpperRight, LowerLeft})
         myBmp.Dispose()
 2:
         ' PrinterLowered records where the printer was drawn on this paint (1 means lowered to y 150) and
@@ -172,11 +161,10 @@ Partial Public Class Form1
             PicY = 150
             PrinterLowered = 1
         End If
-        p0 = New Point(PicXStart - 240, PicY)
-        p1 = New Point(PicXStart - 240 + PicWidth, PicY)
-        p6 = New Point(PicXStart - 240, PicY + PicHeight)
-        Dim destPara6 As Point() = {p0, p1, p6}
-        e.Graphics.DrawImage(myBmp, destPara6)
+        UpperLeft = New Point(PicXStart - 240, PicY)
+        UpperRight = New Point(PicXStart - 240 + PicWidth, PicY)
+        LowerLeft = New Point(PicXStart - 240, PicY + PicHeight)
+        e.Graphics.DrawImage(myBmp, {UpperLeft, UpperRight, LowerLeft})
         myBmp.Dispose()
 4:
         If RadioButton3.Checked = False And RadioButton13.Checked = False Then GoTo 71
@@ -186,11 +174,10 @@ Partial Public Class Form1
         PicWidth = 237
         PicHeight = 123
         ' PicX still equals PicXStart here; it only changes just before the tape drives.
-        p0 = New Point(PicX - 240, PicY)
-        p1 = New Point(PicX - 240 + PicWidth, PicY)
-        p6 = New Point(PicX - 240, PicY + PicHeight)
-        Dim destPara11 As Point() = {p0, p1, p6}
-        e.Graphics.DrawImage(myBmp, destPara11)
+        UpperLeft = New Point(PicX - 240, PicY)
+        UpperRight = New Point(PicX - 240 + PicWidth, PicY)
+        LowerLeft = New Point(PicX - 240, PicY + PicHeight)
+        e.Graphics.DrawImage(myBmp, {UpperLeft, UpperRight, LowerLeft})
         myBmp.Dispose()
 71:
         If RadioButton4.Checked = False And RadioButton14.Checked = False Then GoTo 7
@@ -201,11 +188,10 @@ Partial Public Class Form1
         PicWidth = 242
         PicHeight = 92
         ' The roller sits 25 lower than the y of 150 used by the other controller pictures.
-        p0 = New Point(PicXStart - 250, PicY + 25)
-        p1 = New Point(PicXStart - 250 + PicWidth, PicY + 25)
-        p6 = New Point(PicXStart - 250, PicY + 25 + PicHeight)
-        Dim destPara1 As Point() = {p0, p1, p6}
-        e.Graphics.DrawImage(myBmp, destPara1)
+        UpperLeft = New Point(PicXStart - 250, PicY + 25)
+        UpperRight = New Point(PicXStart - 250 + PicWidth, PicY + 25)
+        LowerLeft = New Point(PicXStart - 250, PicY + 25 + PicHeight)
+        e.Graphics.DrawImage(myBmp, {UpperLeft, UpperRight, LowerLeft})
         myBmp.Dispose()
 7:
 
@@ -216,11 +202,10 @@ Partial Public Class Form1
         PicY = 150
         PicWidth = 84
         PicHeight = 116
-        p0 = New Point(PicXStart - 83, PicY)
-        p1 = New Point(PicXStart - 83 + PicWidth, PicY)
-        p6 = New Point(PicXStart - 83, PicY + PicHeight)
-        Dim destPara8 As Point() = {p0, p1, p6}
-        e.Graphics.DrawImage(myBmp, destPara8)
+        UpperLeft = New Point(PicXStart - 83, PicY)
+        UpperRight = New Point(PicXStart - 83 + PicWidth, PicY)
+        LowerLeft = New Point(PicXStart - 83, PicY + PicHeight)
+        e.Graphics.DrawImage(myBmp, {UpperLeft, UpperRight, LowerLeft})
         myBmp.Dispose()
 8:
 
@@ -231,11 +216,10 @@ Partial Public Class Form1
         PicY = 150
         PicWidth = 103
         PicHeight = 134
-        p0 = New Point(PicXStart - 133, PicY - 7)
-        p1 = New Point(PicXStart - 133 + PicWidth, PicY - 7)
-        p6 = New Point(PicXStart - 133, PicY - 7 + PicHeight)
-        Dim destPara9 As Point() = {p0, p1, p6}
-        e.Graphics.DrawImage(myBmp, destPara9)
+        UpperLeft = New Point(PicXStart - 133, PicY - 7)
+        UpperRight = New Point(PicXStart - 133 + PicWidth, PicY - 7)
+        LowerLeft = New Point(PicXStart - 133, PicY - 7 + PicHeight)
+        e.Graphics.DrawImage(myBmp, {UpperLeft, UpperRight, LowerLeft})
         myBmp.Dispose()
 9:
         If DDP1 = "" Then GoTo 10
@@ -246,11 +230,10 @@ Partial Public Class Form1
         PicWidth = 84
         PicHeight = 47
         'Position of point (0,0) relative to what is done in evteno.bmp. Origin is upper left corner of screen
-        p0 = New Point(PicXStart + 32, 199)
-        p1 = New Point(PicXStart + 32 + PicWidth, 199)
-        p6 = New Point(PicXStart + 32, 199 + PicHeight)
-        Dim destPara5 As Point() = {p0, p1, p6}
-        e.Graphics.DrawImage(myBmp, destPara5)
+        UpperLeft = New Point(PicXStart + 32, 199)
+        UpperRight = New Point(PicXStart + 32 + PicWidth, 199)
+        LowerLeft = New Point(PicXStart + 32, 199 + PicHeight)
+        e.Graphics.DrawImage(myBmp, {UpperLeft, UpperRight, LowerLeft})
         myBmp.Dispose()
 10:
         If DDP2 = "" Then GoTo 11
@@ -259,11 +242,10 @@ Partial Public Class Form1
         PicWidth = 84
         PicHeight = 47
         'Position of point (0,0) relative to what is done in evteno.bmp. Origin is upper left corner of screen
-        p0 = New Point(PicXStart + 131, 199)
-        p1 = New Point(PicXStart + 131 + PicWidth, 199)
-        p6 = New Point(PicXStart + 131, 199 + PicHeight)
-        Dim destPara2 As Point() = {p0, p1, p6}
-        e.Graphics.DrawImage(myBmp, destPara2)
+        UpperLeft = New Point(PicXStart + 131, 199)
+        UpperRight = New Point(PicXStart + 131 + PicWidth, 199)
+        LowerLeft = New Point(PicXStart + 131, 199 + PicHeight)
+        e.Graphics.DrawImage(myBmp, {UpperLeft, UpperRight, LowerLeft})
         myBmp.Dispose()
 11:
 
@@ -286,11 +268,10 @@ Partial Public Class Form1
         'Position of point (0,0) relative to what is done in evteno.bmp. Origin is upper left corner of screen
         PicY -= 50
         LDrive4Pos = PicY
-        p0 = New Point(PicX, PicY)
-        p1 = New Point(PicX + PicWidth, PicY)
-        p6 = New Point(PicX, PicY + PicHeight)
-        Dim destPara7 As Point() = {p0, p1, p6}
-        e.Graphics.DrawImage(myBmp, destPara7)
+        UpperLeft = New Point(PicX, PicY)
+        UpperRight = New Point(PicX + PicWidth, PicY)
+        LowerLeft = New Point(PicX, PicY + PicHeight)
+        e.Graphics.DrawImage(myBmp, {UpperLeft, UpperRight, LowerLeft})
         myBmp.Dispose()
 
 12:
@@ -304,11 +285,10 @@ Partial Public Class Form1
         'Position of point (0,0) relative to what is done in evteno.bmp. Origin is upper left corner of screen
         PicY -= 50
         LDrive3Pos = PicY
-        p0 = New Point(PicX, PicY)
-        p1 = New Point(PicX + PicWidth, PicY)
-        p6 = New Point(PicX, PicY + PicHeight)
-        Dim destPara10 As Point() = {p0, p1, p6}
-        e.Graphics.DrawImage(myBmp, destPara10)
+        UpperLeft = New Point(PicX, PicY)
+        UpperRight = New Point(PicX + PicWidth, PicY)
+        LowerLeft = New Point(PicX, PicY + PicHeight)
+        e.Graphics.DrawImage(myBmp, {UpperLeft, UpperRight, LowerLeft})
         myBmp.Dispose()
 13:
         If NumericUpDown2.Value < 2 Then GoTo 14
@@ -321,11 +301,10 @@ Partial Public Class Form1
         'Position of point (0,0) relative to what is done in evteno.bmp. Origin is upper left corner of screen
         PicY -= 50
         LDrive2Pos = PicY
-        p0 = New Point(PicX, PicY)
-        p1 = New Point(PicX + PicWidth, PicY)
-        p6 = New Point(PicX, PicY + PicHeight)
-        Dim destPara12 As Point() = {p0, p1, p6}
-        e.Graphics.DrawImage(myBmp, destPara12)
+        UpperLeft = New Point(PicX, PicY)
+        UpperRight = New Point(PicX + PicWidth, PicY)
+        LowerLeft = New Point(PicX, PicY + PicHeight)
+        e.Graphics.DrawImage(myBmp, {UpperLeft, UpperRight, LowerLeft})
         myBmp.Dispose()
 14:
 
@@ -341,11 +320,10 @@ Partial Public Class Form1
         ' The drive positions are set only here while painting, and UnLoadDrives tests against
         ' them, so an eject click matches what was last drawn.
         LDrive1Pos = PicY  'Find out where it is to unload it
-        p0 = New Point(PicX, PicY)
-        p1 = New Point(PicX + PicWidth, PicY)
-        p6 = New Point(PicX, PicY + PicHeight)
-        Dim destPara15 As Point() = {p0, p1, p6}
-        e.Graphics.DrawImage(myBmp, destPara15)
+        UpperLeft = New Point(PicX, PicY)
+        UpperRight = New Point(PicX + PicWidth, PicY)
+        LowerLeft = New Point(PicX, PicY + PicHeight)
+        e.Graphics.DrawImage(myBmp, {UpperLeft, UpperRight, LowerLeft})
         myBmp.Dispose()
 15:
     End Sub
