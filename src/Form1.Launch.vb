@@ -74,147 +74,147 @@ Partial Public Class Form1
 
         '' Write Vadam config
 
-        Dim myStreamWriter As StreamWriter = New StreamWriter(MyAppPath & "\Vadam.cfg")
+        Dim DosBoxConfig As StreamWriter = New StreamWriter(MyAppPath & "\Vadam.cfg")
 
-        myStreamWriter.WriteLine("[render]")
+        DosBoxConfig.WriteLine("[render]")
         If CheckBox28.Checked = True Then
 
-            myStreamWriter.WriteLine("frameskip=" & Me.NumericUpDown4.Value)
+            DosBoxConfig.WriteLine("frameskip=" & Me.NumericUpDown4.Value)
         End If
         If Me.CheckBox3.Checked = False Then
-            myStreamWriter.WriteLine("aspect=false")
+            DosBoxConfig.WriteLine("aspect=false")
         End If
         If Me.CheckBox3.Checked = True Then
-            myStreamWriter.WriteLine("aspect=true")
+            DosBoxConfig.WriteLine("aspect=true")
         End If
-        myStreamWriter.WriteLine("scaler=" & Me.ComboBox2.SelectedItem)
-        myStreamWriter.WriteLine("output=" & Me.ComboBox3.SelectedItem)
-        myStreamWriter.WriteLine("[sdl]")
+        DosBoxConfig.WriteLine("scaler=" & Me.ComboBox2.SelectedItem)
+        DosBoxConfig.WriteLine("output=" & Me.ComboBox3.SelectedItem)
+        DosBoxConfig.WriteLine("[sdl]")
         If CheckBox27.Checked = True Then
-            myStreamWriter.WriteLine("fullscreen=true")
+            DosBoxConfig.WriteLine("fullscreen=true")
         End If
         ' This writes a line feed plus the writer's own newline, giving blank lines in the config.
-        myStreamWriter.WriteLine(ControlChars.Lf)
-        myStreamWriter.WriteLine("[gus]")
-        myStreamWriter.WriteLine("gus=false")
-        myStreamWriter.WriteLine("[speaker]")
-        myStreamWriter.WriteLine("disney = False")
-        myStreamWriter.WriteLine("[mixer]")
-        myStreamWriter.WriteLine("nosound=false")
-        myStreamWriter.WriteLine("rate=44100")
-        myStreamWriter.WriteLine("blocksize=2048")
-        myStreamWriter.WriteLine("prebuffer=10")
-        myStreamWriter.WriteLine("[autoexec]")
-        myStreamWriter.WriteLine("echo off")
-        myStreamWriter.WriteLine("cls")
+        DosBoxConfig.WriteLine(ControlChars.Lf)
+        DosBoxConfig.WriteLine("[gus]")
+        DosBoxConfig.WriteLine("gus=false")
+        DosBoxConfig.WriteLine("[speaker]")
+        DosBoxConfig.WriteLine("disney = False")
+        DosBoxConfig.WriteLine("[mixer]")
+        DosBoxConfig.WriteLine("nosound=false")
+        DosBoxConfig.WriteLine("rate=44100")
+        DosBoxConfig.WriteLine("blocksize=2048")
+        DosBoxConfig.WriteLine("prebuffer=10")
+        DosBoxConfig.WriteLine("[autoexec]")
+        DosBoxConfig.WriteLine("echo off")
+        DosBoxConfig.WriteLine("cls")
 
         ' Inside DOSBox, C: is MyAppPath, so every C:\ path written below, such as C:\Temp or
         ' C:\Printer, points into the application folder.
-        myStreamWriter.WriteLine("mount c """ & MyAppPath)
+        DosBoxConfig.WriteLine("mount c """ & MyAppPath)
 
-        myStreamWriter.WriteLine("cls")
+        DosBoxConfig.WriteLine("cls")
 
-        If Cartridge <> "" Then myStreamWriter.WriteLine("C:\adamem\adamem -cv C:\Temp\CART.ROM")
-        If Cartridge = "" Then myStreamWriter.WriteLine("C:\adamem\adamem")
-        myStreamWriter.WriteLine("exit")
-        myStreamWriter.Close()
+        If Cartridge <> "" Then DosBoxConfig.WriteLine("C:\adamem\adamem -cv C:\Temp\CART.ROM")
+        If Cartridge = "" Then DosBoxConfig.WriteLine("C:\adamem\adamem")
+        DosBoxConfig.WriteLine("exit")
+        DosBoxConfig.Close()
 
         ''write bat file for execution of DosBox
-        Dim myStreamWriter2 As StreamWriter = New StreamWriter(MyAppPath & "\DosRun.Bat")
-        myStreamWriter2.WriteLine("""" & MyAppPath & "\DOSBox-0.72\DosBox.exe"" -noconsole -Conf" & " """ & MyAppPath & "\Vadam.cfg""")
-        myStreamWriter2.Close()
+        Dim BatchFile As StreamWriter = New StreamWriter(MyAppPath & "\DosRun.Bat")
+        BatchFile.WriteLine("""" & MyAppPath & "\DOSBox-0.72\DosBox.exe"" -noconsole -Conf" & " """ & MyAppPath & "\Vadam.cfg""")
+        BatchFile.Close()
 
         ''write evteno config in order to load variable requirements 
-        Dim myStreamWriter3 As StreamWriter = New StreamWriter(MyAppPath & "\Adamem\adamem.cfg")
-        myStreamWriter3.WriteLine("-verbose 0")
+        Dim EmulatorConfig As StreamWriter = New StreamWriter(MyAppPath & "\Adamem\adamem.cfg")
+        EmulatorConfig.WriteLine("-verbose 0")
         ' The sliders are inverted, 201 minus the value: a setting of 200 writes 1 and a setting
         ' of 1 writes 200.
-        myStreamWriter3.WriteLine("-tapespeed " & 201 - TrackBar3.Value)
-        myStreamWriter3.WriteLine("-diskspeed " & 201 - TrackBar4.Value)
-        myStreamWriter3.WriteLine("-cpuspeed " & TrackBar1.Value)
-        If CheckBox1.Checked = True Then myStreamWriter3.WriteLine("-sync 0")
-        If RadioButton3.Checked = True Then myStreamWriter3.WriteLine("-expansion 4")
-        If RadioButton13.Checked = True Then myStreamWriter3.WriteLine("-expansion 3")
-        If RadioButton4.Checked = True Then myStreamWriter3.WriteLine("-expansion 1")
-        If RadioButton14.Checked = True Then myStreamWriter3.WriteLine("-expansion 2")
+        EmulatorConfig.WriteLine("-tapespeed " & 201 - TrackBar3.Value)
+        EmulatorConfig.WriteLine("-diskspeed " & 201 - TrackBar4.Value)
+        EmulatorConfig.WriteLine("-cpuspeed " & TrackBar1.Value)
+        If CheckBox1.Checked = True Then EmulatorConfig.WriteLine("-sync 0")
+        If RadioButton3.Checked = True Then EmulatorConfig.WriteLine("-expansion 4")
+        If RadioButton13.Checked = True Then EmulatorConfig.WriteLine("-expansion 3")
+        If RadioButton4.Checked = True Then EmulatorConfig.WriteLine("-expansion 1")
+        If RadioButton14.Checked = True Then EmulatorConfig.WriteLine("-expansion 2")
         ' Under RadioButton2, one checked box gives 6 or 7 and both give 5. With neither checked,
         ' no expansion line is written.
-        If RadioButton2.Checked = True And CheckBox18.Checked = True And CheckBox19.Checked = False Then myStreamWriter3.WriteLine("-expansion 6")
-        If RadioButton2.Checked = True And CheckBox19.Checked = True And CheckBox18.Checked = False Then myStreamWriter3.WriteLine("-expansion 7")
-        If RadioButton2.Checked = True And CheckBox18.Checked = True And CheckBox19.Checked = True Then myStreamWriter3.WriteLine("-expansion 5")
-        If RadioButton5.Checked = True Then myStreamWriter3.WriteLine("-joystick 0")
+        If RadioButton2.Checked = True And CheckBox18.Checked = True And CheckBox19.Checked = False Then EmulatorConfig.WriteLine("-expansion 6")
+        If RadioButton2.Checked = True And CheckBox19.Checked = True And CheckBox18.Checked = False Then EmulatorConfig.WriteLine("-expansion 7")
+        If RadioButton2.Checked = True And CheckBox18.Checked = True And CheckBox19.Checked = True Then EmulatorConfig.WriteLine("-expansion 5")
+        If RadioButton5.Checked = True Then EmulatorConfig.WriteLine("-joystick 0")
         ' If neither CheckBox20 nor CheckBox21 is checked, no joystick line is written.
         If RadioButton5.Checked = False Then
-            If CheckBox21.Checked = True And CheckBox20.Checked = True Then myStreamWriter3.WriteLine("-joystick 1")
-            If CheckBox21.Checked = True And CheckBox20.Checked = False Then myStreamWriter3.WriteLine("-joystick 3")
-            If CheckBox21.Checked = False And CheckBox20.Checked = True Then myStreamWriter3.WriteLine("-joystick 2")
+            If CheckBox21.Checked = True And CheckBox20.Checked = True Then EmulatorConfig.WriteLine("-joystick 1")
+            If CheckBox21.Checked = True And CheckBox20.Checked = False Then EmulatorConfig.WriteLine("-joystick 3")
+            If CheckBox21.Checked = False And CheckBox20.Checked = True Then EmulatorConfig.WriteLine("-joystick 2")
         End If
 
-        myStreamWriter3.WriteLine("-sensitivity " & TrackBar5.Value)
+        EmulatorConfig.WriteLine("-sensitivity " & TrackBar5.Value)
         If CheckBox26.Checked = True Then
-            myStreamWriter3.WriteLine("-calibrate 1")
+            EmulatorConfig.WriteLine("-calibrate 1")
             calibrate()
         End If
         
         ' These flags are independent, so several swapbuttons lines can be written.
-        If CheckBox22.Checked = True Then myStreamWriter3.WriteLine("-swapbuttons 1")
-        If CheckBox23.Checked = True Then myStreamWriter3.WriteLine("-swapbuttons 4")
-        If CheckBox24.Checked = True Then myStreamWriter3.WriteLine("-swapbuttons 2")
-        If CheckBox25.Checked = True Then myStreamWriter3.WriteLine("-keypad 1")
-        If CheckBox14.Checked = False Then myStreamWriter3.WriteLine("-sprite 1")
-        If CheckBox15.Checked = True Then myStreamWriter3.WriteLine("-palette 1")
-        If CheckBox16.Checked = False Then myStreamWriter3.WriteLine("-overscan 0")
-        If CheckBox17.Checked = True Then myStreamWriter3.WriteLine("-tdos 1")
-        If RadioButton6.Checked = True Then myStreamWriter3.WriteLine("-ifreq 60")
-        If RadioButton7.Checked = True Then myStreamWriter3.WriteLine("-ifreq 50")
-        If RadioButton8.Checked = True Then myStreamWriter3.WriteLine("-printer C:\Printer\evteno.txt")
+        If CheckBox22.Checked = True Then EmulatorConfig.WriteLine("-swapbuttons 1")
+        If CheckBox23.Checked = True Then EmulatorConfig.WriteLine("-swapbuttons 4")
+        If CheckBox24.Checked = True Then EmulatorConfig.WriteLine("-swapbuttons 2")
+        If CheckBox25.Checked = True Then EmulatorConfig.WriteLine("-keypad 1")
+        If CheckBox14.Checked = False Then EmulatorConfig.WriteLine("-sprite 1")
+        If CheckBox15.Checked = True Then EmulatorConfig.WriteLine("-palette 1")
+        If CheckBox16.Checked = False Then EmulatorConfig.WriteLine("-overscan 0")
+        If CheckBox17.Checked = True Then EmulatorConfig.WriteLine("-tdos 1")
+        If RadioButton6.Checked = True Then EmulatorConfig.WriteLine("-ifreq 60")
+        If RadioButton7.Checked = True Then EmulatorConfig.WriteLine("-ifreq 50")
+        If RadioButton8.Checked = True Then EmulatorConfig.WriteLine("-printer C:\Printer\evteno.txt")
         ' The ram option is written only for a non-zero slider value.
-        If TrackBar2.Value > 0 Then myStreamWriter3.WriteLine("-ram " & TrackBar2.Value)
-        myStreamWriter3.WriteLine("-volume " & TrackBar7.Value)
-        myStreamWriter3.WriteLine("-soundquality " & TrackBar6.Value)
-        myStreamWriter3.WriteLine("-reverb " & TrackBar8.Value)
-        myStreamWriter3.WriteLine("-chorus " & TrackBar9.Value)
-        myStreamWriter3.WriteLine("-stereo " & TrackBar10.Value)
-        myStreamWriter3.WriteLine("-sound 255")
-        If CheckBox5.Checked = True Then myStreamWriter3.WriteLine("-os7 C:\NoDelay.rom")
+        If TrackBar2.Value > 0 Then EmulatorConfig.WriteLine("-ram " & TrackBar2.Value)
+        EmulatorConfig.WriteLine("-volume " & TrackBar7.Value)
+        EmulatorConfig.WriteLine("-soundquality " & TrackBar6.Value)
+        EmulatorConfig.WriteLine("-reverb " & TrackBar8.Value)
+        EmulatorConfig.WriteLine("-chorus " & TrackBar9.Value)
+        EmulatorConfig.WriteLine("-stereo " & TrackBar10.Value)
+        EmulatorConfig.WriteLine("-sound 255")
+        If CheckBox5.Checked = True Then EmulatorConfig.WriteLine("-os7 C:\NoDelay.rom")
 
-        If CheckBox31.Checked = True And CheckBox31.Text = "Save state" Then myStreamWriter3.WriteLine("-autosnap 1")
+        If CheckBox31.Checked = True And CheckBox31.Text = "Save state" Then EmulatorConfig.WriteLine("-autosnap 1")
         ' The -snap path must match the name MoveUserSnap copies to, C:\Temp\ plus BootDrive plus
         ' "X". The config is written before that copy is made.
-        If CheckBox31.Checked = True And CheckBox31.Text = "Snapshot" Then myStreamWriter3.WriteLine("-snap C:\Temp\" & BootDrive & "X")
+        If CheckBox31.Checked = True And CheckBox31.Text = "Snapshot" Then EmulatorConfig.WriteLine("-snap C:\Temp\" & BootDrive & "X")
 
         ' Mid(name, Len - 2, 3) keeps the last three characters, the extension, so "Game.ddp" is
         ' staged as DDP1.ddp. A name shorter than three characters raises an error and ends up at
         ' ErrMsg.
-        If DDP1 <> "" Then myStreamWriter3.WriteLine("-tapea C:\Temp\DDP1." & Mid(DDP1, (Len(DDP1) - 2), 3))
-        If DDP2 <> "" Then myStreamWriter3.WriteLine("-tapeb C:\Temp\DDP2." & Mid(DDP2, (Len(DDP2) - 2), 3))
-        If DDP3 <> "" Then myStreamWriter3.WriteLine("-tapec C:\Temp\DDP3." & Mid(DDP3, (Len(DDP3) - 2), 3))
-        If DDP4 <> "" Then myStreamWriter3.WriteLine("-taped C:\Temp\DDP4." & Mid(DDP4, (Len(DDP4) - 2), 3))
+        If DDP1 <> "" Then EmulatorConfig.WriteLine("-tapea C:\Temp\DDP1." & Mid(DDP1, (Len(DDP1) - 2), 3))
+        If DDP2 <> "" Then EmulatorConfig.WriteLine("-tapeb C:\Temp\DDP2." & Mid(DDP2, (Len(DDP2) - 2), 3))
+        If DDP3 <> "" Then EmulatorConfig.WriteLine("-tapec C:\Temp\DDP3." & Mid(DDP3, (Len(DDP3) - 2), 3))
+        If DDP4 <> "" Then EmulatorConfig.WriteLine("-taped C:\Temp\DDP4." & Mid(DDP4, (Len(DDP4) - 2), 3))
         '' LDRIVE1-4, D-G assignments
         DriveCount = "x"
         If LDrive1 <> "" Then
             DriveCounter()
 
-            myStreamWriter3.WriteLine("-d" & DriveCount & " C:\Temp\LDrive1." & Mid(LDrive1, (Len(LDrive1) - 2), 3))
+            EmulatorConfig.WriteLine("-d" & DriveCount & " C:\Temp\LDrive1." & Mid(LDrive1, (Len(LDrive1) - 2), 3))
         End If
         If LDrive2 <> "" Then
             DriveCounter()
 
-            myStreamWriter3.WriteLine("-d" & DriveCount & " C:\Temp\LDrive2." & Mid(LDrive2, (Len(LDrive2) - 2), 3))
+            EmulatorConfig.WriteLine("-d" & DriveCount & " C:\Temp\LDrive2." & Mid(LDrive2, (Len(LDrive2) - 2), 3))
         End If
         If LDrive3 <> "" Then
             DriveCounter()
 
-            myStreamWriter3.WriteLine("-d" & DriveCount & " C:\Temp\LDrive3." & Mid(LDrive3, (Len(LDrive3) - 2), 3))
+            EmulatorConfig.WriteLine("-d" & DriveCount & " C:\Temp\LDrive3." & Mid(LDrive3, (Len(LDrive3) - 2), 3))
         End If
         If LDrive4 <> "" Then
             DriveCounter()
 
-            myStreamWriter3.WriteLine("-d" & DriveCount & " C:\Temp\LDrive4." & Mid(LDrive4, (Len(LDrive4) - 2), 3))
+            EmulatorConfig.WriteLine("-d" & DriveCount & " C:\Temp\LDrive4." & Mid(LDrive4, (Len(LDrive4) - 2), 3))
         End If
 
 
-        myStreamWriter3.Close()
+        EmulatorConfig.Close()
 
         ' Media are staged after the configs are written. Each staged name matches a path already
         ' written to adamem.cfg.
