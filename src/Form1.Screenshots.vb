@@ -23,18 +23,18 @@ Partial Public Class Form1
         If CurrentScreenShot = scount Then CurrentScreenShot = 0
         Label47.Text = CurrentScreenShot + 1 & " / " & scount
         Try
-            Dim bufferX As Byte()
-            Dim fsX As System.IO.FileStream = Nothing
+            Dim ShotBytes As Byte()
+            Dim ShotFile As System.IO.FileStream = Nothing
             ' The file is read into memory and closed before the image is built, so it is not held
             ' open while shown. The memory stream stays with the image, which reads from it for as
             ' long as it lives; the image it replaces is released.
-            fsX = System.IO.File.Open(ScreenShotArray(CurrentScreenShot), IO.FileMode.Open, IO.FileAccess.Read)
-            bufferX = New Byte(CInt(fsX.Length)) {}
-            fsX.Read(bufferX, 0, Convert.ToInt32(fsX.Length))
-            fsX.Close()
-            Dim msX As New System.IO.MemoryStream(bufferX)
+            ShotFile = System.IO.File.Open(ScreenShotArray(CurrentScreenShot), IO.FileMode.Open, IO.FileAccess.Read)
+            ShotBytes = New Byte(CInt(ShotFile.Length)) {}
+            ShotFile.Read(ShotBytes, 0, Convert.ToInt32(ShotFile.Length))
+            ShotFile.Close()
+            Dim ShotStream As New System.IO.MemoryStream(ShotBytes)
             Dim Replaced As Image = PictureBox6.Image
-            PictureBox6.Image = Image.FromStream(msX)
+            PictureBox6.Image = Image.FromStream(ShotStream)
             If Replaced IsNot Nothing Then Replaced.Dispose()
         Catch x As IO.IOException
             MessageBox.Show(x.Message, "Error Opening Image")
