@@ -37,24 +37,24 @@ Public Class BoxCustomSB1
         ' before each call. Calling this twice without resetting it doubles the name.
         Form1.PatchArea = Form1.PatchArea + ListBox3.SelectedItem  ' tack on the unique portion of the path
         TextBox19.Text = ""
-        Dim s As String
+        Dim PatchLine As String
         ' StreamReader throws here if the built path names no existing file.
         Dim objReader As New System.IO.StreamReader(Form1.MyAppPath + Form1.PatchArea)
             ' Everything before a "[STARTING ADDRESS]" line, or the whole file if there is none,
             ' is description. Header matches ignore case but must fill the whole line, spaces
             ' included. Lines are joined with no line break.
             Do
-                s = objReader.ReadLine
-                If s Is Nothing Then
+                PatchLine = objReader.ReadLine
+                If PatchLine Is Nothing Then
                     Exit Do
                 End If
-                If UCase(s) = "[STARTING ADDRESS]" Then
+                If UCase(PatchLine) = "[STARTING ADDRESS]" Then
                     Exit Do
                 End If
-                If UCase(s) = "[DESCRIPTION]" Then
+                If UCase(PatchLine) = "[DESCRIPTION]" Then
                     ' Don't add to descript box'
                 Else
-                    TextBox19.Text = TextBox19.Text + s ' Add to description box
+                    TextBox19.Text = TextBox19.Text + PatchLine ' Add to description box
                 End If
             Loop
 
